@@ -1,0 +1,63 @@
+Partial Class frm_Einstellungen
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox_Mandant1Name As System.Windows.Forms.TextBox
+    Friend WithEvents Label202 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_Mandant1Aktiv As System.Windows.Forms.CheckBox
+    Friend WithEvents btn_Mandantenanwenden As System.Windows.Forms.Button
+
+    Friend WithEvents Panel_Mandant As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_MandantAktivierungscode As System.Windows.Forms.TextBox
+    Friend WithEvents Label201 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_Etiketteaktiv As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox_PayLink As System.Windows.Forms.TextBox
+    Friend WithEvents Label187 As System.Windows.Forms.Label
+    Friend WithEvents Label210 As System.Windows.Forms.Label
+    Friend WithEvents btn_TestPayLinkZahlung As System.Windows.Forms.Button
+    Friend WithEvents CheckBox_ZeitpunktDerLeistung As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox_UID_UID As System.Windows.Forms.TextBox
+    Friend WithEvents Label216 As System.Windows.Forms.Label
+    Friend WithEvents Label211 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_UID_Pin As System.Windows.Forms.TextBox
+    Friend WithEvents Label212 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_UID_Benutzer As System.Windows.Forms.TextBox
+    Friend WithEvents Label213 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_UID_TID As System.Windows.Forms.TextBox
+    Friend WithEvents Label214 As System.Windows.Forms.Label
+    Friend WithEvents Label215 As System.Windows.Forms.Label
+    Friend WithEvents Panel41 As System.Windows.Forms.Panel
+    Friend WithEvents Button_UID_Test As System.Windows.Forms.Button
+    Friend WithEvents label_Onlineshopauswahl As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Onlineshopauswahl As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel_WIX_Exporteinstellungen As System.Windows.Forms.Panel
+    Friend WithEvents Button_WIX_CSV_Export As System.Windows.Forms.Button
+    Friend WithEvents Label222 As System.Windows.Forms.Label
+    Friend WithEvents Label223 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_WIX_ExakteStueckzahlen As System.Windows.Forms.CheckBox
+    Friend WithEvents Label224 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_WIX_OutOfStock As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_WIX_Verfuegbarkeiten As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_WIX_Bruttopreise As System.Windows.Forms.CheckBox
+    Friend WithEvents Label225 As System.Windows.Forms.Label
+    Friend WithEvents Label221 As System.Windows.Forms.Label
+    Friend WithEvents Label220 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_WIX_BilderURL As System.Windows.Forms.TextBox
+    Friend WithEvents Label219 As System.Windows.Forms.Label
+    Friend WithEvents Label218 As System.Windows.Forms.Label
+    Friend WithEvents Label217 As System.Windows.Forms.Label
+    Friend WithEvents Label_Artikelexport As System.Windows.Forms.Label
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents LinkLabel_wix As System.Windows.Forms.LinkLabel
+    Friend WithEvents CheckBox_ProformaRechnung As System.Windows.Forms.CheckBox
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_Arbeitsbereich As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Shop24UploadURL As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Shop24Hinweis As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Shop24Berechtigung As System.Windows.Forms.TextBox
+End Class

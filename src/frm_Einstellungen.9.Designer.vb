@@ -1,0 +1,59 @@
+Partial Class frm_Einstellungen
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btn_warengruppen As System.Windows.Forms.Button
+    Friend WithEvents Panel_ganzunten As System.Windows.Forms.Panel
+    Friend WithEvents btn_zurueck As System.Windows.Forms.Button
+    Friend WithEvents btn_importexport As System.Windows.Forms.Button
+    Friend WithEvents btn_Fiscalmodul As System.Windows.Forms.Button
+    Friend WithEvents btn_onlineshop As System.Windows.Forms.Button
+    Friend WithEvents btn_emailsetup As System.Windows.Forms.Button
+    Friend WithEvents btn_formulardesigner As System.Windows.Forms.Button
+    Friend WithEvents btn_etiketten As System.Windows.Forms.Button
+    Friend WithEvents btn_individuell As System.Windows.Forms.Button
+    Friend WithEvents btn_allgemeineeinstellungen As System.Windows.Forms.Button
+    Friend WithEvents btn_Lizenzierung As System.Windows.Forms.Button
+    Friend WithEvents btn_zahlarten As System.Windows.Forms.Button
+    Friend WithEvents Panel_LinksOben As System.Windows.Forms.Panel
+    Friend WithEvents Panel_Volltextsuche As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Zeitnahme As System.Windows.Forms.Label
+    Friend WithEvents Panel_allgemein As System.Windows.Forms.Panel
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Parkbox As System.Windows.Forms.TextBox
+    Friend WithEvents Panel_Warengruppen As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Panel_Zahlarten As System.Windows.Forms.Panel
+    Friend WithEvents Panel_Lizenzierung As System.Windows.Forms.Panel
+    Friend WithEvents Panel_Individuell As System.Windows.Forms.Panel
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Panel_etikettensetup As System.Windows.Forms.Panel
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Panel_formulardesigner As System.Windows.Forms.Panel
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents panel_emailsetup As System.Windows.Forms.Panel
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Panel_onlineshopsetup As System.Windows.Forms.Panel
+    Friend WithEvents Panel_fiscalmodul As System.Windows.Forms.Panel
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Panel_importexport As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents btn_BAOrdnerSuchen As System.Windows.Forms.Button
+    Friend WithEvents btn_BAimportstarten As System.Windows.Forms.Button
+    Friend WithEvents lbl_Panel1Untertitel As System.Windows.Forms.Label
+    Friend WithEvents lbl_Panel1Titel As System.Windows.Forms.Label
+    Friend WithEvents checkbox_AIMPProduktbilder As System.Windows.Forms.CheckBox
+    Friend WithEvents checkbox_AIMPAuftraege As System.Windows.Forms.CheckBox
+    Friend WithEvents checkbox_AIMPKunden As System.Windows.Forms.CheckBox
+    Friend WithEvents checkbox_AIMPArtikel As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl_waehlensie As System.Windows.Forms.Label
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents CheckBox_AIMPscans As System.Windows.Forms.CheckBox
+    Friend WithEvents ProgressBar_ImportVonAuftrag As System.Windows.Forms.ProgressBar
+    Friend WithEvents PanelD1 As System.Windows.Forms.Panel
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_ExpandPanel5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_ExpandPanel4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_ExpandPanel3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_ExpandPanel1 As System.Windows.Forms.CheckBox
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class frm_Hauptform
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Panel1Untertitel As System.Windows.Forms.Label
+    Friend WithEvents lbl_Panel1Titel As System.Windows.Forms.Label
+    Friend WithEvents Panel_Volltextsuche As System.Windows.Forms.Panel
+    Friend WithEvents txt_Suche As System.Windows.Forms.TextBox
+    Friend WithEvents Panel_LinksOben As System.Windows.Forms.Panel
+    Friend WithEvents btn_Auftrag As System.Windows.Forms.Button
+    Friend WithEvents btn_Kunden As System.Windows.Forms.Button
+    Friend WithEvents btn_Artikel As System.Windows.Forms.Button
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents btn_neuGutschrift As System.Windows.Forms.Button
+    Friend WithEvents lbl_Arbeitsbereich As System.Windows.Forms.Label
+    Friend WithEvents Panel_Auftrag As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Auftragtitel As System.Windows.Forms.Label
+    Friend WithEvents ListView_AuftragsPositionen As System.Windows.Forms.ListView
+    Friend WithEvents listview_Auftraege As System.Windows.Forms.ListView
+    Friend WithEvents RichTextBox_AuftragsAdresse As System.Windows.Forms.RichTextBox
+    Friend WithEvents Panel_AdresseVomAuftrag As System.Windows.Forms.Panel
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_AuftragsTyp As System.Windows.Forms.ComboBox
+    Friend WithEvents btn_offeneauftraege As System.Windows.Forms.Button
+    Friend WithEvents btn_alleauftraege As System.Windows.Forms.Button
+    Friend WithEvents Panel_AuftragSortierungen As System.Windows.Forms.Panel
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Auftragsjahr As System.Windows.Forms.ComboBox
+    Friend WithEvents btn_startseite As System.Windows.Forms.Button
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents btn_auftragbearbeiten As System.Windows.Forms.Button
+    Friend WithEvents btn_AuftragDrucken As System.Windows.Forms.Button
+    Friend WithEvents btn_mailbox As System.Windows.Forms.Button
+    Friend WithEvents btn_schnellverkauf As System.Windows.Forms.Button
+    Friend WithEvents btn_onlineshop As System.Windows.Forms.Button
+    Friend WithEvents btn_instantlieferschein As System.Windows.Forms.Button
+    Friend WithEvents btn_firmenuebersicht As System.Windows.Forms.Button
+    Friend WithEvents Panel_ganzunten As System.Windows.Forms.Panel
+    Friend WithEvents lbl_UserInfoUnten As System.Windows.Forms.Label
+    Friend WithEvents btn_wiedervorlage As System.Windows.Forms.Button
+    Friend WithEvents lbl_Datenordner As System.Windows.Forms.Label
+    Friend WithEvents btn_einstellungen As System.Windows.Forms.Button
+    Friend WithEvents Panel_Kunden As System.Windows.Forms.Panel
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_SortierungKunden As System.Windows.Forms.ComboBox
+    Friend WithEvents btn_kundeloeschen As System.Windows.Forms.Button
+    Friend WithEvents btn_Kundebearbeiten As System.Windows.Forms.Button
+End Class

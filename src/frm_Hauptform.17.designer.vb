@@ -1,0 +1,55 @@
+Partial Class frm_Hauptform
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel_AdresseVomKunden As System.Windows.Forms.Panel
+    Friend WithEvents RichTextBox_KundeAdresse As System.Windows.Forms.RichTextBox
+    Friend WithEvents lbl_KundenVerwaltungTitel As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_Präsentationsmodus As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Detailsuche As System.Windows.Forms.CheckBox
+    Friend WithEvents btn_neuReparatur As System.Windows.Forms.Button
+    Friend WithEvents btn_neuBestellung As System.Windows.Forms.Button
+    Friend WithEvents btn_neuAuftragsbestaetigung As System.Windows.Forms.Button
+    Friend WithEvents btn_neuLieferschein As System.Windows.Forms.Button
+    Friend WithEvents btn_neuAngebot As System.Windows.Forms.Button
+    Friend WithEvents btn_neuRechnung As System.Windows.Forms.Button
+    Friend WithEvents lbl_OpenClosePanel1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_OpenClosePanel3 As System.Windows.Forms.Label
+    Friend WithEvents lbl_OpenClosePanel4 As System.Windows.Forms.Label
+    Friend WithEvents btn_panel4AufgabeStarten As System.Windows.Forms.Button
+    Friend WithEvents ListView_Panel4Aufgaben As System.Windows.Forms.ListView
+    Friend WithEvents lbl_Panel4Untertitel As System.Windows.Forms.Label
+    Friend WithEvents lbl_Panel4Titel As System.Windows.Forms.Label
+    Friend WithEvents lbl_Panel3Untertitel As System.Windows.Forms.Label
+    Friend WithEvents lbl_Panel3Titel As System.Windows.Forms.Label
+    Friend WithEvents lbl_willkommendashboard As System.Windows.Forms.Label
+    Friend WithEvents btn_fernwartung As System.Windows.Forms.Button
+    Friend WithEvents btn_handbuch As System.Windows.Forms.Button
+    Friend WithEvents btn_neueFunktionen As System.Windows.Forms.Button
+    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_SortierungAuftrag As System.Windows.Forms.ComboBox
+    Friend WithEvents btn_kassenbuch As System.Windows.Forms.Button
+    Friend WithEvents btn_berichte As System.Windows.Forms.Button
+    Friend WithEvents btn_lager As System.Windows.Forms.Button
+    Friend WithEvents btn_spezial As System.Windows.Forms.Button
+    Friend WithEvents Panel_rundUmAuftragsListview As System.Windows.Forms.Panel
+    Friend WithEvents Panel_rundumAuftragPositionenVorschau As System.Windows.Forms.Panel
+    Friend WithEvents btn_neuerauftrag As System.Windows.Forms.Button
+    Friend WithEvents btn_AuftragssucheLoeschen As System.Windows.Forms.Button
+    Friend WithEvents btn_AuftraegeAktualisieren As System.Windows.Forms.Button
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Panel5Untertitel As System.Windows.Forms.Label
+    Friend WithEvents lbl_Panel5Titel As System.Windows.Forms.Label
+    Friend WithEvents lbl_OpenClosePanel5 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LizenzSeriennummer As System.Windows.Forms.Label
+    Friend WithEvents lbl_Programmversion As System.Windows.Forms.Label
+    Friend WithEvents Panel_HochrechnungInPanel5 As System.Windows.Forms.Panel
+    Friend WithEvents Panel_AEHeuer As System.Windows.Forms.Panel
+    Friend WithEvents Panel_Heuer As System.Windows.Forms.Panel
+    Friend WithEvents Panel_AEVorjahr As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Panel_Vorjahr As System.Windows.Forms.Panel
+    Friend WithEvents lbl_AEVorjahr As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Panel_ErloesHeuer As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,57 @@
+Partial Class frm_Hauptform
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lbl_ErloesHeuer As System.Windows.Forms.Label
+    Friend WithEvents Panel_ErloesVorjahr As System.Windows.Forms.Panel
+    Friend WithEvents lbl_ErloesVorjahr As System.Windows.Forms.Label
+    Friend WithEvents lbl_AEheuer As System.Windows.Forms.Label
+    Friend WithEvents lbl_heuer As System.Windows.Forms.Label
+    Friend WithEvents lbl_vorjahr As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents lbl_aktuellerUmsatz As System.Windows.Forms.Label
+    Friend WithEvents Panel_UmsatzSummenInPanel5 As System.Windows.Forms.Panel
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lbl_AktuellerRohertrag As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents lbl_SummeErloese As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel_RundUmListviewInPanel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel_KundenSortierungen As System.Windows.Forms.Panel
+    Friend WithEvents btn_KundenSucheLoeschen As System.Windows.Forms.Button
+    Friend WithEvents btn_KundensucheAktualisieren As System.Windows.Forms.Button
+    Friend WithEvents Panel_rundUmKundenListview As System.Windows.Forms.Panel
+    Friend WithEvents ListView_Kunden As System.Windows.Forms.ListView
+    Friend WithEvents Panel_rundumKundenUmsatzVorschau As System.Windows.Forms.Panel
+    Friend WithEvents ListView_Kundenumsaetze As System.Windows.Forms.ListView
+    Friend WithEvents CheckBox_nurLieferanten As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel_Artikel As System.Windows.Forms.Panel
+    Friend WithEvents Panel_ArtikelSortierungen As System.Windows.Forms.Panel
+    Friend WithEvents btn_ArtikelsucheLoeschen As System.Windows.Forms.Button
+    Friend WithEvents btn_Artikelaktualisieren As System.Windows.Forms.Button
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_ArtikelSortierung As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel_rundUmArtikelListview As System.Windows.Forms.Panel
+    Friend WithEvents ListView_Artikel As System.Windows.Forms.ListView
+    Friend WithEvents btn_ArtikelInAuftragUebernehmen As System.Windows.Forms.Button
+    Friend WithEvents btn_ArtikelLoeschen As System.Windows.Forms.Button
+    Friend WithEvents btn_ArtikelBearbeiten As System.Windows.Forms.Button
+    Friend WithEvents Panel_rundumArtikelInfos As System.Windows.Forms.Panel
+    Friend WithEvents RichTextBox_ArtikelVorschau As System.Windows.Forms.RichTextBox
+    Friend WithEvents lbl_ArtikelVerwaltungtitel As System.Windows.Forms.Label
+    Friend WithEvents PictureBox_ArtikelVorschauBild1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents lbl_ArtikelVorschauGarantie As System.Windows.Forms.Label
+    Friend WithEvents lbl_Garantielbl As System.Windows.Forms.Label
+    Friend WithEvents lbl_ArtikelVorschauLager As System.Windows.Forms.Label
+    Friend WithEvents lbl_ArtikelNummerInVorschau As System.Windows.Forms.Label
+    Friend WithEvents lbl_ArtikelVorschauVK As System.Windows.Forms.Label
+    Friend WithEvents Panel_ArtikelPreisVorschau As System.Windows.Forms.Panel
+    Friend WithEvents btn_kundeneu As System.Windows.Forms.Button
+    Friend WithEvents btn_neuerArtikel As System.Windows.Forms.Button
+    Friend WithEvents lbl_globaleProgramminfos As System.Windows.Forms.Label
+    Friend WithEvents Panel_Mailbox As System.Windows.Forms.Panel
+    Friend WithEvents lbl_MailboxPanelTitel As System.Windows.Forms.Label
+    Friend WithEvents Panel_Schnellverkauf As System.Windows.Forms.Panel
+    Friend WithEvents Panel_Onlineshop As System.Windows.Forms.Panel
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,57 @@
+Partial Class frm_Hauptform
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DateTimePicker_Auftragsdatum As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Auftragsart As System.Windows.Forms.ComboBox
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents lbl_RabattAuftrag As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_PreisgruppeAuftrag As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBox_SteuerbareUmsaetzeAuftrag As System.Windows.Forms.CheckBox
+    Friend WithEvents btn_KundeSuchen As System.Windows.Forms.Button
+    Friend WithEvents Panel_TrennerAuftrag1 As System.Windows.Forms.Panel
+    Friend WithEvents Textbox_KundennummerImAuftrag As System.Windows.Forms.TextBox
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_UIDImAuftrag As System.Windows.Forms.TextBox
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Auftragsnummer As System.Windows.Forms.TextBox
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents lbl_AuftragStatus As System.Windows.Forms.Label
+    Friend WithEvents Panel_RundUmAuftragsPositionen As System.Windows.Forms.Panel
+    Friend WithEvents ListView2 As System.Windows.Forms.ListView
+    Friend WithEvents Panel_TrennerAuftrag2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel_RundUmLieferadresse As System.Windows.Forms.Panel
+    Friend WithEvents Panel_RundUmRechnungsadresse As System.Windows.Forms.Panel
+    Friend WithEvents btn_KundeAendernAusAuftrag As Button
+    Friend WithEvents Label38 As Label
+    Friend WithEvents TextBox_EmailImAuftrag As TextBox
+    Friend WithEvents Label37 As Label
+    Friend WithEvents TextBox_TelefonImAuftrag As TextBox
+    Friend WithEvents Label36 As Label
+    Friend WithEvents btn_AnsprechpartnerAendern As Button
+    Friend WithEvents TextBox_AnsprechpartnerImAuftrag As TextBox
+    Friend WithEvents btn_PosLoeschen As Button
+    Friend WithEvents btn_PosBearbeiten As Button
+    Friend WithEvents btn_posdown As Button
+    Friend WithEvents btn_posup As Button
+    Friend WithEvents Panel_TrennerAuftrag3 As Panel
+    Friend WithEvents Panel_NeuerAuftragOben As Panel
+    Friend WithEvents ComboBox_PositionArt As ComboBox
+    Friend WithEvents btn_ArtikelSucheImAuftrag As Button
+    Friend WithEvents TextBox_ArtikelnummerImAuftrag As TextBox
+    Friend WithEvents Label64 As Label
+    Friend WithEvents Txt_ArtNeuSeriennummer As TextBox
+    Friend WithEvents lbl_ArtNeuInfos As Label
+    Friend WithEvents Txt_ArtNeuEK As TextBox
+    Friend WithEvents lbl_ek As Label
+    Friend WithEvents Txt_ArtNeuRabatt As TextBox
+    Friend WithEvents Label61 As Label
+    Friend WithEvents Txt_ArtNeuPreis As TextBox
+    Friend WithEvents Label60 As Label
+    Friend WithEvents Txt_ArtNeuEinheit As TextBox
+    Friend WithEvents Label59 As Label
+    Friend WithEvents Txt_ArtNeuMenge As TextBox
+End Class

@@ -1,0 +1,55 @@
+Partial Class frm_Hauptform
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label55 As Label
+    Friend WithEvents Txt_ArtNeuArtikeltext As TextBox
+    Friend WithEvents Txt_ArtNeuArtikelbezeichnung As TextBox
+    Friend WithEvents lbl_textart As Label
+    Friend WithEvents lbl_titelart As Label
+    Friend WithEvents btn_ArtNeuVerwerfen As Button
+    Friend WithEvents btn_ArtNeuUebernehmen As Button
+    Friend WithEvents ListView_AuftragsPosInAuftrag As ListView
+    Friend WithEvents Txt_ArtNeuNormalpreis As TextBox
+    Friend WithEvents lbl_ArtNrPlatzhalter As Label
+    Friend WithEvents Txt_ArtNeuSteuer As TextBox
+    Friend WithEvents Label35 As Label
+    Friend WithEvents btn_AuftragDruckenImAuftrag As Button
+    Friend WithEvents btn_AuftragSpeichern As Button
+    Friend WithEvents TabControl_Auftrag As TabControl
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents TabPage2 As TabPage
+    Friend WithEvents TabPage3 As TabPage
+    Friend WithEvents TabPage4 As TabPage
+    Friend WithEvents TabPage5 As TabPage
+    Friend WithEvents Label67 As Label
+    Friend WithEvents ComboBox_Zahlart As ComboBox
+    Friend WithEvents Label63 As Label
+    Friend WithEvents ComboBox_Lieferart As ComboBox
+    Friend WithEvents Label47 As Label
+    Friend WithEvents ComboBox_Zahlungsbedingungen As ComboBox
+    Friend WithEvents lbl_SummenbildungAuftrag As Label
+    Friend WithEvents ComboBox_IGTexte As ComboBox
+    Friend WithEvents ComboBox_Schlusstexte As ComboBox
+    Friend WithEvents TextBox_AuftragFooter As TextBox
+    Friend WithEvents Label74 As Label
+    Friend WithEvents TextBox_AbschlagsZahlung As TextBox
+    Friend WithEvents Label77 As Label
+    Friend WithEvents Label75 As Label
+    Friend WithEvents CheckBox_AuftragGemailt As CheckBox
+    Friend WithEvents CheckBox_Auftraggedruckt As CheckBox
+    Friend WithEvents CheckBox_AuftragArchiviert As CheckBox
+    Friend WithEvents RichTextBox_AuftragZusatzText As RichTextBox
+    Friend WithEvents Label78 As Label
+    Friend WithEvents btn_MahnungMailen3 As Button
+    Friend WithEvents btn_MahnungMailen2 As Button
+    Friend WithEvents btn_MahnungMailen1 As Button
+    Friend WithEvents btn_delMahnDatum3 As Button
+    Friend WithEvents TextBox_Mahndatum3 As TextBox
+    Friend WithEvents btn_SetMahnDatum3 As Button
+    Friend WithEvents Label80 As Label
+    Friend WithEvents btn_delMahnDatum2 As Button
+    Friend WithEvents TextBox_Mahndatum2 As TextBox
+    Friend WithEvents btn_SetMahnDatum2 As Button
+    Friend WithEvents Label79 As Label
+    Friend WithEvents btn_delMahnDatum1 As Button
+End Class

@@ -1,0 +1,54 @@
+Partial Class frm_Hauptform
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel_NeuerKunde As System.Windows.Forms.Panel
+    Friend WithEvents lbl_KundeBearbeitenTitel As System.Windows.Forms.Label
+    Friend WithEvents btn_KundeSpeichern As System.Windows.Forms.Button
+    Friend WithEvents btn_KundeAbbrechen As System.Windows.Forms.Button
+    Friend WithEvents textbox_NK_Kundennummer As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents lbl_LLAuftragsnummer As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents lbl_AuftragsInfoLinksKdNr As System.Windows.Forms.Label
+    Friend WithEvents lbl_AuftragsInfoLinksAdresse As System.Windows.Forms.Label
+    Friend WithEvents lbl_LLAuftragsgesamt As System.Windows.Forms.Label
+    Friend WithEvents lbl_AuftragBruttoNettoLinks As System.Windows.Forms.Label
+    Friend WithEvents btn_AuftragBearbeitenLinks As System.Windows.Forms.Button
+    Friend WithEvents Panel_AuftragsDatenLinks As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_NKAnsprechpartner1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_NKAnsprechpartnerE1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_NKAnsprechpartnerT1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Panel_NK_rundumRechnungsadresse As System.Windows.Forms.Panel
+    Friend WithEvents RichTextBox_NKAdressvorschau As System.Windows.Forms.RichTextBox
+    Friend WithEvents TextBox_NK_UID As System.Windows.Forms.TextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_NKPreisgruppe As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents Checkbox_Ansprechpartner3 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox_NKAnsprechpartnerE3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_NKAnsprechpartner3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_NKAnsprechpartnerT3 As System.Windows.Forms.TextBox
+    Friend WithEvents Checkbox_Ansprechpartner2 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox_NKAnsprechpartnerE2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_NKAnsprechpartner2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_NKAnsprechpartnerT2 As System.Windows.Forms.TextBox
+    Friend WithEvents Checkbox_Ansprechpartner1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel_NKGrau1 As System.Windows.Forms.Panel
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_NKZahlungsbedingungen As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_NKZahlart As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_NKVersandart As System.Windows.Forms.ComboBox
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_NKSteuerbar As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox_NKRabatt As System.Windows.Forms.TextBox
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents btn_uidpruefenkunde As System.Windows.Forms.Button
+    Friend WithEvents CheckBox_NKGesperrt As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_NKIstLieferant As System.Windows.Forms.CheckBox
+End Class

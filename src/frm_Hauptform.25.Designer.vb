@@ -1,0 +1,57 @@
+Partial Class frm_Hauptform
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox_NKZusatzL As System.Windows.Forms.TextBox
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_NKNachnameL As System.Windows.Forms.TextBox
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_NKFirmaL As System.Windows.Forms.TextBox
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents btn_StandardZahlungskonditionenimAuftrag As System.Windows.Forms.Button
+    Friend WithEvents btn_NKStandardZahlungskonditionen As System.Windows.Forms.Button
+    Friend WithEvents btn_Schnellverkaufbeenden As System.Windows.Forms.Button
+    Friend WithEvents Panel_NeuerArtikel As System.Windows.Forms.Panel
+    Friend WithEvents Panel_NAgrau1 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_NAArtikelnummer As System.Windows.Forms.Label
+    Friend WithEvents lbl_ArtikelBearbeitenTitel As System.Windows.Forms.Label
+    Friend WithEvents ArtikelhistoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextBox_NAHerstellernummer As System.Windows.Forms.TextBox
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_NABezeichnung As System.Windows.Forms.TextBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_NAArtikelnummer As System.Windows.Forms.TextBox
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents Panel_NArundumArtikeltext As System.Windows.Forms.Panel
+    Friend WithEvents btn_ShowWebtext As System.Windows.Forms.Button
+    Friend WithEvents btn_ShowArtikelText As System.Windows.Forms.Button
+    Friend WithEvents Label_NAArtikeltext As System.Windows.Forms.Label
+    Friend WithEvents TextBox_NAGarantie As System.Windows.Forms.TextBox
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_NAEAN As System.Windows.Forms.TextBox
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents checkbox_NAgesperrt As System.Windows.Forms.CheckBox
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_NAWG1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_NALagerartikel As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox_NAMindestlagerstand As System.Windows.Forms.TextBox
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_NALagerstand As System.Windows.Forms.TextBox
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_NAGewicht As System.Windows.Forms.TextBox
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox_ArtVonArtikeltext As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel_NAgrau2 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBox_NAEinheit As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox_NAOnlineReihung As System.Windows.Forms.TextBox
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents btn_NASpeichern As System.Windows.Forms.Button
+    Friend WithEvents btn_NAAbbrechen As System.Windows.Forms.Button
+End Class

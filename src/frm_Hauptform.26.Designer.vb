@@ -1,0 +1,52 @@
+Partial Public Class frm_Hauptform
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox_NAPreis34 As TextBox
+    Friend WithEvents TextBox_NAPreis24 As TextBox
+    Friend WithEvents TextBox_NAPreis14 As TextBox
+    Friend WithEvents TextBox_NAPreis43 As TextBox
+    Friend WithEvents TextBox_NAPreis33 As TextBox
+    Friend WithEvents TextBox_NAPreis23 As TextBox
+    Friend WithEvents TextBox_NAPreis13 As TextBox
+    Friend WithEvents TextBox_NAPreis42 As TextBox
+    Friend WithEvents TextBox_NAPreis32 As TextBox
+    Friend WithEvents TextBox_NAPreis22 As TextBox
+    Friend WithEvents TextBox_NAPreis12 As TextBox
+    Friend WithEvents TextBox_NAPreis41 As TextBox
+    Friend WithEvents TextBox_NAPreis31 As TextBox
+    Friend WithEvents TextBox_NAPreis21 As TextBox
+    Friend WithEvents CheckBox_NAKeinRabatt As CheckBox
+    Friend WithEvents lbl_PG4 As Label
+    Friend WithEvents lbl_PG3 As Label
+    Friend WithEvents lbl_PG2 As Label
+    Friend WithEvents lbl_PG1 As Label
+    Friend WithEvents Label136 As Label
+    Friend WithEvents TextBox_NAPreis11 As TextBox
+    Friend WithEvents Label134 As Label
+    Friend WithEvents lbl_NAKalkulation As Label
+    Friend WithEvents Label142 As Label
+    Friend WithEvents CheckBox_NABruttoPreiseZeigen As CheckBox
+    Friend WithEvents ColorDialog1 As ColorDialog
+    Friend WithEvents btn_NABilderhochladen As Button
+    Friend WithEvents btn_NAdummyaktualisieren As Button
+    Friend WithEvents lbl_SteuersatzNull As Label
+    Friend WithEvents RichTextBox_EmailText As RichTextBox
+    Friend WithEvents ListView_Emails As ListView
+    Friend WithEvents btn_EmailLoeschen As Button
+    Friend WithEvents btn_PFPapierkorb As Button
+    Friend WithEvents btn_PFArchiv As Button
+    Friend WithEvents btn_PFPostausgang As Button
+    Friend WithEvents btn_PFPosteingang As Button
+    Friend WithEvents btn_NeueEmailverfassen As Button
+    Friend WithEvents btn_EmailarchivierenoderUndo As Button
+    Friend WithEvents lbl_MailboxUntertitel As Label
+    Friend WithEvents btn_Papierkorbleeren As Button
+    Friend WithEvents ProgressBar_Mailempfang As ProgressBar
+    Friend WithEvents Panel_rundUmEmailListe As Panel
+    Friend WithEvents Panel_MailboxQuer1 As Panel
+    Friend WithEvents lbl_MailboxZweitTitel As Label
+    Friend WithEvents Panel_RundUmEmailInhalt As Panel
+    Friend WithEvents Label141 As Label
+    Friend WithEvents Label135 As Label
+    Friend WithEvents lbl_Gesendetamvon As Label
+End Class

@@ -1,0 +1,56 @@
+Partial Class frm_Hauptform
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RadioButton_KB_Monat As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_KB_Jahr As System.Windows.Forms.RadioButton
+    Friend WithEvents ComboBox_KB_Buchungstext As System.Windows.Forms.ComboBox
+    Friend WithEvents textbox_KB_summe As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_KB_Zusatztext As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_KB_einausgang As System.Windows.Forms.Label
+    Friend WithEvents Label163 As System.Windows.Forms.Label
+    Friend WithEvents lbl_zusatzinfos As System.Windows.Forms.Label
+    Friend WithEvents lbl_artdeseinganges As System.Windows.Forms.Label
+    Friend WithEvents listview_kassenbuch As System.Windows.Forms.ListView
+    Friend WithEvents btn_KB_Ausgang As System.Windows.Forms.Button
+    Friend WithEvents btn_KB_Eingang As System.Windows.Forms.Button
+    Friend WithEvents btn_KB_rechts As System.Windows.Forms.Button
+    Friend WithEvents btn_KB_links As System.Windows.Forms.Button
+    Friend WithEvents btn_KB_reset As System.Windows.Forms.Button
+    Friend WithEvents btn_KB_Buchen As System.Windows.Forms.Button
+    Friend WithEvents Panel_RundumKassenbuch As System.Windows.Forms.Panel
+    Friend WithEvents Panel_Kassenbuchtools As System.Windows.Forms.Panel
+    Friend WithEvents btn_AuftragAbbrechenLinks As System.Windows.Forms.Button
+    Friend WithEvents btn_AuftragSpeichernLinks As System.Windows.Forms.Button
+    Friend WithEvents lbl_datum As System.Windows.Forms.Label
+    Friend WithEvents DateTimePicker_Kassenbuch As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ContextMenuAuftraege As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents MenueAuftragNeu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenueAuftragAnzeigen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenueAuftragBearbeiten As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenueAuftragDrucken As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenueAuftragMailen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenueAuftragInstantLieferschein As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenueAuftragWeiterfuehren As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InRechnungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InGutschriftToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InAuftragsbestätigungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InLieferscheinToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenueAuftragDuplizieren As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenueAuftragStatus As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents txt_ArtNeuGewicht As System.Windows.Forms.TextBox
+    Friend WithEvents txt_ArtNeuGarantie As System.Windows.Forms.TextBox
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents txt_ArtNeuEAN As System.Windows.Forms.TextBox
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuKunden As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents NeuerKundeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BearbeitenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

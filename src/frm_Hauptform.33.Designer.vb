@@ -1,0 +1,53 @@
+Partial Class frm_Hauptform
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents AutomatischAnordnenToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents btn_NeueNotiz As Button
+    Friend WithEvents Label170 As Label
+    Friend WithEvents ContextMenuStripEinzelNotiz As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem21 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem22 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem23 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem24 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem25 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem26 As ToolStripMenuItem
+    Friend WithEvents NotizLöschenToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CheckBox_automanordnen As CheckBox
+    Friend WithEvents FileSystemWatcherNotizen As IO.FileSystemWatcher
+    Friend WithEvents Label172 As Label
+    Friend WithEvents TextBox_Rabatt As TextBox
+    Friend WithEvents btn_RabattAufalles As Button
+    Friend WithEvents txt_ArtNeuWG As TextBox
+    Friend WithEvents Label173 As Label
+    Friend WithEvents CheckBox_grosseNotizen As CheckBox
+    Friend WithEvents ContextMenuStripNeuerAuftrag As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem20 As ToolStripMenuItem
+    Friend WithEvents RechnungToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LieferscheinToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LieferscheinToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents GutschriftToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents BestellungToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ReparaturToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PictureBox_LieferAdrLoeschen As PictureBox
+    Friend WithEvents Label176 As Label
+    Friend WithEvents Label175 As Label
+    Friend WithEvents Label174 As Label
+    Friend WithEvents ContextMenuStripNeuerAuftragVonKunde As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem27 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem28 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem29 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem30 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem31 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem32 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem33 As ToolStripMenuItem
+    Friend WithEvents btn_RKSVDef2 As Button
+    Friend WithEvents btn_RKSVDef1 As Button
+    Friend WithEvents ListBox_WG2 As ListBox
+    Friend WithEvents Panel_Bildbearbeitung As Panel
+    Friend WithEvents btn_Bildbearbeiten As Button
+    Friend WithEvents Label182 As Label
+    Friend WithEvents lbl_bild3 As Label
+    Friend WithEvents btn_Bildverwenden4 As Button
+    Friend WithEvents lbl_bild2 As Label
+    Friend WithEvents btn_Bildverwenden3 As Button
+End Class
