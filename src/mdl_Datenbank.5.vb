@@ -338,11 +338,11 @@ Partial Module mdl_Datenbank
         DatenbankCon.Close()
     End Sub
     ''' <summary>
-    ''' Rewrites every webtext in onlineshop.erp2 from RTF to an HTML fragment. Running it a second
+    ''' Rewrites every webtext in Onlineshop.erp2 from RTF to an HTML fragment. Running it a second
     ''' time feeds already converted text back into the converter.
     ''' </summary>
     Public Sub OnlineShopDatenbankInHTMLUmwandlen()
-        Dim DatenbankCon As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & Path.Combine(TelreNo_DatenOrdner, "onlineshop.erp2") & "; Jet OLEDB:Database Password=" & DatenbankPasswort & ";" & SpeedUpString)
+        Dim DatenbankCon As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & Path.Combine(TelreNo_DatenOrdner, "Onlineshop.erp2") & "; Jet OLEDB:Database Password=" & DatenbankPasswort & ";" & SpeedUpString)
         Dim DatenbankCom As OleDbCommand
         Dim DatenbankReader As OleDbDataReader
         Dim sql As String = ""
@@ -383,7 +383,7 @@ Partial Module mdl_Datenbank
     ''' Reduces the shop copy of the article table to the columns and rows the web shop uses.
     ''' </summary>
     Public Sub DatenbankFeldAusOnlineShopEntfernen()
-        Dim DatenbankCon As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & Path.Combine(TelreNo_DatenOrdner, "onlineshop.erp2") & "; Jet OLEDB:Database Password=" & DatenbankPasswort & ";" & SpeedUpString)
+        Dim DatenbankCon As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & Path.Combine(TelreNo_DatenOrdner, "Onlineshop.erp2") & "; Jet OLEDB:Database Password=" & DatenbankPasswort & ";" & SpeedUpString)
         Dim DatenbankCom As OleDbCommand
         Dim sql As String = ""
 

@@ -946,12 +946,12 @@ Module mdl_hauptmodul
             IO.Directory.CreateDirectory(IO.Path.Combine(TelreNo_DatenOrdner, "MailAttachements"))
         End If
 
-        If IO.Directory.Exists(IO.Path.Combine(TelreNo_DatenOrdner, "PDF")) = False Then
-            IO.Directory.CreateDirectory(IO.Path.Combine(TelreNo_DatenOrdner, "PDF"))
+        If IO.Directory.Exists(IO.Path.Combine(TelreNo_DatenOrdner, "pdf")) = False Then
+            IO.Directory.CreateDirectory(IO.Path.Combine(TelreNo_DatenOrdner, "pdf"))
         End If
 
         If IO.Directory.Exists(IO.Path.Combine(TelreNo_LokalerOrdner, "Temp")) = False Then
-            IO.Directory.CreateDirectory(IO.Path.Combine(TelreNo_DatenOrdner, "Temp"))
+            IO.Directory.CreateDirectory(IO.Path.Combine(TelreNo_LokalerOrdner, "Temp"))
         End If
 
 
