@@ -1,0 +1,47 @@
+' Gemeinsamer Start aller Tests: das Programm läuft einmal über seinen eigenen Start (Sub main)
+' auf einem frischen Datenordner; das Hauptfenster wird geschlossen, sobald es sichtbar ist.
+<SetUpFixture>
+Public Class Testumgebung
+
+    Public Shared Datenordner As String
+    Public Shared HauptformWarSichtbar As Boolean
+    Public Shared StartseiteWarSichtbar As Boolean
+    Public Shared Startfehler As Exception
+
+    <OneTimeSetUp>
+    Public Sub ProgrammStarten()
+        Datenordner = Path.Combine(Path.GetTempPath(), "TelreNoTest_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Datenordner)
+        Global.TelreNo.My.MySettings.Default.TelreNoDatenordner = Datenordner
+        Global.TelreNo.My.MySettings.Default.UserAnmeldungErforderlich = False
+
+        Dim StartThread As New Thread(AddressOf StarteMain)
+        StartThread.SetApartmentState(ApartmentState.STA)
+        StartThread.Start()
+        If Not StartThread.Join(TimeSpan.FromMinutes(3)) Then Startfehler = New TimeoutException("Der Start hat das Hauptfenster nicht erreicht")
+    End Sub
+
+    Private Sub StarteMain()
+        Dim Uhr As New System.Windows.Forms.Timer With {.Interval = 300}
+        AddHandler Uhr.Tick, Sub()
+                                 Dim Haupt = Global.TelreNo.My.MyProject.Forms.frm_Hauptform
+                                 If Haupt.Visible Then
+                                     Uhr.Stop()
+                                     HauptformWarSichtbar = True
+                                     StartseiteWarSichtbar = Haupt.Panel1.Visible And Haupt.Panel3.Visible And Not Haupt.Panel_Auftrag.Visible
+                                     Haupt.Close()
+                                 End If
+                             End Sub
+        Uhr.Start()
+        Try
+            mdl_hauptmodul.main()
+        Catch ex As Exception
+            Startfehler = ex
+        End Try
+    End Sub
+
+    <OneTimeTearDown>
+    Public Sub Aufraeumen()
+        Global.TelreNo.My.MySettings.Default.Reset()
+    End Sub
+End Class
