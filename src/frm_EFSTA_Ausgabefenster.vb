@@ -1,0 +1,3 @@
+Public Class frm_EFSTA_Ausgabefenster
+
+End Class
