@@ -1,5 +1,7 @@
 ' Gemeinsamer Start aller Tests: das Programm läuft einmal über seinen eigenen Start (Sub main)
 ' auf einem frischen Datenordner; das Hauptfenster wird geschlossen, sobald es sichtbar ist.
+<Assembly: Apartment(ApartmentState.STA)>
+
 <SetUpFixture>
 Public Class Testumgebung
 
@@ -7,6 +9,9 @@ Public Class Testumgebung
     Public Shared HauptformWarSichtbar As Boolean
     Public Shared StartseiteWarSichtbar As Boolean
     Public Shared Startfehler As Exception
+    ' Meldungsfenster (MessageBox) werden vom Dialogwächter mit dieser Antwort geschlossen und ihr Titel gemerkt.
+    Public Shared Antwort As DialogResult = DialogResult.Yes
+    Public Shared Meldungen As New List(Of String)
 
     <OneTimeSetUp>
     Public Sub ProgrammStarten()
@@ -21,7 +26,32 @@ Public Class Testumgebung
         If Not StartThread.Join(TimeSpan.FromMinutes(3)) Then Startfehler = New TimeoutException("Der Start hat das Hauptfenster nicht erreicht")
     End Sub
 
+    ''' <summary>
+    ''' Schließt auf dem aufrufenden Thread jedes Meldungsfenster, sobald dessen Nachrichtenschleife läuft.
+    ''' </summary>
+    Public Shared Sub StarteDialogWaechter()
+        Dim Waechter As New System.Windows.Forms.Timer With {.Interval = 200}
+        AddHandler Waechter.Tick, Sub()
+                                      For Each Fenster As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                          If Fenster.Modal AndAlso Fenster.GetType().Name = "MessageBoxForm" Then
+                                              Meldungen.Add(Fenster.Text)
+                                              Dim Knopf = Fenster.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = Antwort)
+                                              If Knopf Is Nothing Then Fenster.Close() Else Knopf.PerformClick()
+                                          End If
+                                      Next
+                                  End Sub
+        Waechter.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Löst das Click-Ereignis eines Steuerelements aus, wie ein Mausklick es täte.
+    ''' </summary>
+    Public Shared Sub Klicke(Steuerelement As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Steuerelement, {EventArgs.Empty})
+    End Sub
+
     Private Sub StarteMain()
+        StarteDialogWaechter()
         Dim Uhr As New System.Windows.Forms.Timer With {.Interval = 300}
         AddHandler Uhr.Tick, Sub()
                                  Dim Haupt = Global.TelreNo.My.MyProject.Forms.frm_Hauptform
