@@ -11,6 +11,8 @@ Namespace at.gv.bmf.finanzonline_session
 
         Public Property Timeout As Integer = 100000
 
+        Private Shared Anmeldungen As Integer = 0
+
         Public Function login(ByVal tid As String, ByVal benid As String, ByVal pin As String, ByVal herstellerid As String, ByRef rc As Integer, ByRef msg As String) As String
             If Trim(tid) = "" Or Trim(benid) = "" Or Trim(pin) = "" Then
                 rc = -4
@@ -19,8 +21,9 @@ Namespace at.gv.bmf.finanzonline_session
             End If
             rc = 0
             msg = ""
-            ' Session-ID aus Teilnehmer, Benutzer und Anmeldezeit
-            Dim Quelle As String = tid & "|" & benid & "|" & Now.ToString("yyyyMMddHHmmssfff")
+            ' Session-ID aus Teilnehmer, Benutzer, Anmeldezeit und laufender Nummer
+            Anmeldungen += 1
+            Dim Quelle As String = tid & "|" & benid & "|" & Now.Ticks & "|" & Anmeldungen
             Using sha As System.Security.Cryptography.SHA1 = System.Security.Cryptography.SHA1.Create()
                 Return BitConverter.ToString(sha.ComputeHash(System.Text.Encoding.UTF8.GetBytes(Quelle))).Replace("-", "").Substring(0, 24)
             End Using

@@ -24,7 +24,7 @@ Namespace sevMailActiveX
             Dim HTML As New System.Text.StringBuilder
             Using rtb As New System.Windows.Forms.RichTextBox
                 If RTF.TrimStart().StartsWith("{\rtf") Then rtb.Rtf = RTF Else rtb.Text = RTF
-                Dim Text As String = rtb.Text.Replace(vbCr, "")
+                Dim Text As String = rtb.Text.Replace(vbCr, "").TrimEnd(CChar(vbLf))
                 Dim Fett As Boolean = False, Kursiv As Boolean = False, Unterstrichen As Boolean = False
                 HTML.Append("<p>")
                 For i As Integer = 0 To Text.Length - 1
