@@ -73,7 +73,7 @@ Partial Module mdl_Datenbank
                     'Lagerzugang wird extra abgefangen, da dort der gebuchte Lagerzugang ja im Abschlusszustand ist
                     myAccessCommand.CommandText = "SELECT TOP " & MaxAuftragsAnzeige.ToString & " " & Abrufbare_Spalten & " FROM Auftrag WHERE aktiv<>1 " & JahrSuchstring & TypSuchstring & "ORDER BY " & Sortierung
                 Else
-                    myAccessCommand.CommandText = "SELECT TOP " & MaxAuftragsAnzeige.ToString & " " & Abrufbare_Spalten & " FROM Auftrag WHERE aktiv<>1 OR (auftrag.aktiv=1 AND auftrag.auftragsdatum like '%" & Now.ToString("dd.MM.yyyy") & "%') " & JahrSuchstring & TypSuchstring & "ORDER BY " & Sortierung
+                    myAccessCommand.CommandText = "SELECT TOP " & MaxAuftragsAnzeige.ToString & " " & Abrufbare_Spalten & " FROM Auftrag WHERE (aktiv<>1 OR (auftrag.aktiv=1 AND auftrag.auftragsdatum like '%" & Now.ToString("dd.MM.yyyy") & "%')) " & JahrSuchstring & TypSuchstring & "ORDER BY " & Sortierung
                 End If
             Else
                 myAccessCommand.CommandText = "SELECT TOP " & MaxAuftragsAnzeige.ToString & " " & Abrufbare_Spalten & " FROM Auftrag WHERE aktiv<>255 " & JahrSuchstring & TypSuchstring & "ORDER BY " & Sortierung

@@ -35,7 +35,7 @@ Public Class Testumgebung
                                       For Each Fenster As Form In Application.OpenForms.Cast(Of Form).ToList()
                                           If Fenster.Modal AndAlso Fenster.GetType().Name = "MessageBoxForm" Then
                                               Meldungen.Add(Fenster.Text)
-                                              Dim Knopf = Fenster.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = Antwort)
+                                              Dim Knopf = If(Fenster.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = Antwort.ToString), Fenster.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = Antwort))
                                               If Knopf Is Nothing Then Fenster.Close() Else Knopf.PerformClick()
                                           End If
                                       Next
