@@ -62,6 +62,10 @@ Partial Public Class frm_Hauptform
     ''' the chosen year.
     ''' </summary>
     Private Sub ChartsAktualisieren()
+        ' Changing the year list below raises the ComboBoxes' own events, which call back here.
+        If ChartsWerdenAktualisiert = True Then Exit Sub
+        ChartsWerdenAktualisiert = True
+
         ' The designer lists the years 2018 back to 2016; the list is brought to the current year
         ' the same way, keeping the chosen year once it starts with the current one.
         If ComboBox_FUE_Jahr.Items.Count = 0 OrElse ComboBox_FUE_Jahr.Items(0).ToString <> Now.Year.ToString Then
@@ -200,6 +204,142 @@ Partial Public Class frm_Hauptform
 
         ListView_Umsatzstatistik.EndUpdate()
         Me.Cursor = Cursors.Default
+        ChartsWerdenAktualisiert = False
     End Sub
+
+    Private ChartsWerdenAktualisiert As Boolean = False
+    Private KassenbuchAusgang As Boolean = False
+
+    Private Sub btn_KB_Eingang_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_KB_Eingang.Click
+        KassenbuchAusgang = False
+        lbl_KB_einausgang.Text = "Kasseneingang"
+        lbl_artdeseinganges.Text = "Art des Einganges:"
+        btn_KB_Buchen.Text = "Eingang buchen"
+        ' The designer list holds the incoming texts, an empty line, then the outgoing texts.
+        ComboBox_KB_Buchungstext.Items.Clear()
+        ComboBox_KB_Buchungstext.Items.AddRange(New Object() {"Tageslosung", "von Bank", "Privateinlage"})
+        ComboBox_KB_Buchungstext.Text = ""
+        textbox_KB_summe.Focus()
+    End Sub
+
+    Private Sub btn_KB_Ausgang_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_KB_Ausgang.Click
+        KassenbuchAusgang = True
+        lbl_KB_einausgang.Text = "Kassenausgang"
+        lbl_artdeseinganges.Text = "Art des Ausganges:"
+        btn_KB_Buchen.Text = "Ausgang buchen"
+        ComboBox_KB_Buchungstext.Items.Clear()
+        ComboBox_KB_Buchungstext.Items.AddRange(New Object() {"Lieferantenrechnung", "an Bank", "Privatentnahme", "Lohnauszahlung"})
+        ComboBox_KB_Buchungstext.Text = ""
+        textbox_KB_summe.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Books the sum as cash in or, in Ausgang mode, as cash out (a negative sum). The booking text
+    ''' and the additional text go into Buchungstext, where SchreibeKassenBuchEintrag stores its text
+    ''' (Belegnummer 0: no receipt).
+    ''' </summary>
+    Private Sub btn_KB_Buchen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_KB_Buchen.Click
+        If IsNumeric(textbox_KB_summe.Text) = False OrElse CDbl(textbox_KB_summe.Text) <= 0 Then
+            MessageBox.Show("Bitte geben Sie eine gültige Summe ein!", "Summe fehlt", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
+        If Trim(ComboBox_KB_Buchungstext.Text) = "" Then
+            MessageBox.Show("Bitte wählen Sie einen Buchungstext!", "Buchungstext fehlt", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
+
+        Dim Summe As Double = CDbl(textbox_KB_summe.Text)
+        If KassenbuchAusgang = True Then Summe = -Summe
+        Dim Buchungstext As String = Trim(ComboBox_KB_Buchungstext.Text)
+        If Trim(TextBox_KB_Zusatztext.Text) <> "" Then Buchungstext &= " - " & Trim(TextBox_KB_Zusatztext.Text)
+
+        SchreibeKassenBuchEintrag(Summe, Buchungstext, 0)
+
+        textbox_KB_summe.Text = ""
+        TextBox_KB_Zusatztext.Text = ""
+        ZeigeKassenbuchImListview()
+    End Sub
+
+    Private Sub RadioButton_KB_Tag_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_KB_Tag.Click, RadioButton_KB_Monat.Click, RadioButton_KB_Jahr.Click
+        ZeigeKassenbuchImListview()
+    End Sub
+
+    Private Sub btn_KB_links_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_KB_links.Click
+        BlaettereKassenbuch(-1)
+    End Sub
+
+    Private Sub btn_KB_rechts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_KB_rechts.Click
+        BlaettereKassenbuch(1)
+    End Sub
+
+    ''' <summary>
+    ''' Moves the shown period one day, month or year back (-1) or forward (1).
+    ''' </summary>
+    Private Sub BlaettereKassenbuch(ByVal Richtung As Integer)
+        If RadioButton_KB_Tag.Checked = True Then
+            DateTimePicker_Kassenbuch.Value = DateTimePicker_Kassenbuch.Value.AddDays(Richtung)
+        ElseIf RadioButton_KB_Jahr.Checked = True Then
+            DateTimePicker_Kassenbuch.Value = DateTimePicker_Kassenbuch.Value.AddYears(Richtung)
+        Else
+            DateTimePicker_Kassenbuch.Value = DateTimePicker_Kassenbuch.Value.AddMonths(Richtung)
+        End If
+        ZeigeKassenbuchImListview()
+    End Sub
+
+    Private Sub btn_KB_reset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_KB_reset.Click
+        DateTimePicker_Kassenbuch.Value = Now
+        RadioButton_KB_Monat.Checked = True
+        ZeigeKassenbuchImListview()
+    End Sub
+
+    Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem16.Click
+        ' Kassenbuch drucken
+        DruckeListeA4(listview_kassenbuch, "Kassenbuch", lbl_datum.Text)
+    End Sub
+
+    Private Sub ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem17.Click
+        ' Kassenbuch als CSV speichern
+        SpeichereListeAlsCSV(listview_kassenbuch, "Kassenbuch " & lbl_datum.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Writes a list as "Titel.csv" to the desktop, where the shop exports go too.
+    ''' </summary>
+    Private Sub SpeichereListeAlsCSV(ByVal Liste As ListView, ByVal Titel As String)
+        Dim Datei As String = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), Titel & ".csv")
+        If ExportListViewToCSV(Datei, Liste) = True Then
+            MessageBox.Show("Die Liste wurde auf dem Desktop gespeichert!" & vbNewLine & vbNewLine & Datei, "Gespeichert", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+        Else
+            MessageBox.Show("Die Liste konnte nicht gespeichert werden!" & vbNewLine & vbNewLine & Datei, "Fehler beim Speichern", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
+    End Sub
+
+#Region "Firmenübersicht"
+
+    Private Sub btn_ChartsAktualisieren_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ChartsAktualisieren.Click, ComboBox_FUE_Jahr.SelectedIndexChanged, ComboBox_FUE_AnzahlJahre.SelectedIndexChanged, ComboBox_FUE_Art.SelectedIndexChanged, CheckBox_Vorjahresschnitt.CheckedChanged, CheckBox_BeschriftungAusblenden.CheckedChanged
+        ' The designer sets the ComboBoxes' texts while the form is being made.
+        If Panel_Firmenuebersicht.Visible = False Then Exit Sub
+        ChartsAktualisieren()
+    End Sub
+
+    Private Sub CheckBox_BeschriftungAusblenden_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_BeschriftungAusblenden.Click
+        My.Settings.BeschriftungAusblenden = CheckBox_BeschriftungAusblenden.Checked
+    End Sub
+
+    Private Sub CheckBox_Vorjahresschnitt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_Vorjahresschnitt.Click
+        My.Settings.VorJahresSchnitt = CheckBox_Vorjahresschnitt.Checked
+    End Sub
+
+    Private Sub ToolStripMenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem34.Click
+        ' Liste als CSV speichern
+        SpeichereListeAlsCSV(ListView_Umsatzstatistik, lbl_UmsatzstatistikTitel.Text)
+    End Sub
+
+    Private Sub ToolStripMenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem35.Click
+        ' Liste drucken
+        DruckeListeA4(ListView_Umsatzstatistik, lbl_UmsatzstatistikTitel.Text)
+    End Sub
+
+#End Region
 
 End Class

@@ -183,6 +183,8 @@ Partial Public Class frm_Hauptform
             ' Charts are built on the first visit only; later visits show the same figures until
             ' the flag is reset.
             If FirmenuebersichtGeladen = False Then
+                CheckBox_BeschriftungAusblenden.Checked = My.Settings.BeschriftungAusblenden
+                CheckBox_Vorjahresschnitt.Checked = My.Settings.VorJahresSchnitt
                 ChartsAktualisieren()
                 FirmenuebersichtGeladen = True
             End If
