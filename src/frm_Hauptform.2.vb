@@ -12,6 +12,8 @@ Partial Public Class frm_Hauptform
         Txt_ArtNeuEinheit.Text = AktuellerArtikel(1).Einheit
         txt_ArtNeuGewicht.Text = AktuellerArtikel(1).Gewicht.ToString
         txt_ArtNeuGarantie.Text = AktuellerArtikel(1).GarantieMonate.ToString
+        txt_ArtNeuEAN.Text = AktuellerArtikel(1).EAN
+        txt_ArtNeuWG.Text = AktuellerArtikel(1).Warengruppe
         Txt_ArtNeuSteuer.Text = FormatNumber(AktuellerArtikel(1).Steuersatz, 2) 'Steuersatz in Tabelle Artikel
         Txt_ArtNeuNormalpreis.Text = FormatNumber(AktuellerArtikel(1).VK.Einzelpreis, 3)
         'Preis ermitteln
@@ -138,6 +140,7 @@ Partial Public Class frm_Hauptform
         Txt_ArtNeuRabatt.Text = "0,000"
         Txt_ArtNeuEK.Text = ""
         txt_ArtNeuWG.Text = ""
+        txt_ArtNeuEAN.Text = ""
         Txt_ArtNeuSeriennummer.Text = ""
         Txt_ArtNeuArtikelbezeichnung.Text = ""
         Txt_ArtNeuArtikeltext.Text = ""
