@@ -6,7 +6,7 @@ Partial Public Class frm_Hauptform
     ''' 210, Top 70, a 20 px right margin and a 40 px bottom margin. A 1280 x 800 client area gives
     ''' 1050 x 690 for each. Blocks that read sizes set by earlier blocks must stay below them.
     ''' </summary>
-    Private Sub frm_Hauptform_SizeChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub frm_Hauptform_SizeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Me.SizeChanged
         'sobald irgedneine Größenveränderung stattfindet
         If Me.WindowState = FormWindowState.Minimized Then Exit Sub
         'die Position der Titelbox oberen rechten muss immer angepasst werden. 
@@ -259,7 +259,6 @@ Partial Public Class frm_Hauptform
             btn_etikettendrucken.Top = Panel_rundUmArtikelListview.Top + Panel_rundUmArtikelListview.Height + 4
             btn_ArtikelInAuftragUebernehmen.Top = Panel_rundUmArtikelListview.Top + Panel_rundUmArtikelListview.Height + 4
 
-            Panel_AdresseVomKunden.Top = .Height - 121
             Panel_rundumArtikelInfos.Top = .Height - 121
             Panel_rundumArtikelInfos.Width = .Width - Panel_rundumArtikelInfos.Left - 22
             Panel_ArtikelSortierungen.Left = .Width - Panel_ArtikelSortierungen.Width - 22

@@ -155,8 +155,6 @@ Partial Module mdl_Datenbank
         frm_Hauptform.Cursor = Cursors.WaitCursor
 
         If Left(Suchstring, 13) = "Volltextsuche" Then Suchstring = ""
-        Suchstring = Replace(Suchstring, "'", "''")
-        ZweitenSuchparameter = Replace(ZweitenSuchparameter, "'", "''")
 
         '### Datenbank öffnen
         Dim myConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & System.IO.Path.Combine(TelreNo_DatenOrdner, "Kunden_DB.erp2") & ";Mode=Read; Jet OLEDB:Database Password=" & DatenbankPasswort & ";"

@@ -56,8 +56,8 @@ Partial Module mdl_Datenbank
                & "'" & AktuellerArtikel(1).VK_Preisgruppe3.Staffelpreis2.ToString & "', " _
                & "'" & AktuellerArtikel(1).VK_Preisgruppe3.staffelpreis3.ToString & "', " _
                & "'" & AktuellerArtikel(1).EK.ToString & "', " _
-               & "'" & AktuellerArtikel(1).Warengruppe & "', " _
-               & "'" & AktuellerArtikel(1).Warengruppe2 & "', " _
+               & "'" & Replace(AktuellerArtikel(1).Warengruppe, "'", "''") & "', " _
+               & "'" & Replace(AktuellerArtikel(1).Warengruppe2, "'", "''") & "', " _
                & "'" & AktuellerArtikel(1).Steuersatz.ToString & "', " _
                & "'" & Replace(AktuellerArtikel(1).Einheit, "'", "''") & "', " _
                & "'" & AktuellerArtikel(1).Gewicht.ToString & "', " _
@@ -68,13 +68,13 @@ Partial Module mdl_Datenbank
                & "'" & Replace(AktuellerArtikel(1).WebText, "'", "''") & "', " _
                & "'" & Replace(AktuellerArtikel(1).WebKurzText, "'", "''") & "', " _
                & "'" & AktuellerArtikel(1).WebWert.ToString & "', " _
-               & "'" & AktuellerArtikel(1).WebFlag & "', " _
+               & "'" & Replace(AktuellerArtikel(1).WebFlag, "'", "''") & "', " _
                & "'" & AktuellerArtikel(1).Web.ToString & "', " _
                & "'" & AktuellerArtikel(1).Lieferant & "', " _
                & "'" & Replace(AktuellerArtikel(1).LieferantenName, "'", "''") & "', " _
                & "'" & Replace(AktuellerArtikel(1).lieferantartikelnummer, "'", "''") & "', " _
                & "'" & Replace(AktuellerArtikel(1).EAN, "'", "''") & "', " _
-               & "'" & AktuellerArtikel(1).Stueckliste & "', " _
+               & "'" & Replace(AktuellerArtikel(1).Stueckliste, "'", "''") & "', " _
                & "'" & AktuellerArtikel(1).LieferantBestellmenge.ToString & "', " _
                & "'" & AktuellerArtikel(1).Lieferzeit.ToString & "', " _
                & "'" & AktuellerArtikel(1).staffelmengen & "', " _
@@ -170,11 +170,11 @@ Ende:
                & "'" & AktuellerKunde(1).IstLieferant.ToString & "', " _
                & "'" & STZENTF(AktuellerKunde(1).LieferVorname) & "', " _
                & "'" & STZENTF(AktuellerKunde(1).LieferNachname) & "', " _
-               & "'" & AktuellerKunde(1).Lieferfirma & "', " _
+               & "'" & STZENTF(AktuellerKunde(1).Lieferfirma) & "', " _
                & "'" & STZENTF(AktuellerKunde(1).LieferAnsprechpartner) & "', " _
                & "'" & STZENTF(AktuellerKunde(1).LieferZusatz) & "', " _
                & "'" & AktuellerKunde(1).LieferPostleitzahl & "', " _
-               & "'" & AktuellerKunde(1).LieferOrt & "', " _
+               & "'" & STZENTF(AktuellerKunde(1).LieferOrt) & "', " _
                & "'" & STZENTF(AktuellerKunde(1).LieferStrasse) & "', " _
                & "'" & AktuellerKunde(1).LieferLand & "', " _
                & "'" & AktuellerKunde(1).Preisgruppe.ToString & "', " _
