@@ -25,8 +25,8 @@ Partial Public Class frm_Einstellungen
         ' The wait cursor stays on while both save routines run and is reset at the end.
         Cursor = Cursors.WaitCursor
         Application.DoEvents()
-        SpeichereEinstellungenAusForm()
         ShopEinstellungenSpeichern()
+        SpeichereEinstellungenAusForm()
 
         If ExistierenNummernKreisUeberlappungen() = True Then
         End If
@@ -123,6 +123,8 @@ Partial Public Class frm_Einstellungen
         BefuelleComboMitDruckern(ComboBox_ZADrucker)
 
         LadeFormularDesignerDatenInForm()
+        LadeEinstellungenTeilA()
+        LadeEinstellungenTeilB()
     End Sub
 
     ''' <summary>
@@ -192,12 +194,12 @@ Partial Public Class frm_Einstellungen
     End Sub
 
     ''' <summary>
-    ''' One handler draws the same 1-pixel frame for every listed panel. Its native border is turned
-    ''' off so that only this frame shows.
+    ''' One handler draws the same 1-pixel frame for every listed panel. The panel's BorderStyle is
+    ''' left as the designer set it: under Mono a changed BorderStyle makes a new window for the
+    ''' panel, which then lies above the section buttons (as in frm_Hauptform.Rahmen.vb).
     ''' </summary>
     Private Sub PanelGenerell_Paint(sender As Object, e As PaintEventArgs) Handles Panel_ganzunten.Paint, Panel_LinksOben.Paint, Panel_Volltextsuche.Paint, Panel_Warengruppen.Paint, Panel_Zahlarten.Paint, Panel_Lizenzierung.Paint, Panel_Individuell.Paint, Panel_etikettensetup.Paint, Panel_formulardesigner.Paint, panel_emailsetup.Paint, Panel_onlineshopsetup.Paint, Panel_fiscalmodul.Paint, Panel_importexport.Paint, PanelD1.Paint, PanelD2.Paint, PanelD4.Paint, Panel_rundumBenutzer.Paint, PanelD5.Paint, PanelD3.Paint, Panel_Netzwerkspeedtest.Paint, Panel_Dokumentenerfassung.Paint, Panel_StandardwerteAuftrag.Paint, panel_Offlinemodus.Paint, Panel_Scanvorschau.Paint, Panel_Zahlungsbedingungen.Paint, Panel_rundumZahlungsbedingungen.Paint, Panel_Datenpfad.Paint, Panel_Textbausteine.Paint, Panel_Rundumtextbausteine.Paint, Panel_RundUmNebenleistungenListview.Paint, Panel_RundUmWarengruppenListview.Paint, Panel_RundUmZahlartKonfig.Paint, Panel_RundumNummernkreise.Paint, Panel_RL_PDFRahmenVorschau.Paint, Panel_Etikettendrucker.Paint, Panel_RundUmFiscalBelegNachdruck.Paint, Panel_RundUmCSVImport.Paint, Panel_Preiserhoehung.Paint, Panel_QuickLinks.Paint
         Dim AktPanel As Panel = CType(sender, Panel)
-        AktPanel.BorderStyle = BorderStyle.None
 
         ' DrawRectangle covers width + 1 pixels, so a 200 x 100 panel gets a rectangle of 199 x
         ' 99, which paints pixels 0 to 199 and 0 to 99 and keeps the right and bottom edges
@@ -228,6 +230,7 @@ Partial Public Class frm_Einstellungen
         Panel_onlineshopsetup.Visible = False
         Panel_fiscalmodul.Visible = False
         Panel_importexport.Visible = False
+        Panel_Grundeinstellungen.Visible = False
         ' The online shop selector is hidden together with the sections and must be shown again by
         ' the section that uses it.
         label_Onlineshopauswahl.Visible = False

@@ -65,7 +65,7 @@ Public Class frm_Mandantenauswahl
 			lbl_MandantPfad2.ForeColor = Color.Red
 			lbl_MandantLetzterStart2.ForeColor = Color.Red
 			btn_Mandant2Starten.Visible = False
-			If Mandant(4).Aktiv Then nodata2.Visible = True
+			If Mandant(2).Aktiv Then nodata2.Visible = True
 		End If
 		If IO.File.Exists(IO.Path.Combine(Mandant(2).Pfad, "mandantenlogo.jpg")) Then
 			MandantenLogo2.Image = Image.FromFile(IO.Path.Combine(Mandant(2).Pfad, "mandantenlogo.jpg"))
@@ -85,7 +85,7 @@ Public Class frm_Mandantenauswahl
 			lbl_MandantPfad3.ForeColor = Color.Red
 			lbl_MandantLetzterStart3.ForeColor = Color.Red
 			btn_Mandant3Starten.Visible = False
-			If Mandant(4).Aktiv Then nodata3.Visible = True
+			If Mandant(3).Aktiv Then nodata3.Visible = True
 		End If
 		If IO.File.Exists(IO.Path.Combine(Mandant(3).Pfad, "mandantenlogo.jpg")) Then
 			MandantenLogo3.Image = Image.FromFile(IO.Path.Combine(Mandant(3).Pfad, "mandantenlogo.jpg"))

@@ -1063,7 +1063,7 @@ Module mdl_hauptmodul
         Else
             AktuellerBenutzer = 1
             For i As Integer = 1 To 100
-                If Mitarbeiter(i).Name = My.Settings.LokalerStandardUser Then
+                If My.Settings.LokalerStandardUser <> "" And Mitarbeiter(i).Name = My.Settings.LokalerStandardUser Then
                     AktuellerBenutzer = i
                     Exit For
                 End If
