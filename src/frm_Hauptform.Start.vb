@@ -156,4 +156,81 @@ Partial Public Class frm_Hauptform
         lbl_globaleProgramminfos.Text = MaxAuftraegeGeladen.ToString & " Aufträge, " & MaxKundenGeladen.ToString & " Kunden, " & MaxArtikelGeladen.ToString & " Artikel"
     End Sub
 
+    ' Start-Panel 1: neuer Auftrag der jeweiligen Art (Rechnung: btn_neuRechnung_Click)
+    Private Sub btn_neuAngebot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_neuAngebot.Click
+        OeffneEinenNeuneAuftrag(0)
+        ZeigeAuftragInForm()
+    End Sub
+
+    Private Sub btn_neuLieferschein_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_neuLieferschein.Click
+        OeffneEinenNeuneAuftrag(2)
+        ZeigeAuftragInForm()
+    End Sub
+
+    Private Sub btn_neuGutschrift_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_neuGutschrift.Click
+        OeffneEinenNeuneAuftrag(3)
+        ZeigeAuftragInForm()
+    End Sub
+
+    Private Sub btn_neuAuftragsbestaetigung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_neuAuftragsbestaetigung.Click
+        OeffneEinenNeuneAuftrag(4)
+        ZeigeAuftragInForm()
+    End Sub
+
+    Private Sub btn_neuBestellung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_neuBestellung.Click
+        OeffneEinenNeuneAuftrag(5)
+        ZeigeAuftragInForm()
+    End Sub
+
+    Private Sub btn_neuReparatur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_neuReparatur.Click
+        OeffneEinenNeuneAuftrag(6)
+        ZeigeAuftragInForm()
+    End Sub
+
+    ''' <summary>
+    ''' Start panel 4: opens the reminder area and starts a new reminder there.
+    ''' </summary>
+    Private Sub btn_panel4AufgabeStarten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_panel4AufgabeStarten.Click
+        btn_wiedervorlage_Click(sender, e)
+        btn_WVneu.PerformClick()
+    End Sub
+
+    '### Start-Panel 3: Information und Unterstützung
+
+    Private Sub btn_handbuch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_handbuch.Click
+        OeffneLink("https://www.torlevia.example/handbuch.asp?handbuch=erp2")
+    End Sub
+
+    ''' <summary>
+    ''' The remote maintenance tool travels inside the program as resource fernwartung1; it is
+    ''' written to the temp folder and started from there.
+    ''' </summary>
+    Private Sub btn_fernwartung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_fernwartung.Click
+        Dim Fernwartung As String = IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.Temp, "TelreNo_Fernwartung.exe")
+        IO.File.WriteAllBytes(Fernwartung, My.Resources.fernwartung1)
+        OeffneLink(Fernwartung)
+    End Sub
+
+    Private Sub btn_neueFunktionen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_neueFunktionen.Click
+        ' frm_update lädt das Setup, startet es und beendet das Programm
+        If MessageBox.Show("Soll das kostenlose Programmupdate jetzt heruntergeladen und installiert werden? TelreNo wird dazu beendet.", "Programmupdate", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+            frm_update.ShowDialog()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Both licence buttons (shown in the demo version) open the settings on the licence section.
+    ''' </summary>
+    Private Sub btn_Lizenzaktivieren_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Lizenzaktivieren.Click, btn_kaufen.Click
+        SpringeGleichZuLizenz = True
+        frm_Einstellungen.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' A single click renews the greeting for the time of day; the double click switches the user.
+    ''' </summary>
+    Private Sub lbl_willkommendashboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_willkommendashboard.Click
+        lbl_willkommendashboard.Text = GetBegruessung()
+    End Sub
+
 End Class
