@@ -2,7 +2,7 @@
 # Builds TelreNo and its tests and runs them with NUnit under Mono and Xvfb.
 set -u
 cd "$(dirname "$0")/.."
-dotnet build tests/TelreNo.Tests/TelreNo.Tests.vbproj -v q -nologo 2>&1 | grep -E " error |Build succeeded|FAILED" | sort -u
+dotnet build stubs/EfstaRegister/EfstaRegister.vbproj -v q -nologo >/dev/null && dotnet build tests/TelreNo.Tests/TelreNo.Tests.vbproj -v q -nologo 2>&1 | grep -E " error |Build succeeded|FAILED" | sort -u
 [ "${PIPESTATUS[0]}" = 0 ] || { echo "0 passed, 1 failed"; exit 1; }
 konsole=$(ls ~/.nuget/packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe)
 bin=tests/TelreNo.Tests/bin/Debug/net48
