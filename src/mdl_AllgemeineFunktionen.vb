@@ -1945,7 +1945,7 @@ EndOfSub:
         For Each Eintrag As String In Dateien
             Datei = Eintrag
             RelativerPfad = Right(Datei, Len(Datei) - Len(TelreNo_DatenOrdner) - 1)
-            If InStr(UCase(Datei), "\PDF\") = 0 And InStr(UCase(Datei), "\TEMP\") = 0 And InStr(Datei, ".exe") = 0 And InStr(Datei, ".ico") = 0 And InStr(Datei, ".tmp") = 0 And InStr(Datei, ".dll") = 0 Then
+            If InStr(UCase(Replace(Datei, "/", "\")), "\PDF\") = 0 And InStr(UCase(Replace(Datei, "/", "\")), "\TEMP\") = 0 And InStr(Datei, ".exe") = 0 And InStr(Datei, ".ico") = 0 And InStr(Datei, ".tmp") = 0 And InStr(Datei, ".dll") = 0 Then
                 DateiName = IO.Path.GetFileName(RelativerPfad)
                 Unterordner = Left(RelativerPfad, Len(RelativerPfad) - Len(DateiName))
                 If Right(Unterordner, 1) = "/" Then Unterordner = Left(Unterordner, Len(Unterordner) - 1)

@@ -827,6 +827,10 @@ Module mdl_hauptmodul
     Public Sub main()
 
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        ' Mono schreibt beim Speichern nie zugewiesene Einstellungen leer (ihr Standardwert ginge verloren): jede einmal zuweisen
+        For Each Eigenschaft As Configuration.SettingsProperty In My.Settings.Properties
+            My.Settings(Eigenschaft.Name) = My.Settings(Eigenschaft.Name)
+        Next
 
         If Process.GetProcessesByName(System.Reflection.Assembly.GetExecutingAssembly.GetName.Name).Length > 1 Then
             MessageBox.Show("Anwendung läuft bereits!", "Anwendung läuft bereits!", MessageBoxButtons.OK, MessageBoxIcon.Error)
