@@ -13,6 +13,13 @@ Partial Public Class frm_Hauptform
     Private Sub ZeigeNotizen()
         Panel_Spezial.SuspendLayout()
 
+        ' The notes file may be changed by other workstations.
+        If FileSystemWatcherNotizen.Path <> TelreNo_DatenOrdner Then
+            FileSystemWatcherNotizen.Filter = "notizen.erp2"
+            FileSystemWatcherNotizen.Path = TelreNo_DatenOrdner
+            FileSystemWatcherNotizen.EnableRaisingEvents = True
+        End If
+
         ' Alte Notizen entfernen
         For i As Integer = 1 To 100
             If NotizControls(i).ProjektonsPanel IsNot Nothing Then
@@ -36,6 +43,7 @@ Partial Public Class frm_Hauptform
                 .ProjektonsPanel.Height = NotitzHoehe
                 .ProjektonsPanel.BackColor = Notiz(i).Farbe
                 .ProjektonsPanel.ContextMenuStrip = ContextMenuStripEinzelNotiz
+                AddHandler .ProjektonsPanel.MouseDown, AddressOf NotizPanel_MouseDown
 
                 ' The title bar is the handle for moving the note; the title box leaves its right
                 ' end free to grab.
@@ -62,7 +70,8 @@ Partial Public Class frm_Hauptform
 
                 .Control_TextboxNotiz = New TextBox
                 .Control_TextboxNotiz.Tag = i
-                .Control_TextboxNotiz.Dock = DockStyle.Fill
+                ' Placed, not docked: under Mono a docked multiline box stays one line high.
+                .Control_TextboxNotiz.SetBounds(0, 24, NotitzHoehe, NotitzHoehe - 24)
                 .Control_TextboxNotiz.Multiline = True
                 .Control_TextboxNotiz.ScrollBars = ScrollBars.Vertical
                 .Control_TextboxNotiz.BorderStyle = BorderStyle.None
@@ -71,7 +80,6 @@ Partial Public Class frm_Hauptform
                 AddHandler .Control_TextboxNotiz.Leave, AddressOf NotizTextbox_Leave
 
                 .TitelPanel.Controls.Add(.Control_TextboxTitel)
-                ' Fill first, then Top: the docked controls are laid out in reverse order of adding.
                 .ProjektonsPanel.Controls.Add(.Control_TextboxNotiz)
                 .ProjektonsPanel.Controls.Add(.TitelPanel)
                 Panel_Spezial.Controls.Add(.ProjektonsPanel)
@@ -102,10 +110,11 @@ Partial Public Class frm_Hauptform
         Dim i As Integer = CInt(CType(sender, Control).Tag)
         Notiz(i).Titel = NotizControls(i).Control_TextboxTitel.Text
         Notiz(i).Notiz = NotizControls(i).Control_TextboxNotiz.Text
-        SchreibeNotizen()
+        SpeichereNotizen()
     End Sub
 
     Private Sub NotizTitelPanel_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        NotizPanel_MouseDown(sender, e)
         If e.Button = MouseButtons.Left Then NotizGreifpunkt = e.Location
     End Sub
 
@@ -121,7 +130,99 @@ Partial Public Class frm_Hauptform
         Dim i As Integer = CInt(CType(sender, Control).Tag)
         Notiz(i).links = NotizControls(i).ProjektonsPanel.Left
         Notiz(i).oben = NotizControls(i).ProjektonsPanel.Top
+        SpeichereNotizen()
+    End Sub
+
+    ''' <summary>
+    ''' When this program last wrote the notes file; the watcher skips its own writes.
+    ''' </summary>
+    Private NotizenGeschriebenAm As Date
+
+    Private Sub SpeichereNotizen()
+        NotizenGeschriebenAm = Now
         SchreibeNotizen()
+    End Sub
+
+    ''' <summary>
+    ''' A new note in the first free slot, at the top left below the notes header.
+    ''' </summary>
+    Private Sub btn_NeueNotiz_Click(sender As Object, e As EventArgs) Handles btn_NeueNotiz.Click, NeueNotizToolStripMenuItem.Click
+        For i As Integer = 1 To 100
+            If Notiz(i).Titel = "" And Notiz(i).Notiz = "" Then
+                Notiz(i).Titel = "Notiz " & i.ToString
+                Notiz(i).Notiz = ""
+                Notiz(i).Farbe = Color.Yellow
+                Notiz(i).Ersteller = Mitarbeiter(AktuellerBenutzer).Name
+                ' Staggered by slot, so that new notes do not cover each other.
+                Notiz(i).links = 20 + 20 * (i Mod 10)
+                Notiz(i).oben = Panel16_LeisteNotitzen.Bottom + 20 + 20 * (i Mod 10)
+                SpeichereNotizen()
+                ZeigeNotizen()
+                NotizControls(i).Control_TextboxNotiz.Focus()
+                Exit Sub
+            End If
+        Next
+        MessageBox.Show("Es können höchstens 100 Notizen angelegt werden!", "Neue Notiz", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub CheckBox_automanordnen_Click(sender As Object, e As EventArgs) Handles CheckBox_automanordnen.Click
+        My.Settings.NotizAutomatischAnordnen = CheckBox_automanordnen.Checked
+        ZeigeNotizen()
+    End Sub
+
+    Private Sub CheckBox_grosseNotizen_Click(sender As Object, e As EventArgs) Handles CheckBox_grosseNotizen.Click
+        My.Settings.GrosseNotizen = CheckBox_grosseNotizen.Checked
+        If My.Settings.GrosseNotizen = True Then NotitzHoehe = 300 Else NotitzHoehe = 200
+        ZeigeNotizen()
+    End Sub
+
+    ''' <summary>
+    ''' Arranges all notes once and keeps their new places.
+    ''' </summary>
+    Private Sub AutomatischAnordnenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AutomatischAnordnenToolStripMenuItem.Click, ToolStripMenuItem21.Click
+        OrdneNotizenAn()
+        SpeichereNotizen()
+        ZeigeNotizen()
+    End Sub
+
+    ''' <summary>
+    ''' Index in Notiz() of the note last pressed with the mouse, whose menu is open; under Mono
+    ''' the menu's SourceControl is gone once an item is clicked.
+    ''' </summary>
+    Private NotizDesMenues As Integer
+
+    Private Sub NotizPanel_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        NotizDesMenues = CInt(CType(sender, Control).Tag)
+    End Sub
+
+    Private Sub NotizLöschenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NotizLöschenToolStripMenuItem.Click
+        Dim i As Integer = NotizDesMenues
+        If i = 0 Then Exit Sub
+        If MessageBox.Show("Soll die Notiz """ & Notiz(i).Titel & """ gelöscht werden?", "Notiz löschen", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
+        Notiz(i) = New NotizStruct
+        SpeichereNotizen()
+        ZeigeNotizen()
+    End Sub
+
+    ''' <summary>
+    ''' The colour items carry their colour as BackColor.
+    ''' </summary>
+    Private Sub ToolStripMenuItem23_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem23.Click, ToolStripMenuItem24.Click, ToolStripMenuItem25.Click, ToolStripMenuItem26.Click
+        Dim i As Integer = NotizDesMenues
+        If i = 0 Then Exit Sub
+        Notiz(i).Farbe = CType(sender, ToolStripMenuItem).BackColor
+        SpeichereNotizen()
+        ZeigeNotizen()
+    End Sub
+
+    ''' <summary>
+    ''' Another workstation changed the notes file: the open notes are drawn again from it.
+    ''' </summary>
+    Private Sub FileSystemWatcherNotizen_Changed(sender As Object, e As System.IO.FileSystemEventArgs) Handles FileSystemWatcherNotizen.Changed
+        If Now.Subtract(NotizenGeschriebenAm).TotalSeconds < 2 Then Exit Sub
+        If Panel_Spezial.Visible = False Then Exit Sub
+        LadeNotizen()
+        ZeigeNotizen()
     End Sub
 
 End Class

@@ -33,7 +33,7 @@ Partial Module mdl_Datenbank
         Dim TempSQLSort As String = "Nummer"
         Select Case Sortierung
             Case 1
-                TempSQLSort = "Faelligkeit"
+                TempSQLSort = "FaelligkeitAlsDatum"
             Case 2
                 TempSQLSort = "Kategorie"
             Case 3
@@ -90,11 +90,11 @@ Partial Module mdl_Datenbank
         While DB_Reader.Read()
             If Not IsDBNull(DB_Reader("Nummer")) Then Wiedervorlagen(MaxWiedervorlagenGeladen).Nummer = CLng(DB_Reader("Nummer"))
             If Not IsDBNull(DB_Reader("Faelligkeit")) Then Wiedervorlagen(MaxWiedervorlagenGeladen).Faelligkeit = DB_Reader("Faelligkeit").ToString
-            If Not IsDBNull(DB_Reader("Kategorie")) Then Wiedervorlagen(MaxWiedervorlagenGeladen).Kategorie = Replace(DB_Reader("Kategorie").ToString, "'", "''")
-            If Not IsDBNull(DB_Reader("Referenz")) Then Wiedervorlagen(MaxWiedervorlagenGeladen).Referenz = Replace(DB_Reader("Referenz").ToString, "'", "''")
-            If Not IsDBNull(DB_Reader("Titel")) Then Wiedervorlagen(MaxWiedervorlagenGeladen).Titel = Replace(DB_Reader("Titel").ToString, "'", "''")
-            If Not IsDBNull(DB_Reader("Inhalt")) Then Wiedervorlagen(MaxWiedervorlagenGeladen).Inhalt = Replace(DB_Reader("Inhalt").ToString, "'", "''")
-            If Not IsDBNull(DB_Reader("Bearbeiter")) Then Wiedervorlagen(MaxWiedervorlagenGeladen).Bearbeiter = Replace(DB_Reader("Bearbeiter").ToString, "'", "''")
+            If Not IsDBNull(DB_Reader("Kategorie")) Then Wiedervorlagen(MaxWiedervorlagenGeladen).Kategorie = DB_Reader("Kategorie").ToString
+            If Not IsDBNull(DB_Reader("Referenz")) Then Wiedervorlagen(MaxWiedervorlagenGeladen).Referenz = DB_Reader("Referenz").ToString
+            If Not IsDBNull(DB_Reader("Titel")) Then Wiedervorlagen(MaxWiedervorlagenGeladen).Titel = DB_Reader("Titel").ToString
+            If Not IsDBNull(DB_Reader("Inhalt")) Then Wiedervorlagen(MaxWiedervorlagenGeladen).Inhalt = DB_Reader("Inhalt").ToString
+            If Not IsDBNull(DB_Reader("Bearbeiter")) Then Wiedervorlagen(MaxWiedervorlagenGeladen).Bearbeiter = DB_Reader("Bearbeiter").ToString
             If Not IsDBNull(DB_Reader("erstelltam")) Then Wiedervorlagen(MaxWiedervorlagenGeladen).erstelltam = CDate(DB_Reader("erstelltam"))
             If Not IsDBNull(DB_Reader("flag")) Then Wiedervorlagen(MaxWiedervorlagenGeladen).flag = CInt(DB_Reader("flag"))
             If Not IsDBNull(DB_Reader("erledigt")) Then Wiedervorlagen(MaxWiedervorlagenGeladen).erledigt = CBool(DB_Reader("erledigt"))
