@@ -358,7 +358,7 @@ Partial Public Class frm_Hauptform
     End Sub
 
     Private Sub AuftragslisteAlsCSVSpeichernToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AuftragslisteAlsCSVSpeichernToolStripMenuItem.Click
-        SpeichereListeAlsCSV(ListView_Kunden, "Kundenliste.csv")
+        SpeichereListeAlsCSV(ListView_Kunden, "Kundenliste")
     End Sub
 
     Private Sub KundenlisteDruckenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KundenlisteDruckenToolStripMenuItem.Click
@@ -366,7 +366,7 @@ Partial Public Class frm_Hauptform
     End Sub
 
     Private Sub PositionenAlsCSVSpeichernToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PositionenAlsCSVSpeichernToolStripMenuItem.Click
-        SpeichereListeAlsCSV(ListView_Kundenumsaetze, "Kundenumsaetze.csv")
+        SpeichereListeAlsCSV(ListView_Kundenumsaetze, "Kundenumsaetze")
     End Sub
 
     Private Sub PositionenDruckenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PositionenDruckenToolStripMenuItem.Click
