@@ -31,7 +31,7 @@ Public Class frm_LizenzverlaengerungOnline
         Timer1.Enabled = False
         ' Stops the pending navigation before the failure is reported.
         WebBrowser1.Stop()
-        OnlineAktiviert = False
+        OnlineVerlaengert = False
         Label11.Text = "Lizenzserver wurde nicht erreicht ..."
         mdl_AllgemeineFunktionen.Warte(5.0)
         Me.Close()
