@@ -145,6 +145,15 @@ Partial Public Class frm_Einstellungen
 
 #End Region
 
+    ''' <summary>
+    ''' True mit Meldung, wenn im Pflichtfeld nichts (oder nur Leerzeichen) steht.
+    ''' </summary>
+    Private Function PflichtfeldFehlt(Feld As TextBox, Meldung As String) As Boolean
+        If Trim(Feld.Text) <> "" Then Return False
+        MessageBox.Show(Meldung, "Angaben fehlen", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Return True
+    End Function
+
 #Region "Benutzer und Rechte"
 
     Private Sub ListView_Benutzer_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListView_Benutzer.SelectedIndexChanged
@@ -173,10 +182,7 @@ Partial Public Class frm_Einstellungen
 
     Private Sub btn_SpeichereUserName_Click(sender As Object, e As EventArgs) Handles btn_SpeichereUserName.Click
         If AktuellerUserInBearbeitung = 0 Then Exit Sub
-        If Trim(Textbox_UserNameConfig.Text) = "" Then
-            MessageBox.Show("Der Benutzername muss angegeben werden!", "Angaben fehlen", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If PflichtfeldFehlt(Textbox_UserNameConfig, "Der Benutzername muss angegeben werden!") Then Exit Sub
         ' Der Standardbenutzer wird über den Namen gefunden und zieht beim Umbenennen mit
         If Mitarbeiter(AktuellerUserInBearbeitung).Name = My.Settings.LokalerStandardUser And My.Settings.LokalerStandardUser <> "" Then My.Settings.LokalerStandardUser = Trim(Textbox_UserNameConfig.Text)
         Mitarbeiter(AktuellerUserInBearbeitung).Name = Trim(Textbox_UserNameConfig.Text)
@@ -228,10 +234,7 @@ Partial Public Class frm_Einstellungen
     End Sub
 
     Private Sub btn_ZahlungsbedingungNeu_Click(sender As Object, e As EventArgs) Handles btn_ZahlungsbedingungNeu.Click
-        If Trim(TextBox_ZahlungsbedingungKurz.Text) = "" Then
-            MessageBox.Show("Die Bezeichnung der Zahlungsbedingung muss angegeben werden!", "Angaben fehlen", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If PflichtfeldFehlt(TextBox_ZahlungsbedingungKurz, "Die Bezeichnung der Zahlungsbedingung muss angegeben werden!") Then Exit Sub
         For f = 1 To 100
             If Zahlungsbedingungen(f).Bezeichnung = "" Then
                 Zahlungsbedingungen(f).Bezeichnung = Trim(TextBox_ZahlungsbedingungKurz.Text)
@@ -245,10 +248,7 @@ Partial Public Class frm_Einstellungen
 
     Private Sub btn_ZahlungsbedingungSpeichern_Click(sender As Object, e As EventArgs) Handles btn_ZahlungsbedingungSpeichern.Click
         If ListView_Zahlungsbedingungen.SelectedItems.Count = 0 Then Exit Sub
-        If Trim(TextBox_ZahlungsbedingungKurz.Text) = "" Then
-            MessageBox.Show("Die Bezeichnung der Zahlungsbedingung muss angegeben werden!", "Angaben fehlen", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If PflichtfeldFehlt(TextBox_ZahlungsbedingungKurz, "Die Bezeichnung der Zahlungsbedingung muss angegeben werden!") Then Exit Sub
         Dim Index As Integer = ListView_Zahlungsbedingungen.SelectedItems(0).SubItems(0).Text
         Zahlungsbedingungen(Index).Bezeichnung = Trim(TextBox_ZahlungsbedingungKurz.Text)
         Zahlungsbedingungen(Index).Text = TextBox_ZahlungsbedingungLang.Text
@@ -275,10 +275,7 @@ Partial Public Class frm_Einstellungen
     End Sub
 
     Private Sub btn_TextbausteineNeu_Click(sender As Object, e As EventArgs) Handles btn_TextbausteineNeu.Click
-        If Trim(TextBox_TextbausteineKurztext.Text) = "" Then
-            MessageBox.Show("Der Kurztext des Textbausteins muss angegeben werden!", "Angaben fehlen", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If PflichtfeldFehlt(TextBox_TextbausteineKurztext, "Der Kurztext des Textbausteins muss angegeben werden!") Then Exit Sub
         For f = 1 To 100
             If Textbausteine(f).Bezeichnung = "" Then
                 Textbausteine(f).Bezeichnung = Trim(TextBox_TextbausteineKurztext.Text)
@@ -292,10 +289,7 @@ Partial Public Class frm_Einstellungen
 
     Private Sub btn_TextbausteineSpeichern_Click(sender As Object, e As EventArgs) Handles btn_TextbausteineSpeichern.Click
         If ListView_Textbausteine.SelectedItems.Count = 0 Then Exit Sub
-        If Trim(TextBox_TextbausteineKurztext.Text) = "" Then
-            MessageBox.Show("Der Kurztext des Textbausteins muss angegeben werden!", "Angaben fehlen", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If PflichtfeldFehlt(TextBox_TextbausteineKurztext, "Der Kurztext des Textbausteins muss angegeben werden!") Then Exit Sub
         Dim Index As Integer = ListView_Textbausteine.SelectedItems(0).SubItems(0).Text
         Textbausteine(Index).Bezeichnung = Trim(TextBox_TextbausteineKurztext.Text)
         Textbausteine(Index).Text = TextBox_TextbausteineLangtext.Text
@@ -339,10 +333,7 @@ Partial Public Class frm_Einstellungen
     Private Sub Button_ZASpeichern_Click(sender As Object, e As EventArgs) Handles Button_ZASpeichern.Click
         If ListView_Zahlarten.SelectedItems.Count = 0 Then Exit Sub
         Dim Index As Integer = ListView_Zahlarten.SelectedItems(0).SubItems(0).Text
-        If Trim(TextBox_ZABezeichnung.Text) = "" Then
-            MessageBox.Show("Die Bezeichnung der Zahlart muss angegeben werden!", "Angaben fehlen", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If PflichtfeldFehlt(TextBox_ZABezeichnung, "Die Bezeichnung der Zahlart muss angegeben werden!") Then Exit Sub
         Zahlarten(Index).Bezeichnung = Trim(TextBox_ZABezeichnung.Text)
         Zahlarten(Index).Aktiv = CheckBox_ZAAktiv.Checked
         Zahlarten(Index).Fiscal = CheckBox_ZAEfsta.Checked

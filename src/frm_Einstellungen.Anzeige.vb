@@ -1,16 +1,24 @@
 Partial Public Class frm_Einstellungen
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' Legt die Liste 1 Pixel innerhalb ihres Rahmens an, leert sie samt Spalten und gibt ihr die
+    ''' unsichtbare erste Spalte mit dem Index; den EndUpdate zum BeginUpdate hier macht der Aufrufer.
+    ''' </summary>
+    Private Sub BereiteListeImRahmenVor(Liste As ListView, Rahmen As Panel)
+        Liste.BeginUpdate()
+        Liste.Left = 1
+        Liste.Top = 1
+        Liste.Width = Rahmen.Width - 2
+        Liste.Height = Rahmen.Height - 2
+        Liste.Clear()
+        Liste.Columns.Add("Id", 0, HorizontalAlignment.Left)
+    End Sub
+
     Private Sub ZeigeMitarbeiterListview()
-        ListView_Benutzer.BeginUpdate()
-        ListView_Benutzer.Left = 1
-        ListView_Benutzer.Top = 1
-        ListView_Benutzer.Width = Panel_rundumBenutzer.Width - 2
-        ListView_Benutzer.Height = Panel_rundumBenutzer.Height - 2
+        ' Die unsichtbare erste Spalte enthält den Index in Mitarbeiter()
+        BereiteListeImRahmenVor(ListView_Benutzer, Panel_rundumBenutzer)
         With ListView_Benutzer
-            .Clear()
-            ' Die unsichtbare erste Spalte enthält den Index in Mitarbeiter()
-            .Columns.Add("Id", 0, HorizontalAlignment.Left)
             .Columns.Add("Benutzername", 300, HorizontalAlignment.Left)
             .Columns.Add("Rechte", 200, HorizontalAlignment.Left)
         End With
@@ -31,14 +39,8 @@ Partial Public Class frm_Einstellungen
     End Sub
 
     Private Sub ZeigeZahlungsBedingungenListview()
-        ListView_Zahlungsbedingungen.BeginUpdate()
-        ListView_Zahlungsbedingungen.Left = 1
-        ListView_Zahlungsbedingungen.Top = 1
-        ListView_Zahlungsbedingungen.Width = Panel_rundumZahlungsbedingungen.Width - 2
-        ListView_Zahlungsbedingungen.Height = Panel_rundumZahlungsbedingungen.Height - 2
+        BereiteListeImRahmenVor(ListView_Zahlungsbedingungen, Panel_rundumZahlungsbedingungen)
         With ListView_Zahlungsbedingungen
-            .Clear()
-            .Columns.Add("Id", 0, HorizontalAlignment.Left)
             .Columns.Add("Bezeichnung", 150, HorizontalAlignment.Left)
             .Columns.Add("Zahlungsbedingung", 440, HorizontalAlignment.Left)
         End With
@@ -54,14 +56,8 @@ Partial Public Class frm_Einstellungen
     End Sub
 
     Private Sub ZeigeTextBausteineListview()
-        ListView_Textbausteine.BeginUpdate()
-        ListView_Textbausteine.Left = 1
-        ListView_Textbausteine.Top = 1
-        ListView_Textbausteine.Width = Panel_Rundumtextbausteine.Width - 2
-        ListView_Textbausteine.Height = Panel_Rundumtextbausteine.Height - 2
+        BereiteListeImRahmenVor(ListView_Textbausteine, Panel_Rundumtextbausteine)
         With ListView_Textbausteine
-            .Clear()
-            .Columns.Add("Id", 0, HorizontalAlignment.Left)
             .Columns.Add("Kurztext", 150, HorizontalAlignment.Left)
             .Columns.Add("Langtext", 440, HorizontalAlignment.Left)
         End With
@@ -81,14 +77,8 @@ Partial Public Class frm_Einstellungen
         ' Anzeige neu lesen, sonst würde ein Speichern alte Nummernstände zurückschreiben.
         LadeNummernkreiseAusDatenbank()
 
-        ListView_Nummernkreise.BeginUpdate()
-        ListView_Nummernkreise.Left = 1
-        ListView_Nummernkreise.Top = 1
-        ListView_Nummernkreise.Width = Panel_RundumNummernkreise.Width - 2
-        ListView_Nummernkreise.Height = Panel_RundumNummernkreise.Height - 2
+        BereiteListeImRahmenVor(ListView_Nummernkreise, Panel_RundumNummernkreise)
         With ListView_Nummernkreise
-            .Clear()
-            .Columns.Add("Id", 0, HorizontalAlignment.Left)
             .Columns.Add("Beleg", 140, HorizontalAlignment.Left)
             .Columns.Add("Prefix", 90, HorizontalAlignment.Left)
             .Columns.Add("nächste Nummer", 100, HorizontalAlignment.Center)
@@ -202,28 +192,10 @@ Partial Public Class frm_Einstellungen
     End Sub
 
     Private Sub btn_individuell_Click(sender As Object, e As EventArgs) Handles btn_individuell.Click
-        VersteckeAllePanels()
-        btn_individuell.Image = Nothing
-        btn_individuell.BackColor = Farbe_ButtonsHell
-        btn_individuell.ForeColor = Farbe_ButtonTextGruen
-        With Panel_Individuell
-            .Left = 210
-            .Top = 70
-            .Width = 1034
-            .Height = 650
-            .BringToFront()
-            .Refresh()
-            .Visible = True
-        End With
-        TextBox_Parkbox.Focus()
+        ZeigeBereich(btn_individuell, Panel_Individuell)
     End Sub
 
     Private Sub btn_Lizenzierung_Click(sender As Object, e As EventArgs) Handles btn_Lizenzierung.Click
-        VersteckeAllePanels()
-        btn_Lizenzierung.Image = Nothing
-        btn_Lizenzierung.BackColor = Farbe_ButtonsHell
-        btn_Lizenzierung.ForeColor = Farbe_ButtonTextGruen
-
         ' Nur Anzeige des Zustands aus PruefeDongle, hier wird nichts geprüft oder geändert.
         If DemoModus = True Then
             lbl_SN_Titel.Text = "Lizenzstatus: Demoversion"
@@ -263,16 +235,7 @@ Partial Public Class frm_Einstellungen
             TextBox_SNTeil3.Text = Mid(Seriennummer, 16, 2)
         End If
 
-        With Panel_Lizenzierung
-            .Left = 210
-            .Top = 70
-            .Width = 1034
-            .Height = 650
-            .BringToFront()
-            .Refresh()
-            .Visible = True
-        End With
-        TextBox_Parkbox.Focus()
+        ZeigeBereich(btn_Lizenzierung, Panel_Lizenzierung)
     End Sub
 
 End Class

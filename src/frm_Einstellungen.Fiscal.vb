@@ -20,15 +20,9 @@ Partial Public Class frm_Einstellungen
 
     Private Sub ZeigeFiscalBelegeInListView()
         LadeFiscalBelege("")
-        ListView_Fiscalbelege.BeginUpdate()
-        ListView_Fiscalbelege.Left = 1
-        ListView_Fiscalbelege.Top = 1
-        ListView_Fiscalbelege.Width = Panel_RundUmFiscalBelegNachdruck.Width - 2
-        ListView_Fiscalbelege.Height = Panel_RundUmFiscalBelegNachdruck.Height - 2
+        ' Die unsichtbare erste Spalte hält den Platz in FiscalBelege
+        BereiteListeImRahmenVor(ListView_Fiscalbelege, Panel_RundUmFiscalBelegNachdruck)
         With ListView_Fiscalbelege
-            .Clear()
-            ' Die unsichtbare erste Spalte hält den Platz in FiscalBelege
-            .Columns.Add("Id", 0, HorizontalAlignment.Left)
             .Columns.Add("Beleg", 60, HorizontalAlignment.Right)
             .Columns.Add("Datum", 120, HorizontalAlignment.Left)
             .Columns.Add("Auftrag", 130, HorizontalAlignment.Left)

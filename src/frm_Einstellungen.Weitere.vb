@@ -104,14 +104,8 @@ Partial Public Class frm_Einstellungen
     End Sub
 
     Private Sub ZeigeQuicklinksInListView()
-        ListView_Quicklinks.BeginUpdate()
-        ListView_Quicklinks.Left = 1
-        ListView_Quicklinks.Top = 1
-        ListView_Quicklinks.Width = Panel_QuickLinks.Width - 2
-        ListView_Quicklinks.Height = Panel_QuickLinks.Height - 2
+        BereiteListeImRahmenVor(ListView_Quicklinks, Panel_QuickLinks)
         With ListView_Quicklinks
-            .Clear()
-            .Columns.Add("Id", 0, HorizontalAlignment.Left)
             .Columns.Add("Bezeichnung", 200, HorizontalAlignment.Left)
             .Columns.Add("URL / Programm", 300, HorizontalAlignment.Left)
         End With
@@ -149,10 +143,7 @@ Partial Public Class frm_Einstellungen
 
     Private Sub btn_QuicklinkSpeichern_Click(sender As Object, e As EventArgs) Handles btn_QuicklinkSpeichern.Click
         If QuickLinkIndex = 0 Then Exit Sub
-        If Trim(TextBox_QuicklinkBezeichnung.Text) = "" Then
-            MessageBox.Show("Die Bezeichnung muss angegeben werden!", "Angaben fehlen", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If PflichtfeldFehlt(TextBox_QuicklinkBezeichnung, "Die Bezeichnung muss angegeben werden!") Then Exit Sub
         Quicklinks(QuickLinkIndex).Bezeichnung = Trim(TextBox_QuicklinkBezeichnung.Text)
         Quicklinks(QuickLinkIndex).URL = Trim(TextBox_QuicklinkURL.Text)
         SchreibeQuicklinks()
@@ -389,10 +380,7 @@ Partial Public Class frm_Einstellungen
 
     Private Sub btn_KontoSpeichern_Click(sender As Object, e As EventArgs) Handles btn_KontoSpeichern.Click
         If EmailKontoInBearbeitung = False Then Exit Sub
-        If Trim(textbox_EmailAdresse.Text) = "" Then
-            MessageBox.Show("Die Emailadresse muss angegeben werden!", "Angaben fehlen", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If PflichtfeldFehlt(textbox_EmailAdresse, "Die Emailadresse muss angegeben werden!") Then Exit Sub
         If Not IsNumeric(textbox_EmailPop3Port.Text) Or Not IsNumeric(textbox_EmailSMTPPort.Text) Then
             MessageBox.Show("Die Ports müssen Zahlen sein!", "Angaben fehlen", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub

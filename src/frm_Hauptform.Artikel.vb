@@ -55,13 +55,7 @@ Partial Public Class frm_Hauptform
     Private Sub btn_Artikel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Artikel.Click
         ' Artikel Button
         Me.SuspendLayout()
-        VersteckeAllePanels()
-        btn_Artikel.BackColor = Farbe_ButtonsHell
-        btn_Artikel.ForeColor = Farbe_ButtonTextGruen
-
-        Panel_Artikel.BringToFront()
-        Panel_Artikel.Refresh()
-        Panel_Artikel.Visible = True
+        ZeigeBereich(btn_Artikel, Panel_Artikel)
         ' "in Auftrag übernehmen" nur bei offenem Auftrag
         btn_ArtikelInAuftragUebernehmen.Visible = AuftragistOffen
 
@@ -100,16 +94,8 @@ Partial Public Class frm_Hauptform
         LadeArtikelliste()
     End Sub
 
-    ''' <summary>
-    ''' Index in Artikelliste des ersten markierten Eintrags, 0 wenn keiner markiert ist.
-    ''' </summary>
-    Private Function GewaehlterArtikel() As Integer
-        If ListView_Artikel.SelectedItems.Count = 0 Then Return 0
-        Return CInt(ListView_Artikel.SelectedItems(0).Tag)
-    End Function
-
     Private Sub ListView_Artikel_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListView_Artikel.SelectedIndexChanged
-        Dim i As Integer = GewaehlterArtikel()
+        Dim i As Integer = GewaehlterEintrag(ListView_Artikel)
         ' Die im Designer gesperrten Menüpunkte gelten nur für einen markierten Artikel.
         menue_Artikel_bearbeiten.Enabled = (i <> 0)
         menue_Artikel_loeschen.Enabled = (i <> 0)
@@ -162,7 +148,7 @@ Partial Public Class frm_Hauptform
     End Sub
 
     Private Sub btn_ArtikelBearbeiten_Click(sender As Object, e As EventArgs) Handles btn_ArtikelBearbeiten.Click, menue_Artikel_bearbeiten.Click, ListView_Artikel.DoubleClick
-        Dim i As Integer = GewaehlterArtikel()
+        Dim i As Integer = GewaehlterEintrag(ListView_Artikel)
         If i = 0 Then Exit Sub
         LadeEinzelArtikelInfo(Artikelliste(i).Artikelnummer, "")
         ArtikelIstNeu = False
@@ -170,7 +156,7 @@ Partial Public Class frm_Hauptform
     End Sub
 
     Private Sub btn_ArtikelLoeschen_Click(sender As Object, e As EventArgs) Handles btn_ArtikelLoeschen.Click, menue_Artikel_loeschen.Click
-        Dim i As Integer = GewaehlterArtikel()
+        Dim i As Integer = GewaehlterEintrag(ListView_Artikel)
         If i = 0 Then Exit Sub
         If MessageBox.Show("Soll der Artikel " & Artikelliste(i).Artikelnummer & " (" & Artikelliste(i).Bezeichnung & ") wirklich gelöscht werden?", "Artikel löschen", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             LoescheArtikelAusDerDatenbank(Artikelliste(i).Artikelnummer)
@@ -182,7 +168,7 @@ Partial Public Class frm_Hauptform
     ''' Übernimmt den markierten Artikel als neue Position in den offenen Auftrag.
     ''' </summary>
     Private Sub btn_ArtikelInAuftragUebernehmen_Click(sender As Object, e As EventArgs) Handles btn_ArtikelInAuftragUebernehmen.Click, menue_Artikel_zuAuftragHinzu.Click
-        Dim i As Integer = GewaehlterArtikel()
+        Dim i As Integer = GewaehlterEintrag(ListView_Artikel)
         If i = 0 Or AuftragistOffen = False Then Exit Sub
         LadeEinzelArtikelInfo(Artikelliste(i).Artikelnummer, "")
         AuftragsPosInBearbeitung = 0
@@ -193,7 +179,7 @@ Partial Public Class frm_Hauptform
     End Sub
 
     Private Sub menue_Artikel_zuSchnellverkaufhinzu_Click(sender As Object, e As EventArgs) Handles menue_Artikel_zuSchnellverkaufhinzu.Click
-        Dim i As Integer = GewaehlterArtikel()
+        Dim i As Integer = GewaehlterEintrag(ListView_Artikel)
         If i = 0 Then Exit Sub
         ' Farbflag 1 (rot); die Farbe wird an der Schnelltaste geändert.
         ZuSchnellVerkaufHinzufuegen(Artikelliste(i).Artikelnummer, 1)
@@ -205,7 +191,7 @@ Partial Public Class frm_Hauptform
     ''' Etiketten der markierten Artikel: Anzahl und Layout werden in frm_Etikettendruck gewählt.
     ''' </summary>
     Private Sub btn_etikettendrucken_Click(sender As Object, e As EventArgs) Handles btn_etikettendrucken.Click, ToolStripMenuItem1.Click
-        If GewaehlterArtikel() = 0 Then Exit Sub
+        If GewaehlterEintrag(ListView_Artikel) = 0 Then Exit Sub
         Etikettenanzahl_Druck = 1
         EtikettenFormular_Druck = My.Settings.EtikettenLayout
         frm_Etikettendruck.ShowDialog()
@@ -229,7 +215,7 @@ Partial Public Class frm_Hauptform
 #Region "Artikelhistory"
 
     Private Sub ArtikelhistoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ArtikelhistoryToolStripMenuItem.Click
-        Dim i As Integer = GewaehlterArtikel()
+        Dim i As Integer = GewaehlterEintrag(ListView_Artikel)
         If i = 0 Then Exit Sub
         LadeArtikelHistory(Artikelliste(i).Artikelnummer)
         With ListView_Artikelhistory
@@ -755,11 +741,6 @@ Partial Public Class frm_Hauptform
         End With
     End Sub
 
-    Private Function GewaehlteStuecklistenPosition() As Integer
-        If ListView_Stueckliste.SelectedItems.Count = 0 Then Return 0
-        Return CInt(ListView_Stueckliste.SelectedItems(0).Tag)
-    End Function
-
     ''' <summary>
     ''' Nach jeder Änderung: in AktuellerArtikel(1).Stueckliste codieren und neu zeigen; die
     ''' gewählte Position bleibt markiert.
@@ -800,14 +781,14 @@ Partial Public Class frm_Hauptform
     End Sub
 
     Private Sub btn_SLPosLoeschen_Click(sender As Object, e As EventArgs) Handles btn_SLPosLoeschen.Click
-        Dim x As Integer = GewaehlteStuecklistenPosition()
+        Dim x As Integer = GewaehlterEintrag(ListView_Stueckliste)
         If x = 0 Then Exit Sub
         Stueckliste(x).Menge = 0
         StuecklisteGeaendert()
     End Sub
 
     Private Sub btn_SLPlus_Click(sender As Object, e As EventArgs) Handles btn_SLPlus.Click, btn_SLMinus.Click
-        Dim x As Integer = GewaehlteStuecklistenPosition()
+        Dim x As Integer = GewaehlterEintrag(ListView_Stueckliste)
         If x = 0 Then Exit Sub
         If sender Is btn_SLPlus Then
             Stueckliste(x).Menge += 1

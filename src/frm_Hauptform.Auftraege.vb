@@ -3,13 +3,7 @@ Partial Public Class frm_Hauptform
     Private Sub btn_Auftrag_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Auftrag.Click
         ' Aufträge Button
         Me.SuspendLayout()
-        VersteckeAllePanels()
-        btn_Auftrag.BackColor = Farbe_ButtonsHell
-        btn_Auftrag.ForeColor = Farbe_ButtonTextGruen
-
-        Panel_Auftrag.BringToFront()
-        Panel_Auftrag.Refresh()
-        Panel_Auftrag.Visible = True
+        ZeigeBereich(btn_Auftrag, Panel_Auftrag)
 
         ' The list is loaded on the first visit, and again whenever AuftraegeGeladen has been
         ' cleared (e.g. by btn_auftragabbrechen_Click); otherwise the last list stays.

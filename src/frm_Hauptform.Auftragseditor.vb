@@ -629,16 +629,8 @@ Partial Public Class frm_Hauptform
         Next
     End Sub
 
-    ''' <summary>
-    ''' Index in AuftragsPositionen of the selected list line (kept in its Tag), or 0.
-    ''' </summary>
-    Private Function GewaehltePosition() As Integer
-        If ListView_AuftragsPosInAuftrag.SelectedItems.Count = 0 Then Return 0
-        Return CInt(ListView_AuftragsPosInAuftrag.SelectedItems(0).Tag)
-    End Function
-
     Private Sub ListView_AuftragsPosInAuftrag_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListView_AuftragsPosInAuftrag.SelectedIndexChanged
-        Dim Gewaehlt As Boolean = (GewaehltePosition() <> 0)
+        Dim Gewaehlt As Boolean = (GewaehlterEintrag(ListView_AuftragsPosInAuftrag) <> 0)
         btn_PosBearbeiten.Enabled = Gewaehlt
         btn_PosLoeschen.Enabled = Gewaehlt
         btn_posup.Enabled = Gewaehlt
@@ -651,7 +643,7 @@ Partial Public Class frm_Hauptform
     ''' (AuftragsPosInBearbeitung).
     ''' </summary>
     Private Sub btn_PosBearbeiten_Click(sender As Object, e As EventArgs) Handles btn_PosBearbeiten.Click, ListView_AuftragsPosInAuftrag.DoubleClick
-        Dim i As Integer = GewaehltePosition()
+        Dim i As Integer = GewaehlterEintrag(ListView_AuftragsPosInAuftrag)
         If i = 0 Then Exit Sub
         If AktuellerAuftrag(1).aktiv = 1 Then Exit Sub
         With AuftragsPositionen(i)
@@ -681,7 +673,7 @@ Partial Public Class frm_Hauptform
     End Sub
 
     Private Sub btn_PosLoeschen_Click(sender As Object, e As EventArgs) Handles btn_PosLoeschen.Click
-        Dim i As Integer = GewaehltePosition()
+        Dim i As Integer = GewaehlterEintrag(ListView_AuftragsPosInAuftrag)
         If i = 0 Then Exit Sub
         If AktuellerAuftrag(1).aktiv = 1 Then Exit Sub
         ' An empty Artikelnummer frees the slot.
@@ -694,7 +686,7 @@ Partial Public Class frm_Hauptform
     ''' dbPosition follows the slot.
     ''' </summary>
     Private Sub VerschiebePosition(ByVal Richtung As Integer)
-        Dim i As Integer = GewaehltePosition()
+        Dim i As Integer = GewaehlterEintrag(ListView_AuftragsPosInAuftrag)
         If i = 0 Then Exit Sub
         Dim Ziel As Integer = i + Richtung
         Do While Ziel >= 1 And Ziel <= MaxAuftragsPosAnzeige
@@ -725,7 +717,7 @@ Partial Public Class frm_Hauptform
     End Sub
 
     Private Sub btn_addseriennummer_Click(sender As Object, e As EventArgs) Handles btn_addseriennummer.Click
-        Dim i As Integer = GewaehltePosition()
+        Dim i As Integer = GewaehlterEintrag(ListView_AuftragsPosInAuftrag)
         If i = 0 Then Exit Sub
         Dim Seriennummer As String = InputBox("Seriennummer für '" & AuftragsPositionen(i).Artikelbezeichnung & "':", "Seriennummer ändern", AuftragsPositionen(i).Seriennummer)
         ' Cancel gives an empty string and keeps the old number.

@@ -67,13 +67,7 @@ Partial Public Class frm_Hauptform
     Private Sub btn_Kunden_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Kunden.Click
         ' Kunden Button
         Me.SuspendLayout()
-        VersteckeAllePanels()
-        btn_Kunden.BackColor = Farbe_ButtonsHell
-        btn_Kunden.ForeColor = Farbe_ButtonTextGruen
-
-        Panel_Kunden.BringToFront()
-        Panel_Kunden.Refresh()
-        Panel_Kunden.Visible = True
+        ZeigeBereich(btn_Kunden, Panel_Kunden)
         ' Übernehmen in einen Auftrag geht nur, solange einer offen ist.
         btn_KundenInAuftragUebernehmen.Visible = AuftragistOffen
         If KundenDividerStatus = True Then Lbl_KundenDivider.Text = "▼" Else Lbl_KundenDivider.Text = "▲"
@@ -112,14 +106,6 @@ Partial Public Class frm_Hauptform
     End Sub
 
     ''' <summary>
-    ''' Index in Kundenliste des ersten markierten Eintrags, 0 wenn keiner markiert ist.
-    ''' </summary>
-    Private Function GewaehlterKunde() As Integer
-        If ListView_Kunden.SelectedItems.Count = 0 Then Return 0
-        Return CInt(ListView_Kunden.SelectedItems(0).Tag)
-    End Function
-
-    ''' <summary>
     ''' Anschrift in der Form des Belegdrucks (wie ZeigeAuftragInForm).
     ''' </summary>
     Private Function AdresseDesKunden(ByVal Kunde As KundenStructure) As String
@@ -134,7 +120,7 @@ Partial Public Class frm_Hauptform
     End Function
 
     Private Sub ListView_Kunden_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListView_Kunden.SelectedIndexChanged
-        Dim i As Integer = GewaehlterKunde()
+        Dim i As Integer = GewaehlterEintrag(ListView_Kunden)
         If i = 0 Then Exit Sub
         RichTextBox_KundeAdresse.Text = AdresseDesKunden(Kundenliste(i))
         If Kundenliste(i).Telefon <> "" Then lbl_TelefonNummerGross.Text = Kundenliste(i).Telefon Else lbl_TelefonNummerGross.Text = Kundenliste(i).Email
@@ -209,7 +195,7 @@ Partial Public Class frm_Hauptform
     End Sub
 
     Private Sub btn_Kundebearbeiten_Click(sender As Object, e As EventArgs) Handles btn_Kundebearbeiten.Click, BearbeitenToolStripMenuItem.Click
-        Dim i As Integer = GewaehlterKunde()
+        Dim i As Integer = GewaehlterEintrag(ListView_Kunden)
         If i = 0 Then Exit Sub
         LadeEinzelKundenInfo(Kundenliste(i).Kundennummer)
         KundeIstNeu = False
@@ -218,7 +204,7 @@ Partial Public Class frm_Hauptform
     End Sub
 
     Private Sub btn_kundeloeschen_Click(sender As Object, e As EventArgs) Handles btn_kundeloeschen.Click, LöschenToolStripMenuItem1.Click
-        Dim i As Integer = GewaehlterKunde()
+        Dim i As Integer = GewaehlterEintrag(ListView_Kunden)
         If i = 0 Then Exit Sub
         If MessageBox.Show("Soll der Kunde " & Kundenliste(i).Kundennummer & " (" & Trim(Kundenliste(i).Firma & " " & Kundenliste(i).Vorname & " " & Kundenliste(i).Nachname) & ") wirklich gelöscht werden?", "Kunde löschen", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             LoescheKundenAusDerDatenbank(Kundenliste(i).Kundennummer)
@@ -279,7 +265,7 @@ Partial Public Class frm_Hauptform
     ''' Neuer Beleg der Art (0 Angebot … 6 Reparatur) für den markierten Kunden.
     ''' </summary>
     Private Sub NeuerAuftragFuerKunden(ByVal Art As Integer)
-        Dim i As Integer = GewaehlterKunde()
+        Dim i As Integer = GewaehlterEintrag(ListView_Kunden)
         If i = 0 Then Exit Sub
         LadeEinzelKundenInfo(Kundenliste(i).Kundennummer)
         OeffneEinenNeuneAuftrag(Art)
@@ -292,32 +278,21 @@ Partial Public Class frm_Hauptform
         NeuerAuftragFuerKunden(1)
     End Sub
 
-    Private Sub ToolStripMenuItem27_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem27.Click
-        NeuerAuftragFuerKunden(0)
-    End Sub
-
-    Private Sub ToolStripMenuItem29_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem29.Click
-        NeuerAuftragFuerKunden(4)
-    End Sub
-
-    Private Sub ToolStripMenuItem30_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem30.Click
-        NeuerAuftragFuerKunden(2)
-    End Sub
-
-    Private Sub ToolStripMenuItem31_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem31.Click
-        NeuerAuftragFuerKunden(3)
-    End Sub
-
-    Private Sub ToolStripMenuItem32_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem32.Click
-        NeuerAuftragFuerKunden(5)
-    End Sub
-
-    Private Sub ToolStripMenuItem33_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem33.Click
-        NeuerAuftragFuerKunden(6)
+    Private Sub KundeBelegartMenue_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem27.Click, ToolStripMenuItem29.Click, ToolStripMenuItem30.Click, ToolStripMenuItem31.Click, ToolStripMenuItem32.Click, ToolStripMenuItem33.Click
+        Dim Art As Integer
+        Select Case True
+            Case sender Is ToolStripMenuItem27 : Art = 0 ' Angebot
+            Case sender Is ToolStripMenuItem29 : Art = 4 ' Auftragsbestätigung
+            Case sender Is ToolStripMenuItem30 : Art = 2 ' Lieferschein
+            Case sender Is ToolStripMenuItem31 : Art = 3 ' Gutschrift
+            Case sender Is ToolStripMenuItem32 : Art = 5 ' Bestellung
+            Case sender Is ToolStripMenuItem33 : Art = 6 ' Reparatur
+        End Select
+        NeuerAuftragFuerKunden(Art)
     End Sub
 
     Private Sub btn_KundeSchnellverkauf_Click(sender As Object, e As EventArgs) Handles btn_KundeSchnellverkauf.Click, ToolStripMenuItem9.Click
-        If GewaehlterKunde() = 0 Then Exit Sub
+        If GewaehlterEintrag(ListView_Kunden) = 0 Then Exit Sub
         NeuerAuftragFuerKunden(1)
         ' btn_schnellverkauf_Click schaltet um; bei sichtbarem Auftrag zeigt es die Schnelltasten.
         SchnellverkaufAktiv = False
@@ -329,7 +304,7 @@ Partial Public Class frm_Hauptform
     ''' Schnellverkauf eine neue Rechnung geöffnet.
     ''' </summary>
     Private Sub btn_KundenInAuftragUebernehmen_Click(sender As Object, e As EventArgs) Handles btn_KundenInAuftragUebernehmen.Click, ToolStripMenuItem8.Click
-        Dim i As Integer = GewaehlterKunde()
+        Dim i As Integer = GewaehlterEintrag(ListView_Kunden)
         If i = 0 Then Exit Sub
         LadeEinzelKundenInfo(Kundenliste(i).Kundennummer)
         If AuftragistOffen = False Then OeffneEinenNeuneAuftrag(1)
@@ -370,7 +345,7 @@ Partial Public Class frm_Hauptform
     End Sub
 
     Private Sub PositionenDruckenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PositionenDruckenToolStripMenuItem.Click
-        Dim i As Integer = GewaehlterKunde()
+        Dim i As Integer = GewaehlterEintrag(ListView_Kunden)
         If i = 0 Then Exit Sub
         DruckeListeA4(ListView_Kundenumsaetze, "Kundenumsätze", Kundenliste(i).Kundennummer & " " & Trim(Kundenliste(i).Firma & " " & Kundenliste(i).Vorname & " " & Kundenliste(i).Nachname))
     End Sub

@@ -34,6 +34,27 @@ Partial Public Class frm_Hauptform
         Next
     End Sub
 
+    ''' <summary>
+    ''' Hides every work area and brings Bereich to the front, with its navigation button Knopf
+    ''' highlighted.
+    ''' </summary>
+    Private Sub ZeigeBereich(ByVal Knopf As Button, ByVal Bereich As Panel)
+        VersteckeAllePanels()
+        Knopf.BackColor = Farbe_ButtonsHell
+        Knopf.ForeColor = Farbe_ButtonTextGruen
+        Bereich.BringToFront()
+        Bereich.Refresh()
+        Bereich.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' The array index kept in the Tag of the list's first selected item, 0 when none is selected.
+    ''' </summary>
+    Private Function GewaehlterEintrag(ByVal Liste As ListView) As Integer
+        If Liste.SelectedItems.Count = 0 Then Return 0
+        Return CInt(Liste.SelectedItems(0).Tag)
+    End Function
+
     Private Sub btn_startseite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_startseite.Click
         ' Startseite (Dashboard) Button
         Me.SuspendLayout()
@@ -157,33 +178,17 @@ Partial Public Class frm_Hauptform
     End Sub
 
     ' Start-Panel 1: neuer Auftrag der jeweiligen Art (Rechnung: btn_neuRechnung_Click)
-    Private Sub btn_neuAngebot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_neuAngebot.Click
-        OeffneEinenNeuneAuftrag(0)
-        ZeigeAuftragInForm()
-    End Sub
-
-    Private Sub btn_neuLieferschein_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_neuLieferschein.Click
-        OeffneEinenNeuneAuftrag(2)
-        ZeigeAuftragInForm()
-    End Sub
-
-    Private Sub btn_neuGutschrift_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_neuGutschrift.Click
-        OeffneEinenNeuneAuftrag(3)
-        ZeigeAuftragInForm()
-    End Sub
-
-    Private Sub btn_neuAuftragsbestaetigung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_neuAuftragsbestaetigung.Click
-        OeffneEinenNeuneAuftrag(4)
-        ZeigeAuftragInForm()
-    End Sub
-
-    Private Sub btn_neuBestellung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_neuBestellung.Click
-        OeffneEinenNeuneAuftrag(5)
-        ZeigeAuftragInForm()
-    End Sub
-
-    Private Sub btn_neuReparatur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_neuReparatur.Click
-        OeffneEinenNeuneAuftrag(6)
+    Private Sub btn_neuBeleg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_neuAngebot.Click, btn_neuLieferschein.Click, btn_neuGutschrift.Click, btn_neuAuftragsbestaetigung.Click, btn_neuBestellung.Click, btn_neuReparatur.Click
+        Dim Art As Integer
+        Select Case True
+            Case sender Is btn_neuAngebot : Art = 0
+            Case sender Is btn_neuLieferschein : Art = 2
+            Case sender Is btn_neuGutschrift : Art = 3
+            Case sender Is btn_neuAuftragsbestaetigung : Art = 4
+            Case sender Is btn_neuBestellung : Art = 5
+            Case sender Is btn_neuReparatur : Art = 6
+        End Select
+        OeffneEinenNeuneAuftrag(Art)
         ZeigeAuftragInForm()
     End Sub
 
