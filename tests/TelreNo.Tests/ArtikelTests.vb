@@ -1,24 +1,6 @@
 ' Artikel: Editor, Liste, Stückliste, Historie und Produktfotos über die Handler des Hauptfensters.
 Public Class ArtikelTests
-
-    Private F As frm_Hauptform
-
-    <OneTimeSetUp>
-    Public Sub Vorbereiten()
-        Testumgebung.StarteDialogWaechter()
-        F = Global.TelreNo.My.MyProject.Forms.frm_Hauptform
-        F.Show()
-    End Sub
-
-    <SetUp>
-    Public Sub JedesMal()
-        Testumgebung.Antwort = DialogResult.Yes
-        Testumgebung.Meldungen.Clear()
-    End Sub
-
-    Private Function NeueNummer() As String
-        Return "H11-" & Guid.NewGuid().ToString("N").Substring(0, 10)
-    End Function
+    Inherits HauptfensterTests
 
     ''' <summary>
     ''' Legt über "neuer Artikel" einen Artikel an und speichert ihn.
@@ -68,7 +50,7 @@ Public Class ArtikelTests
 
     <Test>
     Public Sub Preise_und_Staffeln_werden_gespeichert_und_wieder_geladen()
-        Dim Nummer = NeueNummer()
+        Dim Nummer = Testumgebung.NeueKennung("H11-")
         ' Eine Warengruppe mit 20 % nur für diesen Test, damit die Bruttoanzeige etwas umrechnet.
         Dim AlteAnzahl = MaxWarenGruppenGeladen
         Warengruppen(AlteAnzahl + 1) = New WarengruppenStructure With {.Kuerzel = "H11", .Bezeichnung = "H11 Testgruppe", .MWST = 20}
@@ -127,7 +109,7 @@ Public Class ArtikelTests
 
     <Test>
     Public Sub Vergebene_Artikelnummer_wird_abgelehnt()
-        Dim Nummer = NeueNummer()
+        Dim Nummer = Testumgebung.NeueKennung("H11-")
         LegeArtikelAn(Nummer, "Erster")
         Assert.AreEqual(1, ExistiertDieseArtikelnummerBereits(Nummer))
 
@@ -148,7 +130,7 @@ Public Class ArtikelTests
         Assert.IsEmpty(Testumgebung.Meldungen)
         Assert.AreEqual("Erster, geändert", ArtikelAusDatenbank(Nummer).Bezeichnung)
 
-        Dim NeueNr = NeueNummer()
+        Dim NeueNr = Testumgebung.NeueKennung("H11-")
         WaehleArtikel(Nummer)
         Testumgebung.Klicke(F.btn_ArtikelBearbeiten)
         F.TextBox_NAArtikelnummer.Text = NeueNr
@@ -188,8 +170,8 @@ Public Class ArtikelTests
 
     <Test>
     Public Sub Stueckliste_im_Editor_wird_mit_dem_Artikel_gespeichert_und_montiert()
-        Dim Teil = NeueNummer()
-        Dim Satz = NeueNummer()
+        Dim Teil = Testumgebung.NeueKennung("H11-")
+        Dim Satz = Testumgebung.NeueKennung("H11-")
         LegeArtikelAn(Teil, "Teil 'A'")
         WaehleArtikel(Teil)
         Testumgebung.Klicke(F.btn_ArtikelBearbeiten)
@@ -229,7 +211,7 @@ Public Class ArtikelTests
 
     <Test>
     Public Sub Artikel_kommt_in_den_Auftrag_und_in_die_Historie()
-        Dim Nummer = NeueNummer()
+        Dim Nummer = Testumgebung.NeueKennung("H11-")
         LegeArtikelAn(Nummer, "Historienartikel")
         WaehleArtikel(Nummer)
         ' Ohne Verkäufe ist die Historie leer.
@@ -275,8 +257,8 @@ Public Class ArtikelTests
 
     <Test>
     Public Sub Warengruppenfilter_Suche_Schnellverkauf_und_Loeschen()
-        Dim NrA = NeueNummer()
-        Dim NrB = NeueNummer()
+        Dim NrA = Testumgebung.NeueKennung("H11-")
+        Dim NrB = Testumgebung.NeueKennung("H11-")
         LegeArtikelAn(NrA, "Filterartikel A", "H11FA")
         LegeArtikelAn(NrB, "Filterartikel B", "H11FB")
 
@@ -316,7 +298,7 @@ Public Class ArtikelTests
 
     <Test>
     Public Sub Etikett_wird_ueber_frm_Etikettendruck_gedruckt()
-        Dim Nummer = NeueNummer()
+        Dim Nummer = Testumgebung.NeueKennung("H11-")
         LegeArtikelAn(Nummer, "Etikett " & Nummer)
         WaehleArtikel(Nummer)
         Dim Druckordner = Path.Combine(Path.GetTempPath(), "TelreNo_Druck")
@@ -335,7 +317,7 @@ Public Class ArtikelTests
 
     <Test>
     Public Sub Produktfoto_wird_verkleinert_beschnitten_und_wiederhergestellt()
-        Dim Nummer = NeueNummer()
+        Dim Nummer = Testumgebung.NeueKennung("H11-")
         LegeArtikelAn(Nummer, "Fotoartikel")
         Dim Datei = Path.Combine(Testumgebung.Datenordner, "Produktfotos", Nummer & "_1.jpg")
         Using Bild As New System.Drawing.Bitmap(1200, 600)

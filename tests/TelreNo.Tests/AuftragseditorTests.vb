@@ -1,8 +1,8 @@
 ' Auftragseditor und Schnellverkauf (issue 9): Nummernkreis, Summen mit Rabatt und Steuer,
 ' Abrechnen ins Kassenbuch, Schnellverkauf und die Ablehnung falscher Eingaben.
 Public Class AuftragseditorTests
+    Inherits HauptfensterTests
 
-    Private F As frm_Hauptform
     Private Shared ReadOnly Kennung As String = "H9T" & Now.ToString("HHmmssfff")
     Private ReadOnly Artikel1 As String = Kennung & "A1"   ' 100,00 netto, 20 %, Lagerartikel
     Private ReadOnly Artikel2 As String = Kennung & "A2"   ' 50,00 netto, 10 %
@@ -11,15 +11,6 @@ Public Class AuftragseditorTests
 
     <OneTimeSetUp>
     Public Sub Vorbereiten()
-        Testumgebung.StarteDialogWaechter()
-        F = Global.TelreNo.My.MyProject.Forms.frm_Hauptform
-        F.Show()
-        ' Im Testprozess wirft der erste modale Dialog nach F.Show() in WebBrowser.Refresh (der
-        ' WebBrowser des Hauptfensters hat hier keine Engine); die folgenden Dialoge laufen.
-        Try
-            MessageBox.Show("", "Vorlauf")
-        Catch ex As NullReferenceException
-        End Try
         LegeArtikelAn(Artikel1, "Bohrmaschine " & Kennung, 100, 20, "", 1)
         LegeArtikelAn(Artikel2, "Bohrer " & Kennung, 50, 10, EAN2, 2)
         ReDim AktuellerKunde(1)
@@ -33,12 +24,6 @@ Public Class AuftragseditorTests
     <OneTimeTearDown>
     Public Sub Aufraeumen()
         AuftragistOffen = False
-    End Sub
-
-    <SetUp>
-    Public Sub JedesMal()
-        Testumgebung.Antwort = DialogResult.Yes
-        Testumgebung.Meldungen.Clear()
     End Sub
 
     Private Shared Sub LegeArtikelAn(Nummer As String, Bezeichnung As String, VK As Double, Steuer As Double, EAN As String, Farbe As Integer)
@@ -191,7 +176,7 @@ Public Class AuftragseditorTests
                                                                   t.Result.Response.OutputStream.Write(Daten, 0, Daten.Length)
                                                                   t.Result.Response.Close()
                                                               End Sub)
-        Dim Einstellungen = Global.TelreNo.My.MySettings.Default
+        Dim Einstellungen = Testumgebung.Einstellungen
         Dim FensterVorher = Application.OpenForms.Cast(Of Form).ToList()
         Einstellungen.EFSTA_Aktiv = True : Einstellungen.EFSTA_IP = "127.0.0.1" : Einstellungen.EFSTA_Kassennummer = "K9" : Einstellungen.UseInternPDFViewer = True
         Try

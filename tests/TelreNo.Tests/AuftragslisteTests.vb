@@ -1,9 +1,8 @@
 ' Auftragsliste, Belegansicht und Ausgabe (issue 8): Filter, Weiterführen in eine andere Belegart,
 ' Status, Mailversand mit PDF-Anlage. Eigene Aufträge mit der Kennung dieses Laufs.
 Public Class AuftragslisteTests
+    Inherits HauptfensterTests
 
-    Private F As frm_Hauptform
-    Private Browserplatz As Control
     Private Shared ReadOnly Kennung As String = "H8T" & Now.ToString("HHmmssfff")
     Private ReadOnly A As String = Kennung & "A"   ' Rechnung 2019, offen
     Private ReadOnly B As String = Kennung & "B"   ' Lieferschein 2019, archiviert
@@ -12,13 +11,6 @@ Public Class AuftragslisteTests
 
     <OneTimeSetUp>
     Public Sub Vorbereiten()
-        Testumgebung.StarteDialogWaechter()
-        F = Global.TelreNo.My.MyProject.Forms.frm_Hauptform
-        F.Show()
-        ' Mono: ein Meldungsfenster sperrt das hier nicht modal gezeigte Hauptfenster, und der
-        ' WebBrowser ohne Browser-Engine wirft dabei aus Refresh. Für diese Tests ist er abgehängt.
-        Browserplatz = F.WebBrowser_Shop.Parent
-        Browserplatz.Controls.Remove(F.WebBrowser_Shop)
         LegeAuftragAn(A, 1, #3/15/2019#, 0)
         LegeAuftragAn(B, 2, #4/20/2019#, 1)
         LegeAuftragAn(C, 1, Now, 0)
@@ -28,34 +20,31 @@ Public Class AuftragslisteTests
     <SetUp>
     Public Sub OhneOffenenAuftrag()
         AuftragistOffen = False
-        Testumgebung.Antwort = DialogResult.Yes
     End Sub
 
     <OneTimeTearDown>
     Public Sub Aufraeumen()
-        Browserplatz.Controls.Add(F.WebBrowser_Shop)
         AuftragistOffen = False
         ZeigeNurOffeneAuftraege = True
     End Sub
 
     ' Ein Auftrag mit zwei Positionen (netto 30, brutto 36), gespeichert wie vom Auftragseditor.
     Private Shared Sub LegeAuftragAn(Nummer As String, Art As Integer, Datum As Date, aktiv As Integer)
-        ReDim AktuellerAuftrag(1)
-        ReDim AuftragsPositionen(MaxAuftragsPosAnzeige)
-        With AktuellerAuftrag(1)
+        Dim Auftrag As New AuftragsStructure
+        With Auftrag
             .Auftragsnummer = Nummer : .Art = Art : .aktiv = aktiv : .steuerbar = 1
             .Auftragsdatum = Datum : .Lieferdatum = Datum : .Faelligkeitsdatum = Datum : .Zahldatum = Datum
             .Firma = "Firma " & Nummer : .Nachname = "Muster" : .Strasse = "Hauptstraße 1" : .PostLeitZahl = "1010" : .Ort = "Wien" : .Land = "Österreich"
             .Email = "kunde@example.test" : .Nettobetrag = 30 : .Bruttobetrag = 36
         End With
+        Dim Positionen(1) As AuftragPosStructure
         For p As Integer = 1 To 2
-            With AuftragsPositionen(p)
+            With Positionen(p - 1)
                 .Auftragsnummer = Nummer : .dbPosition = p : .Artikelnummer = "ART" & p : .Artikelbezeichnung = "Schraube " & p
                 .Menge = p : .Einheit = "Stk" : .Preis = 10 : .Normalpreis = 10 : .Steuer = 20
             End With
         Next
-        AuftragIstNeu = True
-        SpeichereAuftragUndPositionen(Nummer)
+        Testumgebung.SpeichereAuftrag(Auftrag, Positionen)
     End Sub
 
     Private Function Nummern() As List(Of String)
@@ -170,10 +159,9 @@ Public Class AuftragslisteTests
 
     <Test>
     Public Sub Mailen_SendetBelegAlsPDFAnlageMitKundePositionenUndSumme()
-        Dim Port As Integer
-        Dim Empfang = StarteSmtpGegenstelle(Port)
+        Dim Gegenstelle As New SmtpGegenstelle
         Dim Vorher As EmailKontenStruct = EmailKonten(0)
-        EmailKonten(0) = New EmailKontenStruct With {.Kontoname = "H8", .EmailAdresse = "buero@example.test", .smtpServer = "127.0.0.1", .smtpPort = Port}
+        EmailKonten(0) = New EmailKontenStruct With {.Kontoname = "H8", .EmailAdresse = "buero@example.test", .smtpServer = "127.0.0.1", .smtpPort = Gegenstelle.Port}
         Try
             WaehleAus(A)
             F.MenueAuftragMailen.PerformClick()
@@ -189,40 +177,11 @@ Public Class AuftragslisteTests
             StringAssert.Contains(Teil, Inhalt)
         Next
 
-        Assert.IsTrue(Empfang.Wait(10000), "keine Mail angekommen")
+        Assert.IsTrue(Gegenstelle.Empfang.Wait(10000), "keine Mail angekommen")
         Assert.AreEqual("Email erfolgreich gesendet.", GlobalEmailError)
-        StringAssert.Contains("kunde@example.test", Empfang.Result)
-        StringAssert.Contains("Rechnung_" & A & ".pdf", Empfang.Result)
-        StringAssert.Contains("Content-Disposition: attachment", Empfang.Result)
+        StringAssert.Contains("kunde@example.test", Gegenstelle.Empfang.Result)
+        StringAssert.Contains("Rechnung_" & A & ".pdf", Gegenstelle.Empfang.Result)
+        StringAssert.Contains("Content-Disposition: attachment", Gegenstelle.Empfang.Result)
     End Sub
-
-    ' Kleinste SMTP-Gegenstelle auf 127.0.0.1: nimmt eine Mail an und liefert ihre Kopfzeilen und ihren Text.
-    Private Shared Function StarteSmtpGegenstelle(ByRef Port As Integer) As System.Threading.Tasks.Task(Of String)
-        Dim Lauscher As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
-        Lauscher.Start()
-        Port = CType(Lauscher.LocalEndpoint, System.Net.IPEndPoint).Port
-        Return System.Threading.Tasks.Task.Run(Function()
-                                                   Dim Daten As New System.Text.StringBuilder
-                                                   Using Verbindung = Lauscher.AcceptTcpClient(), Strom = Verbindung.GetStream(), Leser As New StreamReader(Strom), Schreiber As New StreamWriter(Strom) With {.NewLine = vbCrLf, .AutoFlush = True}
-                                                       Schreiber.WriteLine("220 localhost")
-                                                       Do
-                                                           Dim Zeile As String = Leser.ReadLine()
-                                                           If Zeile Is Nothing OrElse Zeile.ToUpper.StartsWith("QUIT") Then Exit Do
-                                                           If Zeile.ToUpper.StartsWith("DATA") Then
-                                                               Schreiber.WriteLine("354 weiter")
-                                                               Zeile = Leser.ReadLine()
-                                                               Do While Zeile IsNot Nothing AndAlso Zeile <> "."
-                                                                   Daten.AppendLine(Zeile)
-                                                                   Zeile = Leser.ReadLine()
-                                                               Loop
-                                                           End If
-                                                           Schreiber.WriteLine("250 OK")
-                                                       Loop
-                                                       Schreiber.WriteLine("221 Ende")
-                                                   End Using
-                                                   Lauscher.Stop()
-                                                   Return Daten.ToString()
-                                               End Function)
-    End Function
 
 End Class

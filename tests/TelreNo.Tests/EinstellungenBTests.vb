@@ -19,7 +19,7 @@ Public Class EinstellungenBTests
     Public Sub Schliessen()
         StoppeRegister()
         E.Close()
-        Global.TelreNo.My.MySettings.Default.EFSTA_Aktiv = False
+        Testumgebung.Einstellungen.EFSTA_Aktiv = False
         Directory.Delete(Ordner, True)
     End Sub
 
@@ -27,9 +27,9 @@ Public Class EinstellungenBTests
     Public Sub JedesMal()
         Testumgebung.Antwort = DialogResult.Yes
         Testumgebung.Meldungen.Clear()
-        Global.TelreNo.My.MySettings.Default.EFSTA_IP = "127.0.0.1"
-        Global.TelreNo.My.MySettings.Default.EFSTA_Kassennummer = "H16"
-        Global.TelreNo.My.MySettings.Default.UseInternPDFViewer = False
+        Testumgebung.Einstellungen.EFSTA_IP = "127.0.0.1"
+        Testumgebung.Einstellungen.EFSTA_Kassennummer = "H16"
+        Testumgebung.Einstellungen.UseInternPDFViewer = False
     End Sub
 
     Private Function RegisterAntwortet() As Boolean
@@ -61,6 +61,22 @@ Public Class EinstellungenBTests
         Register = Nothing
     End Sub
 
+    ' Wie unter Application.Run laufen ProgressChanged und RunWorkerCompleted auf dem Fensterthread; ohne
+    ' diesen Kontext liefen sie auf dem Threadpool und zeichneten dort Fenster (Heap-Fehler unter Mono).
+    Private Class Fensterkontext
+        Inherits SynchronizationContext
+
+        Private ReadOnly Fenster As Control
+
+        Public Sub New(Fenster As Control)
+            Me.Fenster = Fenster
+        End Sub
+
+        Public Overrides Sub Post(d As SendOrPostCallback, state As Object)
+            Fenster.BeginInvoke(d, state)
+        End Sub
+    End Class
+
     Private Function SchreibeCSV(Zeilen As String()) As String
         Dim Datei As String = Path.Combine(Ordner, Guid.NewGuid().ToString("N") & ".csv")
         File.WriteAllLines(Datei, Zeilen, System.Text.Encoding.UTF8)
@@ -69,15 +85,21 @@ Public Class EinstellungenBTests
 
     <Test>
     Public Sub Datensicherung_SchreibtZipDesDatenordnersOhnePdfOrdner()
-        Global.TelreNo.My.MySettings.Default.DatensicherungsPfad = Ordner
+        Testumgebung.Einstellungen.DatensicherungsPfad = Ordner
         File.WriteAllText(Path.Combine(TelreNo_DatenOrdner, "pdf", "H16_nicht_sichern.pdf"), "x")
-        Testumgebung.Klicke(E.btn_Datensicherung)
-        Dim Uhr = Stopwatch.StartNew()
-        Do While BGW_Datensicherung.IsBusy And Uhr.Elapsed.TotalSeconds < 60
+        Dim Kontext = SynchronizationContext.Current
+        SynchronizationContext.SetSynchronizationContext(New Fensterkontext(E))
+        Try
+            Testumgebung.Klicke(E.btn_Datensicherung)
+            Dim Uhr = Stopwatch.StartNew()
+            Do While BGW_Datensicherung.IsBusy And Uhr.Elapsed.TotalSeconds < 60
+                Application.DoEvents()
+                Thread.Sleep(50)
+            Loop
             Application.DoEvents()
-            Thread.Sleep(50)
-        Loop
-        Application.DoEvents()
+        Finally
+            SynchronizationContext.SetSynchronizationContext(Kontext)
+        End Try
         Dim Zip As String = Path.Combine(Ordner, "ERP2_Sicherung_" & Environment.MachineName & "_" & Now.ToShortDateString & ".zip")
         Assert.IsTrue(File.Exists(Zip), DatenSicherungsMeldungen)
         Using Archiv = System.IO.Compression.ZipFile.OpenRead(Zip)
@@ -91,7 +113,7 @@ Public Class EinstellungenBTests
 
     <Test>
     Public Sub Datensicherung_OhneSicherungspfad_StartetNicht()
-        Global.TelreNo.My.MySettings.Default.DatensicherungsPfad = Path.Combine(Ordner, "fehlt")
+        Testumgebung.Einstellungen.DatensicherungsPfad = Path.Combine(Ordner, "fehlt")
         Testumgebung.Klicke(E.btn_Datensicherung)
         Assert.IsFalse(BGW_Datensicherung.IsBusy)
         CollectionAssert.Contains(Testumgebung.Meldungen, "Sicherungspfad fehlt")
@@ -184,14 +206,14 @@ Public Class EinstellungenBTests
             E.ComboBox_EtikettenArtikelFuerVorschau.Text = "Etikett " & Kennung
             E.CheckBox_Etikettenbrutto.Checked = False
             Testumgebung.Klicke(E.CheckBox_Etikettenbrutto)
-            Assert.IsTrue(Global.TelreNo.My.MySettings.Default.EtikettenBrutto)
+            Assert.IsTrue(Testumgebung.Einstellungen.EtikettenBrutto)
             Assert.AreSame(E.Panel_Etikettendrucker, VPEReport.Parent)
             VPEReport.WriteDoc(Pdf)
             StringAssert.Contains("(15,00)", File.ReadAllText(Pdf, System.Text.Encoding.GetEncoding(28591)))
             StringAssert.Contains(Kennung, File.ReadAllText(Pdf, System.Text.Encoding.GetEncoding(28591)))
 
             Testumgebung.Klicke(E.CheckBox_Etikettenbrutto)
-            Assert.IsFalse(Global.TelreNo.My.MySettings.Default.EtikettenBrutto)
+            Assert.IsFalse(Testumgebung.Einstellungen.EtikettenBrutto)
             VPEReport.WriteDoc(Pdf)
             StringAssert.Contains("(12,50)", File.ReadAllText(Pdf, System.Text.Encoding.GetEncoding(28591)))
         Finally
@@ -202,21 +224,21 @@ Public Class EinstellungenBTests
 
     <Test>
     Public Sub Fiscaleinstellungen_NeuesFensterZeigtSieUndUeberschreibtSieNicht()
-        Global.TelreNo.My.MySettings.Default.EFSTA_Kassennummer = "H16X"
-        Global.TelreNo.My.MySettings.Default.EFSTA_Aktiv = True
+        Testumgebung.Einstellungen.EFSTA_Kassennummer = "H16X"
+        Testumgebung.Einstellungen.EFSTA_Aktiv = True
         Try
             E.Close()
             E = Global.TelreNo.My.MyProject.Forms.frm_Einstellungen
             E.Show()
-            Assert.AreEqual("H16X", Global.TelreNo.My.MySettings.Default.EFSTA_Kassennummer)
+            Assert.AreEqual("H16X", Testumgebung.Einstellungen.EFSTA_Kassennummer)
             Assert.AreEqual("H16X", E.TextBox_Kassennummer.Text)
             Assert.AreEqual("127.0.0.1", E.TextBox_EFSTA_IP.Text)
             Assert.IsTrue(E.CheckBox_EFSTAverwenden.Checked)
             Assert.IsTrue(E.btn_statetest.Enabled)
             E.TextBox_Kassennummer.Text = "H16Y"
-            Assert.AreEqual("H16Y", Global.TelreNo.My.MySettings.Default.EFSTA_Kassennummer)
+            Assert.AreEqual("H16Y", Testumgebung.Einstellungen.EFSTA_Kassennummer)
         Finally
-            Global.TelreNo.My.MySettings.Default.EFSTA_Aktiv = False
+            Testumgebung.Einstellungen.EFSTA_Aktiv = False
         End Try
     End Sub
 
@@ -233,7 +255,7 @@ Public Class EinstellungenBTests
     <Test>
     Public Sub Nullbeleg_LandetInFiscalDB_PdfMitCode_AusgabefensterZeigtGesendetesUndEmpfangenes()
         StarteRegister()
-        Global.TelreNo.My.MySettings.Default.EFSTA_StatusFensterAnzeigen = True
+        Testumgebung.Einstellungen.EFSTA_StatusFensterAnzeigen = True
         Dim Pdf As String = Path.Combine(TelreNo_DatenOrdner, "pdf", "Barbeleg_Nullbeleg ()_" & Now.ToShortDateString & ".pdf")
         If File.Exists(Pdf) Then File.Delete(Pdf)
         Dim Nummer As Long = GetEFSTADatenbankNeuenEintrag()
@@ -249,7 +271,7 @@ Public Class EinstellungenBTests
             ' Nachdruck per Doppelklick auf den Beleg
             Testumgebung.Klicke(E.btn_Fiscalmodul)
             E.ListView_Fiscalbelege.Items(0).Selected = True
-            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(E.ListView_Fiscalbelege, {EventArgs.Empty})
+            Testumgebung.DoppelKlicke(E.ListView_Fiscalbelege)
             Dim Nachdruck As String = Path.Combine(TelreNo_DatenOrdner, "pdf", "Barbeleg_Nachdruck Nullbeleg-" & Nummer.ToString & "_" & Now.ToShortDateString & ".pdf")
             Assert.IsTrue(File.Exists(Nachdruck), Nachdruck)
             StringAssert.Contains("(_R1-AT0_H16_Nullbeleg-" & Nummer.ToString, File.ReadAllText(Nachdruck, System.Text.Encoding.GetEncoding(28591)))
@@ -265,7 +287,7 @@ Public Class EinstellungenBTests
             StringAssert.Contains("TN='Nullbeleg-" & Nummer.ToString & "'", Global.TelreNo.My.MyProject.Forms.frm_EFSTA_Ausgabefenster.RichTextBox1.Text)
             StringAssert.Contains("RECEIVE:", Global.TelreNo.My.MyProject.Forms.frm_EFSTA_Ausgabefenster.RichTextBox1.Text)
         Finally
-            Global.TelreNo.My.MySettings.Default.EFSTA_StatusFensterAnzeigen = False
+            Testumgebung.Einstellungen.EFSTA_StatusFensterAnzeigen = False
             Global.TelreNo.My.MyProject.Forms.frm_EFSTA_Ausgabefenster.Close()
         End Try
     End Sub

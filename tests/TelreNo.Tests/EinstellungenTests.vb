@@ -89,9 +89,9 @@ Public Class EinstellungenTests
         Waehle(E.ListView_Benutzer, 1, Angemeldet)
         E.checkbox_UserNameImmerAngemeldet.Checked = False
         Testumgebung.Klicke(E.checkbox_UserNameImmerAngemeldet)
-        Assert.AreEqual(Angemeldet, Global.TelreNo.My.MySettings.Default.LokalerStandardUser)
+        Assert.AreEqual(Angemeldet, Testumgebung.Einstellungen.LokalerStandardUser)
         Testumgebung.Klicke(E.checkbox_UserNameImmerAngemeldet)
-        Assert.AreEqual("", Global.TelreNo.My.MySettings.Default.LokalerStandardUser)
+        Assert.AreEqual("", Testumgebung.Einstellungen.LokalerStandardUser)
 
         Testumgebung.Klicke(E.btn_LoescheUserName)
         CollectionAssert.Contains(Testumgebung.Meldungen, "Benutzer löschen")
@@ -190,11 +190,7 @@ Public Class EinstellungenTests
         Dim Vorher As Long = NummerInDatenbank("Rechnung")
         Dim Prefix As String = Nummernkreise.First(Function(n) n.Bezeichnung = "Rechnung").Prefix
         Dim Vorhanden As Long = 900000 + New Random().Next(90000)
-        ReDim AktuellerAuftrag(1)
-        ReDim AuftragsPositionen(MaxAuftragsPosAnzeige)
-        AktuellerAuftrag(1) = New AuftragsStructure With {.Auftragsnummer = Prefix & Vorhanden.ToString, .Art = 1, .Auftragsdatum = Now, .Zahldatum = Now, .Faelligkeitsdatum = Now, .Lieferdatum = Now, .Kundennummer = "H15", .Firma = "H15"}
-        AuftragIstNeu = True
-        SpeichereAuftragUndPositionen(Prefix & Vorhanden.ToString)
+        Testumgebung.SpeichereAuftrag(New AuftragsStructure With {.Auftragsnummer = Prefix & Vorhanden.ToString, .Art = 1, .Auftragsdatum = Now, .Zahldatum = Now, .Faelligkeitsdatum = Now, .Lieferdatum = Now, .Kundennummer = "H15", .Firma = "H15"})
         ReDim AktuellerAuftrag(1)
 
         Waehle(E.ListView_Nummernkreise, 1, "Rechnung")
@@ -223,30 +219,30 @@ Public Class EinstellungenTests
             E.TextBox_SNTeil3.Text = "78"
             Testumgebung.Klicke(E.btn_LizenzAktivieren)
             CollectionAssert.Contains(Testumgebung.Meldungen, "Seriennummer unvollständig")
-            Assert.AreEqual("", Global.TelreNo.My.MySettings.Default.Programmseriennummer)
+            Assert.AreEqual("", Testumgebung.Einstellungen.Programmseriennummer)
 
             ' Prüfsumme: 12345678 Mod 12345 = 678
             E.TextBox_SNTeil2.Text = "12345678"
             Testumgebung.Klicke(E.btn_LizenzAktivieren)
-            Assert.AreEqual("12345-12345678-78", Global.TelreNo.My.MySettings.Default.Programmseriennummer)
+            Assert.AreEqual("12345-12345678-78", Testumgebung.Einstellungen.Programmseriennummer)
 
             Testumgebung.Meldungen.Clear()
             Assert.IsTrue(PruefeDongle())
             CollectionAssert.Contains(Testumgebung.Meldungen, "USB Lizenzmodul nicht gefunden!")
 
             E.TextBox_MandantAktivierungscode.Text = "12345-PSSN"
-            GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(E.TextBox_MandantAktivierungscode, {New KeyEventArgs(Keys.Enter)})
+            Testumgebung.TasteLos(E.TextBox_MandantAktivierungscode, Keys.Enter)
             CollectionAssert.Contains(Testumgebung.Meldungen, "Aktivierungscode ungültig")
             Assert.IsFalse(E.Panel_Mandant.Enabled)
             Assert.IsFalse(E.btn_Mandantenanwenden.Enabled)
         Finally
-            Global.TelreNo.My.MySettings.Default.Programmseriennummer = ""
+            Testumgebung.Einstellungen.Programmseriennummer = ""
         End Try
     End Sub
 
     <Test>
     Public Sub Einstellungen_WerdenVonIhrenSteuerelementenGeschrieben()
-        Dim S = Global.TelreNo.My.MySettings.Default
+        Dim S = Testumgebung.Einstellungen
         Dim Proforma As Boolean = S.Proforma
         Try
             Testumgebung.Klicke(E.CheckBox_SAKundenAnzeigen)
@@ -298,8 +294,8 @@ Public Class EinstellungenTests
         Fenster.Show()
         Fenster.TextBox_OSURL.Text = "http://127.0.0.1/h15shop"
         Fenster.Close()
-        Global.TelreNo.My.MySettings.Default.Reload()
-        Assert.AreEqual("http://127.0.0.1/h15shop", Global.TelreNo.My.MySettings.Default.OSURL)
+        Testumgebung.Einstellungen.Reload()
+        Assert.AreEqual("http://127.0.0.1/h15shop", Testumgebung.Einstellungen.OSURL)
     End Sub
 
 End Class

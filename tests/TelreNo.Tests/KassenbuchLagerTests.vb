@@ -1,28 +1,6 @@
 ' Kassenbuch, Firmenübersicht, Berichte, Lager und Onlineshop über die Handler des Hauptfensters.
 Public Class KassenbuchLagerTests
-
-    Private F As frm_Hauptform
-
-    <OneTimeSetUp>
-    Public Sub Vorbereiten()
-        Testumgebung.StarteDialogWaechter()
-        F = Global.TelreNo.My.MyProject.Forms.frm_Hauptform
-        F.Show()
-    End Sub
-
-    <SetUp>
-    Public Sub JedesMal()
-        Testumgebung.Antwort = DialogResult.Yes
-        Testumgebung.Meldungen.Clear()
-    End Sub
-
-    Private Function NeueNummer() As String
-        Return "H14-" & Guid.NewGuid().ToString("N").Substring(0, 10)
-    End Function
-
-    Private Sub DoppelKlicke(Steuerelement As Control)
-        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Steuerelement, {EventArgs.Empty})
-    End Sub
+    Inherits HauptfensterTests
 
     Private Sub Buche(Ausgang As Boolean, Summe As String, Zusatz As String)
         Testumgebung.Klicke(If(Ausgang, F.btn_KB_Ausgang, F.btn_KB_Eingang))
@@ -37,13 +15,8 @@ Public Class KassenbuchLagerTests
     End Function
 
     Private Sub SpeichereAuftrag(Nummer As String, Art As Integer, Datum As Date, Netto As Double, Erloes As Double, Optional Position As AuftragPosStructure = Nothing, Optional Aktiv As Integer = 0)
-        ReDim AktuellerAuftrag(1)
-        ReDim AuftragsPositionen(MaxAuftragsPosAnzeige)
-        AktuellerAuftrag(1) = New AuftragsStructure With {.Auftragsnummer = Nummer, .Art = Art, .Auftragsdatum = Datum, .Zahldatum = Datum, .Faelligkeitsdatum = Datum, .Lieferdatum = Datum,
-            .Nettobetrag = Netto, .Bruttobetrag = Netto * 1.2, .Erloes = Erloes, .Kundennummer = "K" & Nummer.Substring(0, 14), .Firma = "Firma " & Nummer, .steuerbar = 1, .aktiv = Aktiv}
-        AuftragsPositionen(1) = Position
-        AuftragIstNeu = True
-        SpeichereAuftragUndPositionen(Nummer)
+        Testumgebung.SpeichereAuftrag(New AuftragsStructure With {.Auftragsnummer = Nummer, .Art = Art, .Auftragsdatum = Datum, .Zahldatum = Datum, .Faelligkeitsdatum = Datum, .Lieferdatum = Datum,
+            .Nettobetrag = Netto, .Bruttobetrag = Netto * 1.2, .Erloes = Erloes, .Kundennummer = "K" & Nummer.Substring(0, 14), .Firma = "Firma " & Nummer, .steuerbar = 1, .aktiv = Aktiv}, Position)
         ReDim AktuellerAuftrag(1)
         ReDim AuftragsPositionen(MaxAuftragsPosAnzeige)
     End Sub
@@ -64,7 +37,7 @@ Public Class KassenbuchLagerTests
     Public Sub Kassenbuch_Eingang_und_Ausgang_fuehren_den_Saldo_fort()
         Testumgebung.Klicke(F.btn_kassenbuch)
         Testumgebung.Klicke(F.btn_KB_reset)
-        Dim Zusatz = NeueNummer()
+        Dim Zusatz = Testumgebung.NeueKennung("H14-")
         Dim Vorher = LeseLetztesKassenbuchsaldo()
 
         Buche(False, "120,50", Zusatz)
@@ -86,7 +59,7 @@ Public Class KassenbuchLagerTests
     Public Sub Kassenbuch_Tag_Monat_Jahr_zeigen_die_Buchungen_ihres_Zeitraums()
         Testumgebung.Klicke(F.btn_kassenbuch)
         Testumgebung.Klicke(F.btn_KB_reset)
-        Dim Zusatz = NeueNummer()
+        Dim Zusatz = Testumgebung.NeueKennung("H14-")
         Buche(False, "5", Zusatz)
 
         Testumgebung.Klicke(F.RadioButton_KB_Tag)
@@ -116,7 +89,7 @@ Public Class KassenbuchLagerTests
 
     <Test>
     Public Sub Firmenuebersicht_und_Monatsbericht_summieren_die_Rechnungen_eines_Monats()
-        Dim Nummer = NeueNummer()
+        Dim Nummer = Testumgebung.NeueKennung("H14-")
         SpeichereAuftrag(Nummer & "a", 1, New Date(1987, 3, 5), 100, 40)
         ' Die zweite ist bezahlt (aktiv = 1) und zählt ebenso, auch im Bericht.
         SpeichereAuftrag(Nummer & "b", 1, New Date(1987, 3, 20), 50, 10, Aktiv:=1)
@@ -155,12 +128,12 @@ Public Class KassenbuchLagerTests
 
     <Test>
     Public Sub Lagerzugang_zur_Bestellung_erhoeht_den_Bestand_und_archiviert_die_erledigte_Bestellung()
-        Dim Artikel = NeueNummer()
+        Dim Artikel = Testumgebung.NeueKennung("H14-")
         Dim Bestellung = "BE-" & Artikel
         SpeichereArtikel(Artikel, 0, 0, 5)
         SpeichereAuftrag(Bestellung, 5, Now, 20, 0, New AuftragPosStructure With {.Artikelnummer = Artikel, .Artikelbezeichnung = "Artikel " & Artikel, .Menge = 10, .Einkaufspreis = 2})
         Dim Fenster = Application.OpenForms.Cast(Of Form).ToList()
-        Global.TelreNo.My.MySettings.Default.UseInternPDFViewer = True
+        Testumgebung.Einstellungen.UseInternPDFViewer = True
         Try
             Testumgebung.Klicke(F.btn_lager)
             Testumgebung.Klicke(F.btn_Lagerzugang)
@@ -171,7 +144,7 @@ Public Class KassenbuchLagerTests
                 Assert.IsFalse(F.ListView_LagerzugangPositionen.Enabled)
                 F.TextBox_LagerzugangLieferscheinnummer.Text = "LS" & Lieferung & "-" & Artikel
                 F.ListView_LagerzugangPositionen.Items(0).Selected = True
-                DoppelKlicke(F.ListView_LagerzugangPositionen)
+                Testumgebung.DoppelKlicke(F.ListView_LagerzugangPositionen)
                 ' Vorgeschlagen wird die offene Menge.
                 Assert.AreEqual(Offen, F.TextBox_LagerZugangMenge.Text)
                 F.TextBox_LagerZugangMenge.Text = Lieferung
@@ -180,7 +153,7 @@ Public Class KassenbuchLagerTests
                 Testumgebung.Klicke(F.btn_LagerZubuchen)
             Next
         Finally
-            Global.TelreNo.My.MySettings.Default.UseInternPDFViewer = False
+            Testumgebung.Einstellungen.UseInternPDFViewer = False
             For Each Vorschau In Application.OpenForms.Cast(Of Form).Except(Fenster).ToList()
                 Vorschau.Close()
             Next
@@ -227,7 +200,7 @@ Public Class KassenbuchLagerTests
 
     <Test>
     Public Sub Bestellvorschlag_fuellt_bis_zum_Mindestbestand_mindestens_die_Bestellmenge()
-        Dim Nummer = NeueNummer()
+        Dim Nummer = Testumgebung.NeueKennung("H14-")
         For Each Artikel In {New With {.Nr = "A", .Bestand = 3.0, .Bestellmenge = 0.0}, New With {.Nr = "B", .Bestand = 3.0, .Bestellmenge = 12.0}, New With {.Nr = "C", .Bestand = 20.0, .Bestellmenge = 12.0}}
             SpeichereArtikel(Nummer & Artikel.Nr, 0, 0, Artikel.Bestand)
             AktuellerArtikel(1).Mindestbestand = 10
@@ -243,7 +216,7 @@ Public Class KassenbuchLagerTests
 
     <Test>
     Public Sub Zubuchen_ohne_erfasste_Menge_bucht_nichts()
-        Dim Artikel = NeueNummer()
+        Dim Artikel = Testumgebung.NeueKennung("H14-")
         Dim Bestellung = "BE-" & Artikel
         SpeichereArtikel(Artikel, 0, 0, 5)
         SpeichereAuftrag(Bestellung, 5, Now, 20, 0, New AuftragPosStructure With {.Artikelnummer = Artikel, .Artikelbezeichnung = "Artikel " & Artikel, .Menge = 10})
@@ -261,7 +234,7 @@ Public Class KassenbuchLagerTests
 
     <Test>
     Public Sub CSV_Export_schreibt_nur_freigegebene_Webartikel()
-        Dim Nummer = NeueNummer()
+        Dim Nummer = Testumgebung.NeueKennung("H14-")
         SpeichereArtikel(Nummer & "W", 1, 0)
         SpeichereArtikel(Nummer & "N", 0, 0)
         SpeichereArtikel(Nummer & "G", 1, 1)
@@ -270,7 +243,7 @@ Public Class KassenbuchLagerTests
         Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Desktop)
         Try
             For Each Anbieter In {1, 2}
-                Global.TelreNo.My.MySettings.Default.Onlineshop_Anbieter = Anbieter
+                Testumgebung.Einstellungen.Onlineshop_Anbieter = Anbieter
                 Testumgebung.Klicke(F.btn_OSDBUpload)
                 Dim Datei = Path.Combine(Desktop, If(Anbieter = 1, "TelreNo_WIX_Artikelexport.csv", "TelreNo_WooCommerce_Artikelexport.csv"))
                 Dim Zeilen = File.ReadAllLines(Datei).Where(Function(z) z.Contains(Nummer)).ToList()
@@ -280,18 +253,18 @@ Public Class KassenbuchLagerTests
             Next
         Finally
             Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Nothing)
-            Global.TelreNo.My.MySettings.Default.Onlineshop_Anbieter = 0
+            Testumgebung.Einstellungen.Onlineshop_Anbieter = 0
         End Try
         Assert.AreEqual({"Gespeichert", "Gespeichert"}, Testumgebung.Meldungen.ToArray())
     End Sub
 
     <Test>
     Public Sub Shopartikelupload_ohne_FTP_Server_meldet_den_Fehler()
-        Dim Nummer = NeueNummer()
+        Dim Nummer = Testumgebung.NeueKennung("H14-")
         SpeichereArtikel(Nummer & "W", 1, 0)
         SpeichereArtikel(Nummer & "N", 0, 0)
-        Global.TelreNo.My.MySettings.Default.Onlineshop_Anbieter = 0
-        Global.TelreNo.My.MySettings.Default.OSFTPServer = "127.0.0.1:1"
+        Testumgebung.Einstellungen.Onlineshop_Anbieter = 0
+        Testumgebung.Einstellungen.OSFTPServer = "127.0.0.1:1"
         Try
             Testumgebung.Klicke(F.btn_OSDBUpload)
             Dim Ende = Now.AddSeconds(10)
@@ -300,7 +273,7 @@ Public Class KassenbuchLagerTests
                 Thread.Sleep(20)
             End While
         Finally
-            Global.TelreNo.My.MySettings.Default.OSFTPServer = ""
+            Testumgebung.Einstellungen.OSFTPServer = ""
         End Try
         Assert.AreEqual("Upload abgebrochen", F.lbl_UploadFortschritt.Text)
         CollectionAssert.Contains(Testumgebung.Meldungen, "Upload fehlgeschlagen")

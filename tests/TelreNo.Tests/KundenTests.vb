@@ -6,70 +6,15 @@ Public Class KundenTests
         Testumgebung.StarteDialogWaechter()
     End Sub
 
-    Private Shared ReadOnly Property Einstellungen As Global.TelreNo.My.MySettings
-        Get
-            Return Global.TelreNo.My.MySettings.Default
-        End Get
-    End Property
-
-    Private Shared Function Hauptform() As frm_Hauptform
-        Dim F = Global.TelreNo.My.MyProject.Forms.frm_Hauptform
-        If Not F.Visible Then F.Show()
-        Return F
-    End Function
-
-    Private Shared Sub SpeichereKunden(Nummer As String, Firma As String, Optional Lieferant As Integer = 0, Optional Freifeld1 As String = "")
-        ReDim AktuellerKunde(1)
-        AktuellerKunde(1).Kundennummer = Nummer
-        AktuellerKunde(1).Firma = Firma
-        AktuellerKunde(1).IstLieferant = Lieferant
-        AktuellerKunde(1).Freifeld1 = Freifeld1
-        SpeichereAktuellenKunden(Nummer)
-    End Sub
-
     ' Zeigt die Kundenliste mit dem Suchtext und markiert den ersten Eintrag.
     Private Shared Function ZeigeUndMarkiere(Suchtext As String) As frm_Hauptform
-        Dim F = Hauptform()
+        Dim F = Testumgebung.Hauptfenster()
         Testumgebung.Klicke(F.btn_Kunden)
         F.txt_Suche.Text = Suchtext
         Testumgebung.Klicke(F.btn_KundensucheAktualisieren)
         If F.ListView_Kunden.Items.Count > 0 Then F.ListView_Kunden.Items(0).Selected = True
         Return F
     End Function
-
-    ' Unter Mono wirft ein WebBrowser ohne Engine, wenn ein Meldungsfenster das Hauptfenster sperrt;
-    ' er ist für die Dauer der Aktion aus dem Fenster genommen (wie in ArtikelTests).
-    Private Shared Sub OhneBrowser(F As frm_Hauptform, Aktion As Action)
-        Dim Browser = F.WebBrowser_Shop
-        Dim Eltern = Browser.Parent
-        Eltern.Controls.Remove(Browser)
-        Try
-            Aktion()
-        Finally
-            Eltern.Controls.Add(Browser)
-        End Try
-    End Sub
-
-    ' Mono gibt den Knöpfen des Meldungsfensters kein DialogResult: "Ja" wird über den Text gedrückt.
-    Private Shared Sub AntworteJa()
-        Dim Uhr As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler Uhr.Tick, Sub()
-                                 For Each Fenster As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                     If Fenster.Modal AndAlso Fenster.GetType().Name = "MessageBoxForm" Then
-                                         Dim Knopf = Fenster.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "Yes" Or b.Text = "Ja")
-                                         If Knopf IsNot Nothing Then
-                                             Uhr.Stop()
-                                             Knopf.PerformClick()
-                                         End If
-                                     End If
-                                 Next
-                             End Sub
-        Uhr.Start()
-    End Sub
-
-    Private Shared Sub TasteLos(Feld As Control)
-        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Feld, {New KeyEventArgs(Keys.D0)})
-    End Sub
 
     ' Jedes Feld mit einem eigenen Wert; Texte mit Hochkomma, wo die Speicherung es maskiert.
     Private Shared Function KundeMitAllenFeldern(Nummer As String) As KundenStructure
@@ -116,20 +61,15 @@ Public Class KundenTests
     End Sub
 
     <Test>
-    Public Sub Speichern_UndLaden_BehaeltJedesFeld()
-        Dim Kunde = KundeMitAllenFeldern("H10-ALLE")
-        AktuellerKunde(1) = Kunde
-        SpeichereAktuellenKunden("H10-ALLE")
-        ReDim AktuellerKunde(1)
-        LadeEinzelKundenInfo("H10-ALLE")
-        VergleicheAlleFelder(Kunde, AktuellerKunde(1))
-    End Sub
-
-    <Test>
-    Public Sub Editor_BearbeitenUndSpeichern_BehaeltJedesFeld()
+    Public Sub Speichern_UndLaden_AuchUeberDenEditor_BehaeltJedesFeld()
         Dim Kunde = KundeMitAllenFeldern("H10-EDITOR")
         AktuellerKunde(1) = Kunde
         SpeichereAktuellenKunden("H10-EDITOR")
+        ReDim AktuellerKunde(1)
+        LadeEinzelKundenInfo("H10-EDITOR")
+        VergleicheAlleFelder(Kunde, AktuellerKunde(1))
+
+        ' Bearbeiten und Speichern im Editor ändert kein Feld.
         Dim F = ZeigeUndMarkiere("H10-EDITOR")
         Testumgebung.Klicke(F.btn_Kundebearbeiten)
         Assert.IsTrue(F.Panel_NeuerKunde.Visible)
@@ -143,41 +83,41 @@ Public Class KundenTests
 
     <Test>
     Public Sub NeuerKunde_BekommtDieNaechsteEigeneNummer()
-        Dim F = Hauptform()
-        Dim Aktiv = Einstellungen.EigeneKundennummernAktiv
-        Dim Start = Einstellungen.EigeneKundennummer
+        Dim F = Testumgebung.Hauptfenster()
+        Dim Aktiv = Testumgebung.Einstellungen.EigeneKundennummernAktiv
+        Dim Start = Testumgebung.Einstellungen.EigeneKundennummer
         Try
-            Einstellungen.EigeneKundennummernAktiv = True
-            Einstellungen.EigeneKundennummer = 9900000000000
+            Testumgebung.Einstellungen.EigeneKundennummernAktiv = True
+            Testumgebung.Einstellungen.EigeneKundennummer = 9900000000000
             Testumgebung.Klicke(F.btn_kundeneu)
             Assert.AreEqual("9900000000000", F.textbox_NK_Kundennummer.Text)
             Testumgebung.Klicke(F.btn_KundeAbbrechen)
             ' Textnummern zählen nicht, die höchste Zahl ab dem Start schon.
-            SpeichereKunden("9900000000004", "Hoch")
-            SpeichereKunden("H10-TEXT", "Text")
+            Testumgebung.SpeichereKunden("9900000000004", "Hoch")
+            Testumgebung.SpeichereKunden("H10-TEXT", "Text")
             Testumgebung.Klicke(F.btn_kundeneu)
             Assert.AreEqual("9900000000005", F.textbox_NK_Kundennummer.Text)
             Testumgebung.Klicke(F.btn_KundeAbbrechen)
             ' Ohne eigene Nummern: Zeitstempel yyMMddHHmmss.
-            Einstellungen.EigeneKundennummernAktiv = False
+            Testumgebung.Einstellungen.EigeneKundennummernAktiv = False
             Testumgebung.Klicke(F.btn_kundeneu)
             StringAssert.IsMatch("^\d{12}$", F.textbox_NK_Kundennummer.Text)
             Testumgebung.Klicke(F.btn_KundeAbbrechen)
         Finally
-            Einstellungen.EigeneKundennummernAktiv = Aktiv
-            Einstellungen.EigeneKundennummer = Start
+            Testumgebung.Einstellungen.EigeneKundennummernAktiv = Aktiv
+            Testumgebung.Einstellungen.EigeneKundennummer = Start
         End Try
     End Sub
 
     <Test>
     Public Sub VergebeneNummer_WirdAbgelehnt_EigeneUndUmbenennenNicht()
-        SpeichereKunden("H10-DOPPELT", "Erster")
-        Dim F = Hauptform()
+        Testumgebung.SpeichereKunden("H10-DOPPELT", "Erster")
+        Dim F = Testumgebung.Hauptfenster()
         Testumgebung.Klicke(F.btn_kundeneu)
         F.textbox_NK_Kundennummer.Text = "H10-DOPPELT"
         F.TextBox_NKFirmaR.Text = "Zweiter"
         Testumgebung.Meldungen.Clear()
-        OhneBrowser(F, Sub() Testumgebung.Klicke(F.btn_KundeSpeichern))
+        Testumgebung.Klicke(F.btn_KundeSpeichern)
         CollectionAssert.Contains(Testumgebung.Meldungen, "Kundennummer vergeben")
         Assert.IsTrue(F.Panel_NeuerKunde.Visible)
         Testumgebung.Klicke(F.btn_KundeAbbrechen)
@@ -204,10 +144,15 @@ Public Class KundenTests
     End Sub
 
     <Test>
-    Public Sub NurLieferanten_FiltertDieListe()
-        SpeichereKunden("H10-LIEF", "Lieferant", 1, "h10filter")
-        SpeichereKunden("H10-KUNDE", "Kunde", 0, "h10filter")
-        Dim F = ZeigeUndMarkiere("h10filter")
+    Public Sub Suche_FindetNamenMitHochkomma_NurLieferantenFiltertDieListe()
+        Testumgebung.SpeichereKunden("H10-HOCH", "H10 d'Artagnan")
+        Dim F = ZeigeUndMarkiere("d'Artagnan")
+        Assert.AreEqual(1, F.ListView_Kunden.Items.Count)
+        Assert.AreEqual("H10-HOCH", F.ListView_Kunden.Items(0).Text)
+
+        Testumgebung.SpeichereKunden("H10-LIEF", "Lieferant", 1, "h10filter")
+        Testumgebung.SpeichereKunden("H10-KUNDE", "Kunde", 0, "h10filter")
+        ZeigeUndMarkiere("h10filter")
         F.CheckBox_nurLieferanten.Checked = False
         Testumgebung.Klicke(F.CheckBox_nurLieferanten)
         Assert.IsTrue(F.CheckBox_nurLieferanten.Checked)
@@ -218,28 +163,20 @@ Public Class KundenTests
     End Sub
 
     <Test>
-    Public Sub Suche_FindetNamenMitHochkomma()
-        SpeichereKunden("H10-HOCH", "H10 d'Artagnan")
-        Dim F = ZeigeUndMarkiere("d'Artagnan")
-        Assert.AreEqual(1, F.ListView_Kunden.Items.Count)
-        Assert.AreEqual("H10-HOCH", F.ListView_Kunden.Items(0).Text)
-    End Sub
-
-    <Test>
     Public Sub Postleitzahl_SetztOrt_OrtsanfangZeigtAuswahl()
-        Dim F = Hauptform()
+        Dim F = Testumgebung.Hauptfenster()
         Testumgebung.Klicke(F.btn_kundeneu)
         F.TextBox_NKPLZR.Text = "8010"
-        TasteLos(F.TextBox_NKPLZR)
+        Testumgebung.TasteLos(F.TextBox_NKPLZR, Keys.D0)
         Assert.AreEqual("Graz", F.TextBox_NKOrtR.Text)
         Assert.AreEqual("Österreich", F.TextBox_NKLandR.Text)
         ' Unbekannte Postleitzahl: der Ort bleibt.
         F.TextBox_NKPLZR.Text = "9999"
-        TasteLos(F.TextBox_NKPLZR)
+        Testumgebung.TasteLos(F.TextBox_NKPLZR, Keys.D0)
         Assert.AreEqual("Graz", F.TextBox_NKOrtR.Text)
 
         F.TextBox_NKOrtL.Text = "Frank"
-        TasteLos(F.TextBox_NKOrtL)
+        Testumgebung.TasteLos(F.TextBox_NKOrtL, Keys.D0)
         Assert.IsTrue(F.ListBox_PLZOrt.Visible)
         Assert.AreEqual(1, F.ListBox_PLZOrt.Items.Count)
         F.ListBox_PLZOrt.SelectedIndex = 0
@@ -252,7 +189,7 @@ Public Class KundenTests
 
     <Test>
     Public Sub Lieferanschrift_KopierenUndLoeschen()
-        Dim F = Hauptform()
+        Dim F = Testumgebung.Hauptfenster()
         Testumgebung.Klicke(F.btn_kundeneu)
         F.TextBox_NKFirmaR.Text = "Kopie GmbH"
         F.TextBox_NKStrasseR.Text = "Gasse 2"
@@ -269,12 +206,12 @@ Public Class KundenTests
 
     <Test>
     Public Sub UID_PruefenZeigtErgebnis_UebernehmenNurGueltige()
-        Dim F = Hauptform()
-        Dim Vorher = {Einstellungen.UID_TID, Einstellungen.UID_Benutzer, Einstellungen.UID_Pin}
+        Dim F = Testumgebung.Hauptfenster()
+        Dim Vorher = {Testumgebung.Einstellungen.UID_TID, Testumgebung.Einstellungen.UID_Benutzer, Testumgebung.Einstellungen.UID_Pin}
         Try
-            Einstellungen.UID_TID = "h10tid"
-            Einstellungen.UID_Benutzer = "h10"
-            Einstellungen.UID_Pin = "h10pin"
+            Testumgebung.Einstellungen.UID_TID = "h10tid"
+            Testumgebung.Einstellungen.UID_Benutzer = "h10"
+            Testumgebung.Einstellungen.UID_Pin = "h10pin"
             Testumgebung.Klicke(F.btn_kundeneu)
             F.TextBox_NK_UID.Text = "ATU 1234 5678"
             Testumgebung.Klicke(F.btn_NK_UIDPruefenUndHinzufuegen)
@@ -287,15 +224,15 @@ Public Class KundenTests
             Assert.AreEqual("ATU13585627", AktuellerKunde(1).UID)
             Testumgebung.Klicke(F.btn_KundeAbbrechen)
         Finally
-            Einstellungen.UID_TID = Vorher(0)
-            Einstellungen.UID_Benutzer = Vorher(1)
-            Einstellungen.UID_Pin = Vorher(2)
+            Testumgebung.Einstellungen.UID_TID = Vorher(0)
+            Testumgebung.Einstellungen.UID_Benutzer = Vorher(1)
+            Testumgebung.Einstellungen.UID_Pin = Vorher(2)
         End Try
     End Sub
 
     <Test>
     Public Sub NeueRechnung_TraegtDenKundenEin_UndErscheintInDenUmsaetzen()
-        SpeichereKunden("H10-BELEG", "Beleg GmbH")
+        Testumgebung.SpeichereKunden("H10-BELEG", "Beleg GmbH")
         Dim F = ZeigeUndMarkiere("H10-BELEG")
         F.ToolStripMenuItem28.PerformClick()
         Assert.IsTrue(F.Panel_NeuerAuftrag.Visible)
@@ -313,15 +250,15 @@ Public Class KundenTests
 
     <Test>
     Public Sub Loeschen_NurNachJa()
-        SpeichereKunden("H10-WEG", "Weg")
+        Testumgebung.SpeichereKunden("H10-WEG", "Weg")
         Dim F = ZeigeUndMarkiere("H10-WEG")
         Try
             Testumgebung.Antwort = DialogResult.No
-            OhneBrowser(F, Sub() Testumgebung.Klicke(F.btn_kundeloeschen))
+            Testumgebung.Klicke(F.btn_kundeloeschen)
             Assert.AreEqual(1, ExistiertDieseKundennummerBereits("H10-WEG"))
-            AntworteJa()
+            Testumgebung.Antwort = DialogResult.Yes
             F.ListView_Kunden.Items(0).Selected = True
-            OhneBrowser(F, Sub() Testumgebung.Klicke(F.btn_kundeloeschen))
+            Testumgebung.Klicke(F.btn_kundeloeschen)
             Assert.AreEqual(0, ExistiertDieseKundennummerBereits("H10-WEG"))
         Finally
             Testumgebung.Antwort = DialogResult.Yes
@@ -330,16 +267,16 @@ Public Class KundenTests
 
     <Test>
     Public Sub Trenner_SchaltetDieGrosseUmsatzvorschau()
-        Dim F = Hauptform()
+        Dim F = Testumgebung.Hauptfenster()
         Testumgebung.Klicke(F.btn_Kunden)
-        Dim Vorher As Boolean = Einstellungen.KundenDividerStatus
+        Dim Vorher As Boolean = Testumgebung.Einstellungen.KundenDividerStatus
         Testumgebung.Klicke(F.Lbl_KundenDivider)
-        Assert.AreEqual(Not Vorher, Einstellungen.KundenDividerStatus)
+        Assert.AreEqual(Not Vorher, Testumgebung.Einstellungen.KundenDividerStatus)
         Assert.AreEqual(If(Vorher, 99, 399), F.Panel_rundumKundenUmsatzVorschau.Height)
         ' Die Anschrift steht neben der Umsatzvorschau, auch wenn die Artikelliste danach ausgelegt wird.
         Assert.AreEqual(F.Panel_rundumKundenUmsatzVorschau.Top, F.Panel_AdresseVomKunden.Top)
         Testumgebung.Klicke(F.Lbl_KundenDivider)
-        Assert.AreEqual(Vorher, Einstellungen.KundenDividerStatus)
+        Assert.AreEqual(Vorher, Testumgebung.Einstellungen.KundenDividerStatus)
     End Sub
 
 End Class

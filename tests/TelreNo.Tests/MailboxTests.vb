@@ -1,85 +1,6 @@
 ' Mailbox: Senden über NeueEmailSenden, Ordner, Löschen, Archiv und Papierkorb über die Handler des Hauptfensters.
 Public Class MailboxTests
-
-    Private F As frm_Hauptform
-
-    <OneTimeSetUp>
-    Public Sub Vorbereiten()
-        Testumgebung.StarteDialogWaechter()
-        F = Global.TelreNo.My.MyProject.Forms.frm_Hauptform
-        F.Show()
-        ' Unter Mono wirft ein WebBrowser ohne Engine, wenn ein Meldungsfenster das Hauptfenster sperrt.
-        Browser = F.WebBrowser_Shop
-        BrowserEltern = Browser.Parent
-        BrowserEltern.Controls.Remove(Browser)
-    End Sub
-
-    Private Browser As Control
-    Private BrowserEltern As Control
-
-    <OneTimeTearDown>
-    Public Sub Aufraeumen()
-        BrowserEltern.Controls.Add(Browser)
-    End Sub
-
-    <SetUp>
-    Public Sub JedesMal()
-        Testumgebung.Antwort = DialogResult.Yes
-        Testumgebung.Meldungen.Clear()
-    End Sub
-
-    ' Mono gibt den Knöpfen des Meldungsfensters kein DialogResult: "Ja" wird über den Text gedrückt
-    ' (nur für die nächste Meldung der folgenden zwei Sekunden).
-    Private Shared Sub AntworteJa()
-        Dim Uhr As New System.Windows.Forms.Timer With {.Interval = 50}
-        Dim Ende As Date = Now.AddSeconds(2)
-        AddHandler Uhr.Tick, Sub()
-                                 If Now > Ende Then Uhr.Stop()
-                                 For Each Fenster As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                     If Fenster.Modal AndAlso Fenster.GetType().Name = "MessageBoxForm" Then
-                                         Dim Knopf = Fenster.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "Yes" Or b.Text = "Ja")
-                                         If Knopf IsNot Nothing Then
-                                             Uhr.Stop()
-                                             Knopf.PerformClick()
-                                         End If
-                                     End If
-                                 Next
-                             End Sub
-        Uhr.Start()
-    End Sub
-
-    Private Function NeueKennung() As String
-        Return "H12-" & Guid.NewGuid().ToString("N").Substring(0, 10)
-    End Function
-
-    ' Kleinste SMTP-Gegenstelle auf 127.0.0.1: nimmt eine Mail an und liefert ihre Kopfzeilen und ihren Text.
-    Private Shared Function StarteSmtpGegenstelle(ByRef Port As Integer) As System.Threading.Tasks.Task(Of String)
-        Dim Lauscher As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
-        Lauscher.Start()
-        Port = CType(Lauscher.LocalEndpoint, System.Net.IPEndPoint).Port
-        Return System.Threading.Tasks.Task.Run(Function()
-                                                   Dim Daten As New System.Text.StringBuilder
-                                                   Using Verbindung = Lauscher.AcceptTcpClient(), Strom = Verbindung.GetStream(), Leser As New StreamReader(Strom), Schreiber As New StreamWriter(Strom) With {.NewLine = vbCrLf, .AutoFlush = True}
-                                                       Schreiber.WriteLine("220 localhost")
-                                                       Do
-                                                           Dim Zeile As String = Leser.ReadLine()
-                                                           If Zeile Is Nothing OrElse Zeile.ToUpper.StartsWith("QUIT") Then Exit Do
-                                                           If Zeile.ToUpper.StartsWith("DATA") Then
-                                                               Schreiber.WriteLine("354 weiter")
-                                                               Zeile = Leser.ReadLine()
-                                                               Do While Zeile IsNot Nothing AndAlso Zeile <> "."
-                                                                   Daten.AppendLine(Zeile)
-                                                                   Zeile = Leser.ReadLine()
-                                                               Loop
-                                                           End If
-                                                           Schreiber.WriteLine("250 OK")
-                                                       Loop
-                                                       Schreiber.WriteLine("221 Ende")
-                                                   End Using
-                                                   Lauscher.Stop()
-                                                   Return Daten.ToString()
-                                               End Function)
-    End Function
+    Inherits HauptfensterTests
 
     ' Öffnet das Verfassen mit einem eigenen Konto (Konto 0 auf den Port) und füllt die Felder.
     Private Sub Verfasse(Port As Integer, An As String, Betreff As String, Optional Anlage As String = "")
@@ -106,7 +27,7 @@ Public Class MailboxTests
     Private Function LegeEmailAn(Betreff As String) As String
         LadeAlleEmailsOhneBody("")
         Dim i As Integer = MaxEmailsGeladen + 1
-        Emails(i) = New mdl_Email.EmailMessageStructure With {.UniqueID = NeueKennung(), .AbsenderAdresse = "kunde@example.test", .AbsenderName = "Kunde", .Empfaenger = "absender@example.test", .CC = "", .BCC = "", .Betreff = Betreff, .Inhalt = "<p>Hallo</p>", .Attachements = 1, .ErhaltenAm = Now, .MailOrdner = "Posteingang", .VerknuepfterAuftrag = "", .VerknuepfterKunde = ""}
+        Emails(i) = New mdl_Email.EmailMessageStructure With {.UniqueID = Testumgebung.NeueKennung("H12-"), .AbsenderAdresse = "kunde@example.test", .AbsenderName = "Kunde", .Empfaenger = "absender@example.test", .CC = "", .BCC = "", .Betreff = Betreff, .Inhalt = "<p>Hallo</p>", .Attachements = 1, .ErhaltenAm = Now, .MailOrdner = "Posteingang", .VerknuepfterAuftrag = "", .VerknuepfterKunde = ""}
         SchreibeNeueEmailKomplett(i)
         File.WriteAllText(Path.Combine(Testumgebung.Datenordner, "MailAttachements", Emails(i).UniqueID & "_liste.txt"), "x")
         Return Emails(i).UniqueID
@@ -114,25 +35,24 @@ Public Class MailboxTests
 
     <Test>
     Public Sub Senden_MitAnlage_KommtAnUndLiegtInGesendete()
-        Dim Betreff As String = NeueKennung()
+        Dim Betreff As String = Testumgebung.NeueKennung("H12-")
         Dim Anlage As String = Path.Combine(Path.GetTempPath(), Betreff & "_anlage.txt")
         File.WriteAllText(Anlage, "Inhalt der Anlage")
-        Dim Port As Integer
-        Dim Empfang = StarteSmtpGegenstelle(Port)
+        Dim Gegenstelle As New SmtpGegenstelle
         Dim Vorher As EmailKontenStruct = EmailKonten(0)
         Try
-            Verfasse(Port, "kunde@example.test", Betreff, Anlage)
+            Verfasse(Gegenstelle.Port, "kunde@example.test", Betreff, Anlage)
             Testumgebung.Klicke(F.btn_Emailsenden)
         Finally
             EmailKonten(0) = Vorher
         End Try
 
-        Assert.IsTrue(Empfang.Wait(10000), "keine Mail angekommen")
+        Assert.IsTrue(Gegenstelle.Empfang.Wait(10000), "keine Mail angekommen")
         Assert.AreEqual("Email erfolgreich gesendet.", GlobalEmailError)
-        StringAssert.Contains("Subject: " & Betreff, Empfang.Result)
-        StringAssert.Contains("kunde@example.test", Empfang.Result)
-        StringAssert.Contains(Betreff & "_anlage.txt", Empfang.Result)
-        StringAssert.Contains("Content-Disposition: attachment", Empfang.Result)
+        StringAssert.Contains("Subject: " & Betreff, Gegenstelle.Empfang.Result)
+        StringAssert.Contains("kunde@example.test", Gegenstelle.Empfang.Result)
+        StringAssert.Contains(Betreff & "_anlage.txt", Gegenstelle.Empfang.Result)
+        StringAssert.Contains("Content-Disposition: attachment", Gegenstelle.Empfang.Result)
 
         ' Gesendete zeigt die Mail mit ihrer Anlage, das Verfassen ist zu.
         Assert.IsFalse(F.Panel_Emailversand.Visible)
@@ -147,7 +67,7 @@ Public Class MailboxTests
 
     <Test>
     Public Sub Senden_OhneEmpfaengerOderOhneServer_BleibtOffenUndSpeichertNichts()
-        Dim Betreff As String = NeueKennung()
+        Dim Betreff As String = Testumgebung.NeueKennung("H12-")
         Dim Vorher As EmailKontenStruct = EmailKonten(0)
         Dim Lauscher As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
         Lauscher.Start()
@@ -169,7 +89,6 @@ Public Class MailboxTests
         Finally
             EmailKonten(0) = Vorher
         End Try
-        AntworteJa()
         Testumgebung.Klicke(F.btn_Emailverwerfen)
         Assert.IsFalse(F.Panel_Emailversand.Visible)
         LadeAlleEmailsOhneBody(Betreff)
@@ -178,8 +97,8 @@ Public Class MailboxTests
 
     <Test>
     Public Sub Ordner_LoeschenArchivUndPapierkorb()
-        Dim A As String = NeueKennung()
-        Dim B As String = NeueKennung()
+        Dim A As String = Testumgebung.NeueKennung("H12-")
+        Dim B As String = Testumgebung.NeueKennung("H12-")
         Dim IdA As String = LegeEmailAn(A)
         Dim IdB As String = LegeEmailAn(B)
         Dim AnlageA As String = Path.Combine(Testumgebung.Datenordner, "MailAttachements", IdA & "_liste.txt")
@@ -211,7 +130,6 @@ Public Class MailboxTests
         Assert.IsFalse(ZeilenMit(A)(0).Font.Bold, "gelesen")
 
         ' Leeren löscht Inhalt und Anhänge.
-        AntworteJa()
         Testumgebung.Klicke(F.btn_Papierkorbleeren)
         Assert.AreEqual(0, ZeilenMit(A).Count, "Papierkorb geleert")
         Assert.IsFalse(File.Exists(AnlageA), "Anhang gelöscht")
@@ -224,7 +142,6 @@ Public Class MailboxTests
         Testumgebung.Klicke(F.btn_EmailLoeschen)
         Ordner(F.btn_PFPapierkorb)
         ZeilenMit(B)(0).Selected = True
-        AntworteJa()
         Testumgebung.Klicke(F.btn_EmailLoeschen)
         LadeAlleEmailsOhneBody("")
         Assert.IsFalse(Emails.Take(MaxEmailsGeladen + 1).Any(Function(m) m.UniqueID = IdB))
@@ -232,7 +149,7 @@ Public Class MailboxTests
 
     <Test>
     Public Sub AntwortenWeiterleitenUndVorlage()
-        Dim A As String = NeueKennung()
+        Dim A As String = Testumgebung.NeueKennung("H12-")
         LegeEmailAn(A)
         Testumgebung.Klicke(F.btn_mailbox)
         Ordner(F.btn_PFPosteingang)
@@ -260,11 +177,9 @@ Public Class MailboxTests
         Testumgebung.Klicke(F.btn_NeueEmailverfassen)
         Assert.AreEqual("Betreff " & A, F.textbox_NeuEmailBetreff.Text)
         StringAssert.StartsWith("Vorlagentext " & A, F.RichTextBox_NeueEmail.Text)
-        AntworteJa()
         Testumgebung.Klicke(F.btn_EmailVorlageLoeschen)
         LadeEmailVorlagen()
         Assert.IsFalse(EmailVorlagen.Any(Function(v) v.Bezeichnung = A))
-        AntworteJa()
         Testumgebung.Klicke(F.btn_Emailverwerfen)
     End Sub
 

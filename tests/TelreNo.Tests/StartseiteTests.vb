@@ -6,29 +6,11 @@ Public Class StartseiteTests
         Testumgebung.StarteDialogWaechter()
     End Sub
 
-    Private Shared ReadOnly Property Einstellungen As Global.TelreNo.My.MySettings
-        Get
-            Return Global.TelreNo.My.MySettings.Default
-        End Get
-    End Property
-
     Private Shared Function Startseite() As frm_Hauptform
-        Dim F = Global.TelreNo.My.MyProject.Forms.frm_Hauptform
-        If Not F.Visible Then F.Show()
+        Dim F = Testumgebung.Hauptfenster()
         Testumgebung.Klicke(F.btn_startseite)
         Return F
     End Function
-
-    Private Shared Sub Enter(Feld As Control)
-        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Feld, {New KeyEventArgs(Keys.Enter)})
-    End Sub
-
-    Private Shared Sub SpeichereKunden(Nummer As String, Nachname As String)
-        ReDim AktuellerKunde(1)
-        AktuellerKunde(1).Kundennummer = Nummer
-        AktuellerKunde(1).Nachname = Nachname
-        SpeichereAktuellenKunden(Nummer)
-    End Sub
 
     Private Shared Sub SpeichereArtikel(Nummer As String, Bezeichnung As String)
         ReDim AktuellerArtikel(1)
@@ -39,23 +21,31 @@ Public Class StartseiteTests
 
     ' Eine offene Rechnung mit Netto- und Erlösbetrag, gespeichert wie aus dem Auftragseditor.
     Private Shared Sub SpeichereRechnung(Nummer As String, Nachname As String, Netto As Double, Erloes As Double)
-        ReDim AktuellerAuftrag(1)
-        ReDim AuftragsPositionen(MaxAuftragsPosAnzeige)
-        With AktuellerAuftrag(1)
-            .Auftragsnummer = Nummer
-            .Art = 1
-            .Nachname = Nachname
-            .Auftragsdatum = Now
-            .Zahldatum = Now
-            .Faelligkeitsdatum = Now
-            .Lieferdatum = Now
-            .Nettobetrag = Netto
-            .Bruttobetrag = Netto * 1.2
-            .Erloes = Erloes
-            .aktiv = 0
-        End With
-        AuftragIstNeu = True
-        SpeichereAuftragUndPositionen(Nummer)
+        Testumgebung.SpeichereAuftrag(New AuftragsStructure With {.Auftragsnummer = Nummer, .Art = 1, .Nachname = Nachname, .Auftragsdatum = Now, .Zahldatum = Now, .Faelligkeitsdatum = Now, .Lieferdatum = Now,
+            .Nettobetrag = Netto, .Bruttobetrag = Netto * 1.2, .Erloes = Erloes, .aktiv = 0})
+    End Sub
+
+    ' Sucht nur in den gewählten Bereichen; liefert die alten Bereiche für SucheBeenden.
+    Private Shared Function SetzeSuchbereiche(Auftraege As Boolean, Kunden As Boolean, Artikel As Boolean) As Boolean()
+        Dim E = Testumgebung.Einstellungen
+        Dim Alt = {E.SucheAuftraege, E.SucheKunden, E.SucheArtikel, E.SucheMailbox, E.SucheWiedervorlagen}
+        E.SucheAuftraege = Auftraege
+        E.SucheKunden = Kunden
+        E.SucheArtikel = Artikel
+        E.SucheMailbox = False
+        E.SucheWiedervorlagen = False
+        Return Alt
+    End Function
+
+    Private Shared Sub SucheBeenden(Alt As Boolean())
+        ' Eine stehende Suche filterte auch die Listen anderer Tests (GlobalSuchString).
+        Testumgebung.Klicke(Global.TelreNo.My.MyProject.Forms.frm_Hauptform.PictureBox4)
+        Dim E = Testumgebung.Einstellungen
+        E.SucheAuftraege = Alt(0)
+        E.SucheKunden = Alt(1)
+        E.SucheArtikel = Alt(2)
+        E.SucheMailbox = Alt(3)
+        E.SucheWiedervorlagen = Alt(4)
     End Sub
 
     Private Shared Function Spalten(Liste As ListView) As List(Of String)
@@ -68,15 +58,10 @@ Public Class StartseiteTests
 
     <Test>
     Public Sub Volltextsuche_FindetNamenInAuftraegenKundenUndArtikeln()
-        Dim Alt = {Einstellungen.SucheAuftraege, Einstellungen.SucheKunden, Einstellungen.SucheArtikel, Einstellungen.SucheMailbox, Einstellungen.SucheWiedervorlagen}
+        Dim Alt = SetzeSuchbereiche(True, True, True)
         Try
-            Einstellungen.SucheAuftraege = True
-            Einstellungen.SucheKunden = True
-            Einstellungen.SucheArtikel = True
-            Einstellungen.SucheMailbox = False
-            Einstellungen.SucheWiedervorlagen = False
-            SpeichereKunden("S7-K1", "Zwirbelhuber")
-            SpeichereKunden("S7-K2", "Andersmann")
+            Testumgebung.SpeichereKunden("S7-K1", Nachname:="Zwirbelhuber")
+            Testumgebung.SpeichereKunden("S7-K2", Nachname:="Andersmann")
             SpeichereArtikel("S7-A1", "Zwirbelhuber-Ventil")
             SpeichereRechnung("S7-RE1", "Zwirbelhuber", 10, 4)
 
@@ -85,7 +70,7 @@ Public Class StartseiteTests
             F.ComboBox_AuftragsTyp.Text = "alle Aufträge"
             F.CheckBox_nurLieferanten.Checked = False
             F.txt_Suche.Text = "zwirbelhuber"
-            Enter(F.txt_Suche)
+            Testumgebung.TasteLos(F.txt_Suche, Keys.Enter)
 
             Assert.AreEqual("zwirbelhuber", GlobalSuchString)
             CollectionAssert.AreEqual({"S7-RE1"}, Nummern(F.listview_Auftraege))
@@ -96,40 +81,29 @@ Public Class StartseiteTests
             Assert.IsTrue(F.Panel_Auftrag.Visible)
             Assert.IsFalse(F.Panel1.Visible)
         Finally
-            ' Eine stehende Suche filterte auch die Listen anderer Tests (GlobalSuchString).
-            Testumgebung.Klicke(Global.TelreNo.My.MyProject.Forms.frm_Hauptform.PictureBox4)
-            Einstellungen.SucheAuftraege = Alt(0)
-            Einstellungen.SucheKunden = Alt(1)
-            Einstellungen.SucheArtikel = Alt(2)
-            Einstellungen.SucheMailbox = Alt(3)
-            Einstellungen.SucheWiedervorlagen = Alt(4)
+            SucheBeenden(Alt)
         End Try
     End Sub
 
     <Test>
     Public Sub Volltextsuche_NurGewaehlteBereicheAbDreiZeichenUndZuruecksetzen()
-        Dim Alt = {Einstellungen.SucheAuftraege, Einstellungen.SucheKunden, Einstellungen.SucheArtikel, Einstellungen.SucheMailbox, Einstellungen.SucheWiedervorlagen}
+        Dim Alt = SetzeSuchbereiche(False, True, False)
         Try
-            Einstellungen.SucheAuftraege = False
-            Einstellungen.SucheKunden = True
-            Einstellungen.SucheArtikel = False
-            Einstellungen.SucheMailbox = False
-            Einstellungen.SucheWiedervorlagen = False
-            SpeichereKunden("S7-K3", "Quendlinger")
-            SpeichereKunden("S7-K4", "Mosbichler")
+            Testumgebung.SpeichereKunden("S7-K3", Nachname:="Quendlinger")
+            Testumgebung.SpeichereKunden("S7-K4", Nachname:="Mosbichler")
             SpeichereArtikel("S7-A3", "Quendlinger-Schraube")
 
             Dim F = Startseite()
             F.CheckBox_nurLieferanten.Checked = False
             F.txt_Suche.Text = "Quendlinger"
-            Enter(F.txt_Suche)
+            Testumgebung.TasteLos(F.txt_Suche, Keys.Enter)
             CollectionAssert.AreEqual({"S7-K3"}, Nummern(F.ListView_Kunden))
             ' Artikel sind nicht gewählt: ihre Liste bleibt ohne den Treffer.
             CollectionAssert.DoesNotContain(Nummern(F.ListView_Artikel), "S7-A3")
 
             ' Unter drei Zeichen sucht ENTER nicht.
             F.txt_Suche.Text = "Mo"
-            Enter(F.txt_Suche)
+            Testumgebung.TasteLos(F.txt_Suche, Keys.Enter)
             Assert.AreEqual("Quendlinger", GlobalSuchString)
             CollectionAssert.AreEqual({"S7-K3"}, Nummern(F.ListView_Kunden))
 
@@ -139,26 +113,20 @@ Public Class StartseiteTests
             StringAssert.StartsWith("Volltextsuche", F.txt_Suche.Text)
             CollectionAssert.IsSubsetOf({"S7-K3", "S7-K4"}, Nummern(F.ListView_Kunden))
         Finally
-            ' Eine stehende Suche filterte auch die Listen anderer Tests (GlobalSuchString).
-            Testumgebung.Klicke(Global.TelreNo.My.MyProject.Forms.frm_Hauptform.PictureBox4)
-            Einstellungen.SucheAuftraege = Alt(0)
-            Einstellungen.SucheKunden = Alt(1)
-            Einstellungen.SucheArtikel = Alt(2)
-            Einstellungen.SucheMailbox = Alt(3)
-            Einstellungen.SucheWiedervorlagen = Alt(4)
+            SucheBeenden(Alt)
         End Try
     End Sub
 
     <Test>
     Public Sub Volltextsuche_OhneTrefferZeigtExterneListen()
-        Dim AltListe = Einstellungen.CSVListe1
+        Dim AltListe = Testumgebung.Einstellungen.CSVListe1
         Dim Liste = Path.Combine(Testumgebung.Datenordner, "S7_extern.csv")
         File.WriteAllLines(Liste, {"Nummer;Name", "4711;Plattenwerk Kranzlgruber", "4712;Sonstwer"})
         Try
-            Einstellungen.CSVListe1 = Liste
+            Testumgebung.Einstellungen.CSVListe1 = Liste
             Dim F = Startseite()
             F.txt_Suche.Text = "Kranzlgruber"
-            Enter(F.txt_Suche)
+            Testumgebung.TasteLos(F.txt_Suche, Keys.Enter)
             Assert.IsTrue(F.Panel_ExterneSuche.Visible)
             Assert.AreEqual(1, F.ListView_ExterneSuche.Items.Count)
             Assert.AreEqual("4711", F.ListView_ExterneSuche.Items(0).SubItems(1).Text)
@@ -168,7 +136,7 @@ Public Class StartseiteTests
             Assert.IsTrue(F.Panel1.Visible)
         Finally
             Testumgebung.Klicke(Global.TelreNo.My.MyProject.Forms.frm_Hauptform.PictureBox4)
-            Einstellungen.CSVListe1 = AltListe
+            Testumgebung.Einstellungen.CSVListe1 = AltListe
         End Try
     End Sub
 
@@ -177,10 +145,10 @@ Public Class StartseiteTests
         Dim AltBenutzer = AktuellerBenutzer
         Dim F = Startseite()
         Try
-            Einstellungen.Praesentationsmodus = False
+            Testumgebung.Einstellungen.Praesentationsmodus = False
             F.CheckBox_Präsentationsmodus.Checked = False
             Testumgebung.Klicke(F.CheckBox_Präsentationsmodus)
-            Assert.IsTrue(Einstellungen.Praesentationsmodus)
+            Assert.IsTrue(Testumgebung.Einstellungen.Praesentationsmodus)
             Assert.IsFalse(F.Panel5.Visible)
             CollectionAssert.DoesNotContain(Spalten(F.listview_Auftraege), "Erlös")
             CollectionAssert.DoesNotContain(Spalten(F.ListView_Kunden), "Umsatz")
@@ -190,16 +158,16 @@ Public Class StartseiteTests
             AktuellerBenutzer = Enumerable.Range(1, 99).First(Function(i) Mitarbeiter(i).Rechte = 2)
             Testumgebung.Klicke(F.CheckBox_Präsentationsmodus)
             Assert.IsTrue(F.CheckBox_Präsentationsmodus.Checked)
-            Assert.IsTrue(Einstellungen.Praesentationsmodus)
+            Assert.IsTrue(Testumgebung.Einstellungen.Praesentationsmodus)
 
             AktuellerBenutzer = AltBenutzer
             Testumgebung.Klicke(F.CheckBox_Präsentationsmodus)
-            Assert.IsFalse(Einstellungen.Praesentationsmodus)
+            Assert.IsFalse(Testumgebung.Einstellungen.Praesentationsmodus)
             Assert.IsTrue(F.Panel5.Visible)
             CollectionAssert.Contains(Spalten(F.listview_Auftraege), "Erlös")
         Finally
             AktuellerBenutzer = AltBenutzer
-            Einstellungen.Praesentationsmodus = False
+            Testumgebung.Einstellungen.Praesentationsmodus = False
             F.CheckBox_Präsentationsmodus.Checked = False
         End Try
     End Sub
@@ -226,12 +194,12 @@ Public Class StartseiteTests
         Assert.AreEqual(F.ClientSize.Width - 230, F.Panel1.Width)
         Assert.AreEqual(F.ClientSize.Width - 230, F.Panel5.Width)
         F.Close()
-        Assert.AreEqual(40, Einstellungen.FensterPositionX)
-        Assert.AreEqual(1400, Einstellungen.FensterBreite)
-        Assert.IsFalse(Einstellungen.Programmistgestartet)
+        Assert.AreEqual(40, Testumgebung.Einstellungen.FensterPositionX)
+        Assert.AreEqual(1400, Testumgebung.Einstellungen.FensterBreite)
+        Assert.IsFalse(Testumgebung.Einstellungen.Programmistgestartet)
 
-        Einstellungen.ExpandPanel4 = False
-        Einstellungen.ExpandPanel3 = True
+        Testumgebung.Einstellungen.ExpandPanel4 = False
+        Testumgebung.Einstellungen.ExpandPanel3 = True
         Dim Neu = Global.TelreNo.My.MyProject.Forms.frm_Hauptform
         Neu.Show()
         Assert.AreEqual(New Drawing.Rectangle(40, 30, 1400, 850), Neu.Bounds)

@@ -1,56 +1,6 @@
 ' Wiedervorlagen und Notizen über die Handler des Hauptfensters.
 Public Class WiedervorlagenTests
-
-    Private F As frm_Hauptform
-
-    <OneTimeSetUp>
-    Public Sub Vorbereiten()
-        Testumgebung.StarteDialogWaechter()
-        F = Global.TelreNo.My.MyProject.Forms.frm_Hauptform
-        F.Show()
-        ' Unter Mono wirft ein WebBrowser ohne Engine, wenn ein Meldungsfenster das Hauptfenster sperrt.
-        Browser = F.WebBrowser_Shop
-        BrowserEltern = Browser.Parent
-        BrowserEltern.Controls.Remove(Browser)
-    End Sub
-
-    Private Browser As Control
-    Private BrowserEltern As Control
-
-    <OneTimeTearDown>
-    Public Sub Aufraeumen()
-        BrowserEltern.Controls.Add(Browser)
-    End Sub
-
-    <SetUp>
-    Public Sub JedesMal()
-        Testumgebung.Antwort = DialogResult.Yes
-        Testumgebung.Meldungen.Clear()
-    End Sub
-
-    ' Mono gibt den Knöpfen des Meldungsfensters kein DialogResult: "Ja" wird über den Text gedrückt
-    ' (nur für die nächste Meldung der folgenden zwei Sekunden).
-    Private Shared Sub AntworteJa()
-        Dim Uhr As New System.Windows.Forms.Timer With {.Interval = 50}
-        Dim Ende As Date = Now.AddSeconds(2)
-        AddHandler Uhr.Tick, Sub()
-                                 If Now > Ende Then Uhr.Stop()
-                                 For Each Fenster As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                     If Fenster.Modal AndAlso Fenster.GetType().Name = "MessageBoxForm" Then
-                                         Dim Knopf = Fenster.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "Yes" Or b.Text = "Ja")
-                                         If Knopf IsNot Nothing Then
-                                             Uhr.Stop()
-                                             Knopf.PerformClick()
-                                         End If
-                                     End If
-                                 Next
-                             End Sub
-        Uhr.Start()
-    End Sub
-
-    Private Function NeueKennung() As String
-        Return "H12-" & Guid.NewGuid().ToString("N").Substring(0, 10)
-    End Function
+    Inherits HauptfensterTests
 
     ' Legt über den Editor eine Wiedervorlage an.
     Private Sub Lege(Titel As String, Faellig As Date, Optional Kategorie As String = "", Optional Referenz As String = "")
@@ -74,8 +24,8 @@ Public Class WiedervorlagenTests
 
     <Test>
     Public Sub Zeitraeume_ZeigenJeweilsDieFaelligen()
-        Dim Heute As String = NeueKennung()
-        Dim Naechster As String = NeueKennung()
+        Dim Heute As String = Testumgebung.NeueKennung("H12-")
+        Dim Naechster As String = Testumgebung.NeueKennung("H12-")
         Lege(Heute, Now)
         Lege(Naechster, Now.AddMonths(1))
 
@@ -96,7 +46,7 @@ Public Class WiedervorlagenTests
 
         ' Sortierung nach Kategorie bleibt in den Einstellungen und lädt den Zeitraum neu.
         Testumgebung.Klicke(F.CheckBox_WVKategorie)
-        Assert.AreEqual(2, Global.TelreNo.My.MySettings.Default.WiederVorlageSortierung)
+        Assert.AreEqual(2, Testumgebung.Einstellungen.WiederVorlageSortierung)
         Assert.IsTrue(F.CheckBox_WVKategorie.Checked And Not F.CheckBox_WVFaellig.Checked)
         Assert.IsNotNull(Zeile(Naechster))
         Testumgebung.Klicke(F.CheckBox_WVFaellig)
@@ -104,7 +54,7 @@ Public Class WiedervorlagenTests
 
     <Test>
     Public Sub Verschieben_ErledigtUndArchiv()
-        Dim Titel As String = NeueKennung() & " O'Brien"
+        Dim Titel As String = Testumgebung.NeueKennung("H12-") & " O'Brien"
         Lege(Titel, Now)
         Testumgebung.Klicke(F.btn_WValle)
         Zeile(Titel).Selected = True
@@ -120,7 +70,7 @@ Public Class WiedervorlagenTests
         Assert.AreEqual(1, Wiedervorlagen.Count(Function(w) w.Titel = Titel), "verschoben, nicht verdoppelt")
 
         ' Erledigt bleibt grau in der Liste; im Archiv steht, was bis heute fällig war.
-        Dim Erledigt As String = NeueKennung()
+        Dim Erledigt As String = Testumgebung.NeueKennung("H12-")
         Lege(Erledigt, Now)
         Testumgebung.Klicke(F.btn_WVheute)
         Zeile(Erledigt).Selected = True
@@ -132,7 +82,6 @@ Public Class WiedervorlagenTests
         Assert.IsTrue(F.btn_WVAlteLoeschen.Visible)
 
         Zeile(Erledigt).Selected = True
-        AntworteJa()
         Testumgebung.Klicke(F.btn_WVloeschen)
         Assert.IsNull(Zeile(Erledigt))
     End Sub
@@ -140,8 +89,8 @@ Public Class WiedervorlagenTests
     ' Nach jedem Neuladen hat die Liste neue Indizes: Speichern darf keine andere Zeile treffen.
     <Test>
     Public Sub Speichern_NachNeuladen_TrifftKeineAndereZeile()
-        Dim A As String = NeueKennung()
-        Dim B As String = NeueKennung()
+        Dim A As String = Testumgebung.NeueKennung("H12-")
+        Dim B As String = Testumgebung.NeueKennung("H12-")
         Lege(A, Now)
         Testumgebung.Klicke(F.btn_WVSpeichern)
         Lege(B, Now.AddMonths(1))
@@ -157,14 +106,10 @@ Public Class WiedervorlagenTests
 
     <Test>
     Public Sub Referenz_OeffnetDenAuftrag()
-        Dim Nummer As String = NeueKennung()
-        ReDim AktuellerAuftrag(1)
-        ReDim AuftragsPositionen(MaxAuftragsPosAnzeige)
-        AktuellerAuftrag(1) = New AuftragsStructure With {.Auftragsnummer = Nummer, .Art = 1, .Auftragsdatum = Now, .Zahldatum = Now, .Faelligkeitsdatum = Now, .Lieferdatum = Now, .Firma = "Firma " & Nummer}
-        AuftragIstNeu = True
-        SpeichereAuftragUndPositionen(Nummer)
+        Dim Nummer As String = Testumgebung.NeueKennung("H12-")
+        Testumgebung.SpeichereAuftrag(New AuftragsStructure With {.Auftragsnummer = Nummer, .Art = 1, .Auftragsdatum = Now, .Zahldatum = Now, .Faelligkeitsdatum = Now, .Lieferdatum = Now, .Firma = "Firma " & Nummer})
         Try
-            Lege(NeueKennung(), Now, "Auftrag", Nummer)
+            Lege(Testumgebung.NeueKennung("H12-"), Now, "Auftrag", Nummer)
             Testumgebung.Klicke(F.btn_ReferenzAufrufen)
             Assert.IsTrue(F.Panel_NeuerAuftrag.Visible)
             Assert.AreEqual(Nummer, AktuellerAuftrag(1).Auftragsnummer)
@@ -174,9 +119,9 @@ Public Class WiedervorlagenTests
         End Try
 
         ' Unbekannte Nummer und Kategorie ohne Referenzziel: nur eine Meldung.
-        Lege(NeueKennung(), Now, "Kunde", "gibt-es-nicht")
+        Lege(Testumgebung.NeueKennung("H12-"), Now, "Kunde", "gibt-es-nicht")
         Testumgebung.Klicke(F.btn_ReferenzAufrufen)
-        Lege(NeueKennung(), Now, "Anruf", "0664 123")
+        Lege(Testumgebung.NeueKennung("H12-"), Now, "Anruf", "0664 123")
         Testumgebung.Klicke(F.btn_ReferenzAufrufen)
         Assert.AreEqual({"Referenz aufrufen", "Referenz aufrufen"}, Testumgebung.Meldungen.ToArray())
         Assert.IsTrue(F.Panel_Wiedervorlage.Visible)
@@ -189,7 +134,7 @@ Public Class WiedervorlagenTests
         ' Ein Klick schaltet ein Kästchen um: vorher das Gegenteil setzen.
         F.CheckBox_automanordnen.Checked = True
         Testumgebung.Klicke(F.CheckBox_automanordnen)
-        Assert.IsFalse(Global.TelreNo.My.MySettings.Default.NotizAutomatischAnordnen)
+        Assert.IsFalse(Testumgebung.Einstellungen.NotizAutomatischAnordnen)
         Dim Vorher = Benutzte()
         Testumgebung.Klicke(F.btn_NeueNotiz)
         Testumgebung.Klicke(F.btn_NeueNotiz)
@@ -198,21 +143,20 @@ Public Class WiedervorlagenTests
 
         ' Text, Farbe über das Menü der Notiz, Verschieben an der Titelleiste.
         NotizControls(A).Control_TextboxNotiz.Text = "Einkauf"
-        Aufruf(NotizControls(A).Control_TextboxNotiz, "OnLeave", EventArgs.Empty)
+        Testumgebung.Aufruf(NotizControls(A).Control_TextboxNotiz, "OnLeave", EventArgs.Empty)
         Menue(A)
         F.ToolStripMenuItem23.PerformClick()
         F.ContextMenuStripEinzelNotiz.Close()
         Dim Titel As Panel = NotizControls(A).TitelPanel
         Dim LinksVorher As Integer = NotizControls(A).ProjektonsPanel.Left
-        Aufruf(Titel, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
-        Aufruf(Titel, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 40, 30, 0))
-        Aufruf(Titel, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 40, 30, 0))
+        Testumgebung.Aufruf(Titel, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+        Testumgebung.Aufruf(Titel, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 40, 30, 0))
+        Testumgebung.Aufruf(Titel, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 40, 30, 0))
         Dim Links As Integer = NotizControls(A).ProjektonsPanel.Left
         Dim Oben As Integer = NotizControls(A).ProjektonsPanel.Top
         Assert.AreEqual(LinksVorher + 30, Links)
 
         Menue(B)
-        AntworteJa()
         F.NotizLöschenToolStripMenuItem.PerformClick()
         F.ContextMenuStripEinzelNotiz.Close()
 
@@ -236,7 +180,6 @@ Public Class WiedervorlagenTests
         Assert.AreNotEqual(Oben, Notiz(A).oben)
 
         Menue(A)
-        AntworteJa()
         F.NotizLöschenToolStripMenuItem.PerformClick()
         F.ContextMenuStripEinzelNotiz.Close()
     End Sub
@@ -246,7 +189,7 @@ Public Class WiedervorlagenTests
     Public Sub Notizen_DateiVonAussenGeaendert_WirdNeuGezeichnet()
         Testumgebung.Klicke(F.btn_spezial)
         GetType(frm_Hauptform).GetField("NotizenGeschriebenAm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(F, Date.MinValue)
-        Dim Titel As String = NeueKennung()
+        Dim Titel As String = Testumgebung.NeueKennung("H12-")
         LadeNotizen()
         Notiz(100).Titel = Titel
         SchreibeNotizen()
@@ -265,16 +208,12 @@ Public Class WiedervorlagenTests
 
     ' Rechtsklick auf die Notiz öffnet ihr Menü.
     Private Sub Menue(i As Integer)
-        Aufruf(NotizControls(i).ProjektonsPanel, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
+        Testumgebung.Aufruf(NotizControls(i).ProjektonsPanel, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
         F.ContextMenuStripEinzelNotiz.Show(NotizControls(i).ProjektonsPanel, New System.Drawing.Point(5, 5))
     End Sub
 
     Private Shared Function Benutzte() As List(Of Integer)
         Return Enumerable.Range(1, 100).Where(Function(i) Notiz(i).Titel <> "" Or Notiz(i).Notiz <> "").ToList()
     End Function
-
-    Private Shared Sub Aufruf(Ziel As Control, Methode As String, Argument As EventArgs)
-        GetType(Control).GetMethod(Methode, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ziel, {Argument})
-    End Sub
 
 End Class
