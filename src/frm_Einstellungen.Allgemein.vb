@@ -502,7 +502,6 @@ Partial Public Class frm_Einstellungen
     Private Sub btn_NetzwerkpfadAendern_Click(sender As Object, e As EventArgs) Handles btn_NetzwerkpfadAendern.Click
         FolderBrowserDialog1.SelectedPath = TelreNo_DatenOrdner
         If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-        If FolderBrowserDialog1.SelectedPath = "" Then Exit Sub
         My.Settings.TelreNoDatenordner = FolderBrowserDialog1.SelectedPath
         TextBox_NetzwerkPfad.Text = FolderBrowserDialog1.SelectedPath
         My.Settings.Save()

@@ -67,10 +67,6 @@ Partial Public Class frm_Einstellungen
     ''' </summary>
     Private Sub btn_TestEtikette_Click(sender As Object, e As EventArgs) Handles btn_TestEtikette.Click
         SchreibeEtikettenEinstellungen()
-        If ComboBox_EtikettenArtikelFuerVorschau.Text = "" Then
-            MessageBox.Show("Bitte wählen Sie einen Artikel für die Testetikette.", "Testetikette", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            Exit Sub
-        End If
         EtikettenErstellen(ComboBox_Etikettendrucker.Text, ComboBox_EtikettenArtikelFuerVorschau.Text, ComboBox_Etikettenlayout.Text, 1)
     End Sub
 

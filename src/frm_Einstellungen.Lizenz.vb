@@ -46,10 +46,6 @@ Partial Public Class frm_Einstellungen
     End Sub
 
     Private Sub btn_Lizenzverlaengern_Click(sender As Object, e As EventArgs) Handles btn_Lizenzverlaengern.Click
-        If Programmseriennummer.Prefix5Stellig = 0 Then
-            MessageBox.Show("Es ist keine Seriennummer aktiviert!", "Lizenz verlängern", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Exit Sub
-        End If
         OnlineVerlaengert = False
         frm_LizenzverlaengerungOnline.ShowDialog()
         ' Auf das Lizenzmodul schreibt nur PruefeDongle beim Start
@@ -69,7 +65,6 @@ Partial Public Class frm_Einstellungen
 #Region "Mandanten"
 
     Private Sub LadeMandantenInForm()
-        If UBound(Mandant) < 4 Then ReDim Preserve Mandant(4)
         TextBox_Mandant1Name.Text = If(Mandant(1).Bezeichnung = "", "Hauptmandant", Mandant(1).Bezeichnung)
         TextBox_Mandant1Pfad.Text = If(Mandant(1).Pfad = "", TelreNo_DatenOrdner, Mandant(1).Pfad)
         TextBox_Mandant2Name.Text = Mandant(2).Bezeichnung
@@ -85,7 +80,6 @@ Partial Public Class frm_Einstellungen
 
     Private Sub ButtonMandantPfadaendern_Click(sender As Object, e As EventArgs) Handles ButtonMandant2Pfadaendern.Click, ButtonMandant3Pfadaendern.Click, ButtonMandant4Pfadaendern.Click
         If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-        If FolderBrowserDialog1.SelectedPath = "" Then Exit Sub
         Select Case True
             Case sender Is ButtonMandant2Pfadaendern
                 TextBox_Mandant2Pfad.Text = FolderBrowserDialog1.SelectedPath
@@ -97,7 +91,6 @@ Partial Public Class frm_Einstellungen
     End Sub
 
     Private Sub btn_Mandantenanwenden_Click(sender As Object, e As EventArgs) Handles btn_Mandantenanwenden.Click
-        If UBound(Mandant) < 4 Then ReDim Preserve Mandant(4)
         Mandant(1).Bezeichnung = TextBox_Mandant1Name.Text
         Mandant(1).Pfad = TextBox_Mandant1Pfad.Text
         Mandant(1).Aktiv = True

@@ -30,7 +30,6 @@ Partial Public Class frm_Einstellungen
     Private Sub Btn_SicherungspfadAendern_Click(sender As Object, e As EventArgs) Handles Btn_SicherungspfadAendern.Click
         FolderBrowserDialog1.SelectedPath = My.Settings.DatensicherungsPfad
         If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-        If FolderBrowserDialog1.SelectedPath = "" Then Exit Sub
         My.Settings.DatensicherungsPfad = FolderBrowserDialog1.SelectedPath
         Label_Sicherungspfad.Text = My.Settings.DatensicherungsPfad
     End Sub

@@ -900,7 +900,7 @@ Partial Public Class frm_Hauptform
     Private Sub ListView_Shopbilder_DoubleClick(sender As Object, e As EventArgs) Handles ListView_Shopbilder.DoubleClick
         Dim Datei As String = GewaehltesShopbild()
         If Datei = "" Then Exit Sub
-        If IstBilddatei(Datei) Then btn_Bildbearbeiten_Click(sender, e) Else Process.Start(Datei)
+        If IstBilddatei(Datei) Then btn_Bildbearbeiten_Click(sender, e) Else OeffneLink(Datei)
     End Sub
 
     Private Sub btn_NA_Bildloeschen_Click(sender As Object, e As EventArgs) Handles btn_NA_Bildloeschen.Click
@@ -922,23 +922,18 @@ Partial Public Class frm_Hauptform
     End Sub
 
     ''' <summary>
-    ''' Lädt die Dateien des Artikels auf den FTP-Server des Onlineshops: erst werden seine alten
-    ''' Dateien dort gelöscht (ListRemoteFiles), dann die lokalen hochgeladen.
+    ''' Lädt die Dateien des Artikels nach Produktfotos auf den FTP-Server des Onlineshops: erst
+    ''' werden seine alten Dateien dort gelöscht (ListRemoteFiles), dann die lokalen hochgeladen.
     ''' </summary>
     Private Sub btn_NABilderhochladen_Click(sender As Object, e As EventArgs) Handles btn_NABilderhochladen.Click
+        Dim Liste As New List(Of KeyValuePair(Of String, String))
+        For Each Eintrag As ListViewItem In ListView_Shopbilder.Items
+            Liste.Add(New KeyValuePair(Of String, String)(Eintrag.Tag.ToString, "Produktfotos/" & Eintrag.Text))
+        Next
         Me.Cursor = Cursors.WaitCursor
-        Try
-            ListRemoteFiles(My.Settings.OSFTPServer, My.Settings.OSFTPLogin, My.Settings.OSFTPPasswort, AktuellerArtikel(1).Artikelnummer)
-            Dim Client As New System.Net.WebClient
-            Client.Credentials = New System.Net.NetworkCredential(My.Settings.OSFTPLogin, My.Settings.OSFTPPasswort)
-            For Each Eintrag As ListViewItem In ListView_Shopbilder.Items
-                Client.UploadFile(My.Settings.OSFTPServer & "/" & Eintrag.Text, Eintrag.Tag.ToString)
-            Next
-            Client.Dispose()
-        Catch ex As Exception
-            MsgBox(ex.Message)
-        End Try
+        ListRemoteFiles(FTPAdresse() & "Produktfotos", My.Settings.OSFTPLogin, VernamCode(My.Settings.OSFTPPasswort, "YOUR_VERNAM_KEY"), AktuellerArtikel(1).Artikelnummer)
         Me.Cursor = Cursors.Default
+        StarteUpload(Liste)
     End Sub
 
 #End Region

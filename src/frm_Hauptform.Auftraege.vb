@@ -380,11 +380,7 @@ Partial Public Class frm_Hauptform
         If sender Is HermesToolStripMenuItem Then Link = "https://www.myhermes.de/empfangen/sendungsverfolgung/sendungsinformation/#"
         Link &= Trim(TextBox_AuftragFreifeld1.Text)
         My.Settings.TrackingLink = Link
-        Try
-            System.Diagnostics.Process.Start(Link)
-        Catch ex As System.ComponentModel.Win32Exception
-            MessageBox.Show("Der Link zur Sendungsverfolgung konnte nicht geöffnet werden:" & vbCrLf & Link, "Sendungsverfolgung", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        End Try
+        OeffneLink(Link)
     End Sub
 
 End Class

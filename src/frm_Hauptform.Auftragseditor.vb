@@ -822,27 +822,15 @@ Partial Public Class frm_Hauptform
     End Sub
 
     ''' <summary>
-    ''' Adds a reminder for this order (Referenz = order number) on a date the user confirms.
+    ''' A new reminder for this order (Referenz = order number) in the reminder editor; the order
+    ''' stays open.
     ''' </summary>
     Private Sub btn_WiedervorlageAuftrag_Click(sender As Object, e As EventArgs) Handles btn_WiedervorlageAuftrag.Click
         UebernehmeAuftragsfelder()
-        Dim Datum As String = InputBox("Wiedervorlage am:", "Wiedervorlage zum Auftrag " & AktuellerAuftrag(1).Auftragsnummer, Format(Now.AddDays(7), "dd.MM.yyyy"))
-        If IsDate(Datum) = False Then Exit Sub
-        ' Slot 0 of the reminder list is not shown by the lists, so it carries the new entry.
-        Wiedervorlagen(0) = New WiedervorlagenStruct
-        With Wiedervorlagen(0)
-            .Faelligkeit = Format(CDate(Datum), "dd.MM.yyyy")
-            .FaelligkeitAlsDatum = CDate(Datum)
-            .Kategorie = "Auftrag"
-            .Referenz = AktuellerAuftrag(1).Auftragsnummer
-            .Titel = AuftragsTypen(AktuellerAuftrag(1).Art).Bezeichnung & " " & AktuellerAuftrag(1).Auftragsnummer
-            .Inhalt = Trim(AktuellerAuftrag(1).Firma & " " & AktuellerAuftrag(1).Vorname & " " & AktuellerAuftrag(1).Nachname)
-            .Bearbeiter = Mitarbeiter(AktuellerBenutzer).Name
-            .erstelltam = Now
+        btn_wiedervorlage_Click(sender, e)
+        With AktuellerAuftrag(1)
+            NeueWiedervorlage("Auftrag", .Auftragsnummer, AuftragsTypen(.Art).Bezeichnung & " " & .Auftragsnummer, Trim(.Firma & " " & .Vorname & " " & .Nachname))
         End With
-        SpeichereWiedervorlage(0)
-        WiederVorlagenGeladen = False
-        MessageBox.Show("Wiedervorlage am " & Wiedervorlagen(0).Faelligkeit & " angelegt.", "Wiedervorlage", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
 #End Region

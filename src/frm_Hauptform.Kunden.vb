@@ -317,13 +317,9 @@ Partial Public Class frm_Hauptform
     ''' </summary>
     Private Sub ListView_Kundenumsaetze_DoubleClick(sender As Object, e As EventArgs) Handles ListView_Kundenumsaetze.DoubleClick
         If ListView_Kundenumsaetze.SelectedItems.Count = 0 Then Exit Sub
-        If AuftragistOffen = True Then
-            MessageBox.Show("Es ist bereits ein Auftrag geöffnet - bitte zuerst speichern oder abbrechen!", "Auftrag geöffnet", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            Exit Sub
-        End If
+        If AuftragNochOffen() = True Then Exit Sub
         LadeAuftragUndPositionen(ListView_Kundenumsaetze.SelectedItems(0).Text)
-        AuftragistOffen = True
-        ZeigeAuftragInForm()
+        OeffneGeladenenAuftrag()
     End Sub
 
     Private Sub KundenverkaufshistoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KundenverkaufshistoryToolStripMenuItem.Click
@@ -440,11 +436,6 @@ Partial Public Class frm_Hauptform
         TextBox_NKFirmaR.Focus()
     End Sub
 
-    Private Function NKZahl(Text As String) As Double
-        If IsNumeric(Text) Then Return CDbl(Text)
-        Return 0
-    End Function
-
     ''' <summary>
     ''' Schreibt alle Felder des Editors nach AktuellerKunde(1); was der Editor nicht zeigt
     ''' (Lieferansprechpartner, Gesamtumsatz), bleibt wie geladen.
@@ -488,7 +479,7 @@ Partial Public Class frm_Hauptform
             .UID = Trim(TextBox_NK_UID.Text)
             .SteuerbareUmsaetze = CheckBox_NKSteuerbar.Checked
             If ComboBox_NKPreisgruppe.SelectedIndex >= 0 Then .Preisgruppe = ComboBox_NKPreisgruppe.SelectedIndex
-            .Rabatt = NKZahl(TextBox_NKRabatt.Text)
+            .Rabatt = NAZahl(TextBox_NKRabatt.Text)
             .IBAN = Trim(TextBox_NKIBAN.Text)
             .BIC = Trim(TextBox_NKBIC.Text)
             If CheckBox_NKEinzugsermaechtigung.Checked Then .Einzugsermaechtigung = 1 Else .Einzugsermaechtigung = 0
@@ -517,7 +508,7 @@ Partial Public Class frm_Hauptform
             TextBox_NKAnsprechpartnerT1.LostFocus, TextBox_NKAnsprechpartnerT2.LostFocus, TextBox_NKAnsprechpartnerT3.LostFocus,
             TextBox_NKAnsprechpartnerE1.LostFocus, TextBox_NKAnsprechpartnerE2.LostFocus, TextBox_NKAnsprechpartnerE3.LostFocus,
             TextBox_NK_UID.LostFocus, TextBox_NKIBAN.LostFocus, TextBox_NKBIC.LostFocus, TextBox_NKRabatt.TextChanged,
-            ComboBox_NKPreisgruppe.LostFocus, ComboBox_NKZahlart.LostFocus, ComboBox_NKVersandart.LostFocus, ComboBox_NKZahlungsbedingungen.LostFocus,
+            ComboBox_NKPreisgruppe.LostFocus, ComboBox_NKZahlart.LostFocus, ComboBox_NKVersandart.LostFocus, ComboBox_NKZahlungsbedingungen.LostFocus, ComboBox_NKZahlungsbedingungen.SelectedIndexChanged,
             TextBox_NKFreifeld1.LostFocus, TextBox_NKFreifeld2.LostFocus, TextBox_NKFreifeld3.LostFocus, TextBox_NKFreifeld4.LostFocus, TextBox_NKFreifeld4.TextChanged,
             textbox_NK_Kundennummer.TextChanged, CheckBox_NKSteuerbar.Click, CheckBox_NKIstLieferant.Click, CheckBox_NKGesperrt.Click, CheckBox_NKEinzugsermaechtigung.Click
         If NKFuellen = True Then Exit Sub
@@ -555,15 +546,6 @@ Partial Public Class frm_Hauptform
         Checkbox_Ansprechpartner1.Checked = (sender Is Checkbox_Ansprechpartner1)
         Checkbox_Ansprechpartner2.Checked = (sender Is Checkbox_Ansprechpartner2)
         Checkbox_Ansprechpartner3.Checked = (sender Is Checkbox_Ansprechpartner3)
-        UebernehmeKundenFelder()
-    End Sub
-
-    Private Sub ComboBox_NKZahlungsbedingungen_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_NKZahlungsbedingungen.SelectedIndexChanged
-        ' Der Langtext der gewählten Zahlungsbedingung als Hinweis.
-        For y As Integer = 1 To 100
-            If Zahlungsbedingungen(y).Bezeichnung <> "" And Zahlungsbedingungen(y).Bezeichnung = ComboBox_NKZahlungsbedingungen.Text Then ToolTip1.SetToolTip(ComboBox_NKZahlungsbedingungen, Zahlungsbedingungen(y).Text)
-        Next
-        If NKFuellen = True Then Exit Sub
         UebernehmeKundenFelder()
     End Sub
 
@@ -710,12 +692,13 @@ Partial Public Class frm_Hauptform
     End Sub
 
     ''' <summary>
-    ''' GoogleMapsSuche öffnet die Adresse im Browser; gibt es keinen, steht sie in GlobalGoogleMapsURL.
+    ''' GoogleMapsSuche öffnet die Adresse im Browser; ohne Browser (etwa unter Mono) wirft
+    ''' Process.Start, dann wird die Adresse aus GlobalGoogleMapsURL gezeigt.
     ''' </summary>
     Private Sub ZeigeAdresseInGoogleMaps(ByVal Strasse As String, ByVal PLZ As String, ByVal Ort As String)
         Try
             GoogleMapsSuche(Strasse, PLZ, Ort)
-        Catch ex As Exception
+        Catch ex As System.ComponentModel.Win32Exception
             MessageBox.Show("Der Browser konnte nicht geöffnet werden:" & vbCrLf & GlobalGoogleMapsURL, "Google Maps", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
@@ -732,9 +715,10 @@ Partial Public Class frm_Hauptform
         ' Ediktsdatei der Justiz: Suche nach der Firma, sonst nach dem Nachnamen.
         Dim Suchbegriff As String = Trim(TextBox_NKFirmaR.Text)
         If Suchbegriff = "" Then Suchbegriff = Trim(TextBox_NKNachnameR.Text)
+        ' Ohne Browser (etwa unter Mono) wirft Process.Start in EdiktSuche.
         Try
             EdiktSuche(Suchbegriff)
-        Catch ex As Exception
+        Catch ex As System.ComponentModel.Win32Exception
             MessageBox.Show("Der Browser konnte nicht geöffnet werden:" & vbCrLf & ex.Message, "Ediktsdatei", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub

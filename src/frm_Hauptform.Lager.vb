@@ -338,6 +338,7 @@ Partial Public Class frm_Hauptform
         For Each c As Char In System.IO.Path.GetInvalidFileNameChars()
             Lieferscheinnummer = Lieferscheinnummer.Replace(c, "_"c)
         Next
+        ' Without a scanner or WIA (no COM under Mono) CreateObject or the dialog throws.
         Try
             Dim ScanDialog As Object = CreateObject("WIA.CommonDialog")
             ' Scanner, colour, best quality, JPEG
@@ -437,10 +438,7 @@ Partial Public Class frm_Hauptform
     Private Sub ListBox_Lieferscheine_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox_Lieferscheine.DoubleClick
         If ListBox_Lieferscheine.SelectedItem Is Nothing Then Exit Sub
         Dim Datei As String = System.IO.Path.Combine(TelreNo_DatenOrdner, "Dokumentenscans", ListBox_Lieferscheine.SelectedItem.ToString)
-        ' Loaded through a copy so the file is not kept locked.
-        Using Bild As Image = Image.FromFile(Datei)
-            PictureBox_Scanvorschau.Image = New Bitmap(Bild)
-        End Using
+        PictureBox_Scanvorschau.Image = LadeBildOhneSperre(Datei)
         lbl_ScanvorschauInfo.Text = FormatNumber(New System.IO.FileInfo(Datei).Length / 1024, 0) & " kb " & PictureBox_Scanvorschau.Image.Width.ToString & "x" & PictureBox_Scanvorschau.Image.Height.ToString
         Panel_Scanvorschau.BringToFront()
         Panel_Scanvorschau.Visible = True

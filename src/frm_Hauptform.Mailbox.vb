@@ -56,7 +56,6 @@ Partial Public Class frm_Hauptform
             If Emails(i).Attachements > 0 Then l.SubItems.Add(Emails(i).Attachements.ToString) Else l.SubItems.Add("")
             If SuchergebnisAllerOrdner = True Then l.SubItems.Add(Emails(i).MailOrdner)
 
-            ' Unread mails are shown in bold.
             If Emails(i).gelesen = False Then
                 l.Font = FetteSchrift
                 Ungelesen += 1
@@ -192,19 +191,11 @@ Partial Public Class frm_Hauptform
 
     Private Sub ListBox_EmailAnhang_DoubleClick(sender As Object, e As EventArgs) Handles ListBox_EmailAnhang.DoubleClick
         If ListBox_EmailAnhang.SelectedItem Is Nothing Then Exit Sub
-        OeffneDateiOderLink(System.IO.Path.Combine(EmailAnhangOrdner(), ListBox_EmailAnhang.SelectedItem.ToString))
+        OeffneLink(System.IO.Path.Combine(EmailAnhangOrdner(), ListBox_EmailAnhang.SelectedItem.ToString))
     End Sub
 
     Private Sub RichTextBox_EmailText_LinkClicked(sender As Object, e As LinkClickedEventArgs) Handles RichTextBox_EmailText.LinkClicked
-        OeffneDateiOderLink(e.LinkText)
-    End Sub
-
-    Private Sub OeffneDateiOderLink(ByVal Ziel As String)
-        Try
-            Process.Start(Ziel)
-        Catch ex As Exception
-            MessageBox.Show(Ziel & " konnte nicht geöffnet werden: " & ex.Message, "Öffnen", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        End Try
+        OeffneLink(e.LinkText)
     End Sub
 
 #End Region

@@ -6,17 +6,11 @@ Partial Public Class frm_Hauptform
     ''' </summary>
     Private Sub ZeigePDFAnsicht()
         Me.SuspendLayout()
-        VersteckeAllePanels()
-        btn_Auftrag.BackColor = Farbe_ButtonsHell
-        btn_Auftrag.ForeColor = Farbe_ButtonTextGruen
-
+        ZeigeBereich(btn_Auftrag, Panel_PDFAnsicht)
         lbl_PDFAnsichtUntertitel.Text = AuftragsTypen(AktuellerAuftrag(1).Art).Bezeichnung & " " & AktuellerAuftrag(1).Auftragsnummer
         CheckBox_DruckeKopf.Checked = My.Settings.DruckeKopfzeile
         CheckBox_DruckeFuss.Checked = My.Settings.DruckeFusszeile
         CheckBox_Preisvorteilausblenden.Checked = My.Settings.Preisvorteilausblenden
-
-        Panel_PDFAnsicht.BringToFront()
-        Panel_PDFAnsicht.Visible = True
         Me.ResumeLayout()
         ErstelleAuftragsPDF(Panel_PDFRahmen)
     End Sub
@@ -53,12 +47,7 @@ Partial Public Class frm_Hauptform
     End Sub
 
     Private Sub btn_PDFAnsichtPDFAnzeigen_Click(sender As Object, e As EventArgs) Handles btn_PDFAnsichtPDFAnzeigen.Click
-        Dim Datei As String = SchreibeAuftragsPDF()
-        Try
-            System.Diagnostics.Process.Start(Datei)
-        Catch ex As System.ComponentModel.Win32Exception
-            MessageBox.Show("Das PDF wurde gespeichert:" & vbCrLf & Datei, "PDF erstellt", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
-        End Try
+        OeffneLink(SchreibeAuftragsPDF())
     End Sub
 
     Private Sub btn_PDFAufDesktop_Click(sender As Object, e As EventArgs) Handles btn_PDFAufDesktop.Click

@@ -167,9 +167,10 @@ Partial Public Class frm_Hauptform
     ''' Starts a web address or program; a target that cannot be started gives a message.
     ''' </summary>
     Private Sub OeffneLink(ByVal Ziel As String)
+        ' Unter Mono wirft Process.Start, wenn kein Programm für das Ziel eingerichtet ist
         Try
             Process.Start(Ziel)
-        Catch ex As Exception
+        Catch ex As System.ComponentModel.Win32Exception
             MessageBox.Show(Ziel & " konnte nicht geöffnet werden:" & vbCrLf & ex.Message, "Aufruf nicht möglich", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

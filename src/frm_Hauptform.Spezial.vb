@@ -135,7 +135,7 @@ Partial Public Class frm_Hauptform
     ''' The arrows start the A-Trust program beside them: a.sign client, chip program.
     ''' </summary>
     Private Sub btn_RKSVDef1_Click(sender As Object, e As EventArgs) Handles btn_RKSVDef1.Click, btn_RKSVDef2.Click
-        If sender Is btn_RKSVDef1 Then OeffneDateiOderLink(My.Settings.PfadATrustASIGN) Else OeffneDateiOderLink(My.Settings.PfadATrustChip)
+        If sender Is btn_RKSVDef1 Then OeffneLink(My.Settings.PfadATrustASIGN) Else OeffneLink(My.Settings.PfadATrustChip)
     End Sub
 
     ''' <summary>
@@ -147,7 +147,7 @@ Partial Public Class frm_Hauptform
             textbox_ATrustausgabe.Text = PruefeUID(TextBox_AtrustUID.Text)
             If GepruefteUID_IstGueltig = False Then Exit Sub
         End If
-        OeffneDateiOderLink(My.Settings.PfadATrustChip)
+        OeffneLink(My.Settings.PfadATrustChip)
     End Sub
 
     ''' <summary>
@@ -162,7 +162,7 @@ Partial Public Class frm_Hauptform
     End Sub
 
     Private Sub Button_TSEWebservice_Click(sender As Object, e As EventArgs) Handles Button_TSEWebservice.Click
-        OeffneDateiOderLink("http://" & My.Settings.EFSTA_IP & ":5618/state")
+        OeffneLink("http://" & My.Settings.EFSTA_IP & ":5618/state")
     End Sub
 
 #End Region
