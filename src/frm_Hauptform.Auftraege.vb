@@ -330,14 +330,7 @@ Partial Public Class frm_Hauptform
     ''' Saves the list as shown as TelreNo_Auftragsliste.csv on the desktop.
     ''' </summary>
     Private Sub ToolStripMenuItem6_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem6.Click
-        Dim Ordner As String = My.Computer.FileSystem.SpecialDirectories.Desktop
-        ' Under Linux the desktop folder may not exist yet.
-        IO.Directory.CreateDirectory(Ordner)
-        If ExportListViewToCSV(IO.Path.Combine(Ordner, "TelreNo_Auftragsliste.csv"), listview_Auftraege) = True Then
-            MessageBox.Show("Die Auftragsliste wurde auf dem Desktop gespeichert!", "Gespeichert", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
-        Else
-            MessageBox.Show("Die Auftragsliste konnte nicht gespeichert werden!", "Fehler beim Speichern", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        End If
+        SpeichereListeAlsCSV(listview_Auftraege, "TelreNo_Auftragsliste")
     End Sub
 
     Private Sub ToolStripMenuItem7_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem7.Click

@@ -745,23 +745,6 @@ Partial Public Class frm_Hauptform
 #Region "Neue Belege, speichern, drucken und mailen"
 
     ''' <summary>
-    ''' The menu of the new-order button opens a new document of the chosen type.
-    ''' </summary>
-    Private Sub NeuerBelegToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem20.Click, RechnungToolStripMenuItem.Click, LieferscheinToolStripMenuItem1.Click, GutschriftToolStripMenuItem.Click, LieferscheinToolStripMenuItem.Click, BestellungToolStripMenuItem.Click, ReparaturToolStripMenuItem.Click
-        Dim Art As Integer = 1
-        ' The item names do not follow their texts: LieferscheinToolStripMenuItem is the
-        ' Auftragsbestätigung.
-        If sender Is ToolStripMenuItem20 Then Art = 0
-        If sender Is LieferscheinToolStripMenuItem1 Then Art = 2
-        If sender Is GutschriftToolStripMenuItem Then Art = 3
-        If sender Is LieferscheinToolStripMenuItem Then Art = 4
-        If sender Is BestellungToolStripMenuItem Then Art = 5
-        If sender Is ReparaturToolStripMenuItem Then Art = 6
-        OeffneEinenNeuneAuftrag(Art)
-        ZeigeAuftragInForm()
-    End Sub
-
-    ''' <summary>
     ''' Stores the order with its positions under the number it got when it was opened.
     ''' </summary>
     Private Sub btn_AuftragSpeichern_Click(sender As Object, e As EventArgs) Handles btn_AuftragSpeichern.Click

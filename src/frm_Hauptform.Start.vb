@@ -177,16 +177,18 @@ Partial Public Class frm_Hauptform
         lbl_globaleProgramminfos.Text = MaxAuftraegeGeladen.ToString & " Aufträge, " & MaxKundenGeladen.ToString & " Kunden, " & MaxArtikelGeladen.ToString & " Artikel"
     End Sub
 
-    ' Start-Panel 1: neuer Auftrag der jeweiligen Art (Rechnung: btn_neuRechnung_Click)
-    Private Sub btn_neuBeleg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_neuAngebot.Click, btn_neuLieferschein.Click, btn_neuGutschrift.Click, btn_neuAuftragsbestaetigung.Click, btn_neuBestellung.Click, btn_neuReparatur.Click
-        Dim Art As Integer
+    ' Start-Panel 1 und das Menü "neuer Auftrag": neuer Auftrag der jeweiligen Art (Rechnung vom Start-Panel: btn_neuRechnung_Click)
+    Private Sub btn_neuBeleg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_neuAngebot.Click, btn_neuLieferschein.Click, btn_neuGutschrift.Click, btn_neuAuftragsbestaetigung.Click, btn_neuBestellung.Click, btn_neuReparatur.Click, ToolStripMenuItem20.Click, RechnungToolStripMenuItem.Click, LieferscheinToolStripMenuItem1.Click, GutschriftToolStripMenuItem.Click, LieferscheinToolStripMenuItem.Click, BestellungToolStripMenuItem.Click, ReparaturToolStripMenuItem.Click
+        Dim Art As Integer = 1
+        ' The menu items' names do not follow their texts: LieferscheinToolStripMenuItem is the
+        ' Auftragsbestätigung.
         Select Case True
-            Case sender Is btn_neuAngebot : Art = 0
-            Case sender Is btn_neuLieferschein : Art = 2
-            Case sender Is btn_neuGutschrift : Art = 3
-            Case sender Is btn_neuAuftragsbestaetigung : Art = 4
-            Case sender Is btn_neuBestellung : Art = 5
-            Case sender Is btn_neuReparatur : Art = 6
+            Case sender Is btn_neuAngebot, sender Is ToolStripMenuItem20 : Art = 0
+            Case sender Is btn_neuLieferschein, sender Is LieferscheinToolStripMenuItem1 : Art = 2
+            Case sender Is btn_neuGutschrift, sender Is GutschriftToolStripMenuItem : Art = 3
+            Case sender Is btn_neuAuftragsbestaetigung, sender Is LieferscheinToolStripMenuItem : Art = 4
+            Case sender Is btn_neuBestellung, sender Is BestellungToolStripMenuItem : Art = 5
+            Case sender Is btn_neuReparatur, sender Is ReparaturToolStripMenuItem : Art = 6
         End Select
         OeffneEinenNeuneAuftrag(Art)
         ZeigeAuftragInForm()
