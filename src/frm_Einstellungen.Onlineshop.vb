@@ -90,11 +90,8 @@ Partial Public Class frm_Einstellungen
         Dim Artikelnummer As String = Trim(TextBox_Shop24Artikelnummer.Text)
         If Artikelnummer = "" Then Exit Sub
         If MessageBox.Show("Soll der Artikel " & Artikelnummer & " im Shop gelöscht werden?", "Artikel im Shop löschen", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
-        Dim Adresse As String = Trim(My.Settings.OSFTPServer)
-        If Not Adresse.ToLower.StartsWith("ftp://") Then Adresse = "ftp://" & Adresse
-        If Not Adresse.EndsWith("/") Then Adresse &= "/"
         Cursor = Cursors.WaitCursor
-        ListRemoteFiles(Adresse & "Produktfotos", My.Settings.OSFTPLogin, VernamCode(My.Settings.OSFTPPasswort, "YOUR_VERNAM_KEY"), Artikelnummer)
+        ListRemoteFiles(frm_Hauptform.FTPAdresse() & "Produktfotos", My.Settings.OSFTPLogin, VernamCode(My.Settings.OSFTPPasswort, "YOUR_VERNAM_KEY"), Artikelnummer)
         Cursor = Cursors.Default
     End Sub
 

@@ -81,7 +81,7 @@ Partial Public Class frm_Hauptform
     ''' <summary>
     ''' My.Settings.OSFTPServer as an ftp:// address ending in "/".
     ''' </summary>
-    Private Function FTPAdresse() As String
+    Friend Function FTPAdresse() As String
         Dim Adresse As String = Trim(My.Settings.OSFTPServer)
         If Not Adresse.ToLower.StartsWith("ftp://") Then Adresse = "ftp://" & Adresse
         If Not Adresse.EndsWith("/") Then Adresse &= "/"
