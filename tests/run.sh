@@ -10,7 +10,8 @@ bin=tests/TelreNo.Tests/bin/Debug/net48
 umgebung=$(mktemp -d)
 mkdir -p "$umgebung/Desktop"
 export XDG_CONFIG_HOME="$umgebung/config" XDG_DATA_HOME="$umgebung/data" XDG_DESKTOP_DIR="$umgebung/Desktop"
-LANG=de_DE.UTF-8 MONO_IOMAP=all timeout 1800 xvfb-run -a -s "-screen 0 1600x1000x24" mono "$konsole" "$bin/TelreNo.Tests.dll" --labels=After --result="$bin/TestResult.xml" > "$bin/nunit.log" 2>&1
+# Ein Fenstermanager (openbox) auf der Xvfb-Anzeige: erst mit ihm meldet Mono den Dialogen Activated.
+LANG=de_DE.UTF-8 MONO_IOMAP=all timeout 1800 xvfb-run -a -s "-screen 0 1600x1000x24" sh -c 'openbox & sleep 1; mono "$0" "$1" --labels=After --result="$2"' "$konsole" "$bin/TelreNo.Tests.dll" "$bin/TestResult.xml" > "$bin/nunit.log" 2>&1
 grep -E "^(=> |  (Failed|Error|Passed|Skipped)|[0-9]+\) |   at |Test Count)" "$bin/nunit.log" | grep -v "^=> " | head -200
 passed=$(grep -o 'passed="[0-9]*"' "$bin/TestResult.xml" 2>/dev/null | head -1 | tr -dc 0-9)
 failed=$(grep -o 'failed="[0-9]*"' "$bin/TestResult.xml" 2>/dev/null | head -1 | tr -dc 0-9)
