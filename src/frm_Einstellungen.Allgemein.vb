@@ -140,7 +140,7 @@ Partial Public Class frm_Einstellungen
 
     Private Sub PictureBox_GoogleMapsE_Click(sender As Object, e As EventArgs) Handles PictureBox_GoogleMapsE.Click
         If Trim(TextBox_GoogleAusgangspunkt.Text) = "" Then Exit Sub
-        Process.Start("https://www.google.com/maps/place/" & Replace(Trim(TextBox_GoogleAusgangspunkt.Text), " ", "+"))
+        OeffneLink("https://www.google.com/maps/place/" & Replace(Trim(TextBox_GoogleAusgangspunkt.Text), " ", "+"))
     End Sub
 
 #End Region
@@ -492,7 +492,7 @@ Partial Public Class frm_Einstellungen
     Private Sub btn_Sendungsverfolgung_Click(sender As Object, e As EventArgs) Handles btn_Sendungsverfolgung.Click
         My.Settings.TrackingLink = Trim(TextBox_Trackinglink.Text)
         If My.Settings.TrackingLink = "" Then Exit Sub
-        Process.Start(My.Settings.TrackingLink)
+        OeffneLink(My.Settings.TrackingLink)
     End Sub
 
 #End Region

@@ -71,7 +71,7 @@ Partial Public Class frm_Einstellungen
     End Sub
 
     Private Sub btn_etikettenkaufen_Click(sender As Object, e As EventArgs) Handles btn_etikettenkaufen.Click
-        Process.Start("https://www.shop.example/shop.asp?WG=AKT")
+        OeffneLink("https://www.shop.example/shop.asp?WG=AKT")
     End Sub
 
 End Class

@@ -80,7 +80,7 @@ Partial Public Class frm_Einstellungen
     End Sub
 
     Private Sub LinkLabel_EFSTADienst_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel_EFSTADienst.LinkClicked
-        Process.Start(LinkLabel_EFSTADienst.Text)
+        OeffneLink(LinkLabel_EFSTADienst.Text)
     End Sub
 
     Private Sub btn_statetest_Click(sender As Object, e As EventArgs) Handles btn_statetest.Click

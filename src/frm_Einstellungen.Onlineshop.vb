@@ -43,11 +43,11 @@ Partial Public Class frm_Einstellungen
     End Sub
 
     Private Sub LinkLabel_wix_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel_wix.LinkClicked
-        Process.Start("https://" & LinkLabel_wix.Text)
+        OeffneLink("https://" & LinkLabel_wix.Text)
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        Process.Start("https://" & LinkLabel1.Text)
+        OeffneLink("https://" & LinkLabel1.Text)
     End Sub
 
     ''' <summary>

@@ -59,13 +59,13 @@ Partial Public Class frm_Einstellungen
     Private Sub btn_TestPayPalZahlung_Click(sender As Object, e As EventArgs) Handles btn_TestPayPalZahlung.Click
         TextBox_PayPal_LostFocus(sender, e)
         Dim Link As String = ErstellePayPalLink("Testzahlung", 1)
-        If Link <> "" Then Process.Start(Link)
+        If Link <> "" Then OeffneLink(Link)
     End Sub
 
     Private Sub btn_TestPayLinkZahlung_Click(sender As Object, e As EventArgs) Handles btn_TestPayLinkZahlung.Click
         TextBox_PayPal_LostFocus(sender, e)
         Dim Link As String = ErstelleShopZahlungsLinkVPos("Testzahlung", 1, "", "")
-        If Link <> "" Then Process.Start(Link)
+        If Link <> "" Then OeffneLink(Link)
     End Sub
 
     Private Sub TextBox_ZahlCode_LostFocus(sender As Object, e As EventArgs) Handles TextBox_ZahlCodeIban.LostFocus, TextBox_ZahlCodeBIC.LostFocus, TextBox_ZahlCodeEmpfaenger.LostFocus

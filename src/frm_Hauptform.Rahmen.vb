@@ -164,18 +164,6 @@ Partial Public Class frm_Hauptform
     End Sub
 
     ''' <summary>
-    ''' Starts a web address or program; a target that cannot be started gives a message.
-    ''' </summary>
-    Private Sub OeffneLink(ByVal Ziel As String)
-        ' Unter Mono wirft Process.Start, wenn kein Programm für das Ziel eingerichtet ist
-        Try
-            Process.Start(Ziel)
-        Catch ex As System.ComponentModel.Win32Exception
-            MessageBox.Show(Ziel & " konnte nicht geöffnet werden:" & vbCrLf & ex.Message, "Aufruf nicht möglich", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        End Try
-    End Sub
-
-    ''' <summary>
     ''' Presentation mode hides internal figures: the forecast panel and the earnings, sales and
     ''' purchase price columns of the lists. Users with rights 2 cannot leave it.
     ''' </summary>

@@ -48,7 +48,7 @@ Public Class frm_update
             .UseShellExecute = True
             .Verb = "runas"
         End With
-        p.Start()
+        OeffneLink(p.StartInfo)
 
         My.Settings.Save()
         End

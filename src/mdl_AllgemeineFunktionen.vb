@@ -932,6 +932,22 @@ EndOfSub:
     
 #End Region
 
+    ''' <summary>
+    ''' Starts a web address, document or program; a target that cannot be started gives a message.
+    ''' </summary>
+    Public Sub OeffneLink(ByVal Ziel As String)
+        OeffneLink(New ProcessStartInfo(Ziel))
+    End Sub
+
+    Public Sub OeffneLink(ByVal Ziel As ProcessStartInfo)
+        ' Unter Mono wirft Process.Start, wenn kein Programm für das Ziel eingerichtet ist
+        Try
+            Process.Start(Ziel)
+        Catch ex As System.ComponentModel.Win32Exception
+            MessageBox.Show(Ziel.FileName & " konnte nicht geöffnet werden:" & vbCrLf & ex.Message, "Aufruf nicht möglich", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
 #Region "GoogleMaps anzeigen"
     
     Public Sub GoogleMapsSuche(SSSS As String, PPPP As String, OOOO As String)

@@ -1414,7 +1414,7 @@ VerschiebeErsterPreis:
                 ' The PDF is written first and only then opened with its associated program. After
                 ' that the document is closed.
                 .WriteDoc(Path.Combine(TelreNo_DatenOrdner, "pdf", .SaveFileName))
-                System.Diagnostics.Process.Start(Path.Combine(TelreNo_DatenOrdner, "pdf", .SaveFileName))
+                OeffneLink(Path.Combine(TelreNo_DatenOrdner, "pdf", .SaveFileName))
                 .CloseDoc()
             End If
 
@@ -2031,7 +2031,7 @@ VerschiebeErsterPreis:
                 Dim BarbelegDateiName As String = Path.Combine(TelreNo_DatenOrdner, "pdf", "Barbeleg_" & Titel & "_" & Now.ToShortDateString & ".pdf")
 
                 .WriteDoc(BarbelegDateiName)
-                System.Diagnostics.Process.Start(BarbelegDateiName)
+                OeffneLink(BarbelegDateiName)
                 .CloseDoc()
             End If
 
@@ -2196,7 +2196,7 @@ VerschiebeErsterPreis:
                 Dim BestellungDateiName As String = Path.Combine(TelreNo_DatenOrdner, "pdf", "Lagerzugang_zu_" & Bestellnummer & "_" & Now.ToShortDateString & ".pdf")
 
                 .WriteDoc(BestellungDateiName)
-                System.Diagnostics.Process.Start(BestellungDateiName)
+                OeffneLink(BestellungDateiName)
                 .CloseDoc()
             End If
 
@@ -2964,7 +2964,7 @@ VerschiebeErsterPreis:
                 ' The file name combines the checked ID and the short date in the current culture.
                 Dim UIDDateiName As String = Path.Combine(TelreNo_DatenOrdner, "pdf", "UID-Bestaetigung " & mdl_hauptmodul.GepruefteUID_UID & " " & Now.ToShortDateString & ".pdf")
                 .WriteDoc(UIDDateiName)
-                System.Diagnostics.Process.Start(UIDDateiName)
+                OeffneLink(UIDDateiName)
                 .CloseDoc()
             End If
 

@@ -178,7 +178,7 @@ Public Class AuftragseditorTests
                                                               End Sub)
         Dim Einstellungen = Testumgebung.Einstellungen
         Dim FensterVorher = Application.OpenForms.Cast(Of Form).ToList()
-        Einstellungen.EFSTA_Aktiv = True : Einstellungen.EFSTA_IP = "127.0.0.1" : Einstellungen.EFSTA_Kassennummer = "K9" : Einstellungen.UseInternPDFViewer = True
+        Einstellungen.EFSTA_Aktiv = True : Einstellungen.EFSTA_IP = "127.0.0.1" : Einstellungen.EFSTA_Kassennummer = "K9" : Einstellungen.UseInternPDFViewer = False
         Try
             Testumgebung.Klicke(F.btn_neuRechnung)
             Dim Nummer As String = AktuellerAuftrag(1).Auftragsnummer
@@ -193,6 +193,9 @@ Public Class AuftragseditorTests
             Assert.AreEqual(55.0, FiscalBelege(1).Betrag, 0.001)
             Assert.AreEqual("Barbeleg " & FiscalBelege(1).BarBelegNummer.ToString, Kassenbucheintraege(Nummer).Single().Buchungstext_Zusatz)
             Assert.AreEqual("", EFSTA_TRAC_Code, "für den nächsten Beleg geleert")
+            ' Der Barbeleg ist geschrieben; dass Mono ihn nicht öffnen kann, hält die Zahlung nicht auf.
+            CollectionAssert.Contains(Testumgebung.Meldungen, "Aufruf nicht möglich")
+            Assert.AreEqual(55.0, AktuellerAuftrag(1).Abschlag, 0.001)
         Finally
             Einstellungen.EFSTA_Aktiv = False
             Register.Stop()

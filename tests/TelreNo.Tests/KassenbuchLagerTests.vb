@@ -53,6 +53,11 @@ Public Class KassenbuchLagerTests
         Assert.AreEqual("120,50", Zeilen(0).SubItems(5).Text)
         Assert.AreEqual("-20,25", Zeilen(1).SubItems(6).Text)
         Assert.AreEqual(FormatNumber(Vorher + 100.25, 2), Zeilen(1).SubItems(7).Text)
+
+        ' Liste drucken mit der Standardeinstellung: das PDF wird geschrieben, Mono kann es nicht öffnen.
+        F.ToolStripMenuItem16.PerformClick()
+        Assert.IsTrue(File.Exists(Path.Combine(Testumgebung.Datenordner, "pdf", "Kassenbuch " & F.lbl_datum.Text & "_TelreNo.pdf")))
+        CollectionAssert.Contains(Testumgebung.Meldungen, "Aufruf nicht möglich")
     End Sub
 
     <Test>
@@ -133,7 +138,6 @@ Public Class KassenbuchLagerTests
         SpeichereArtikel(Artikel, 0, 0, 5)
         SpeichereAuftrag(Bestellung, 5, Now, 20, 0, New AuftragPosStructure With {.Artikelnummer = Artikel, .Artikelbezeichnung = "Artikel " & Artikel, .Menge = 10, .Einkaufspreis = 2})
         Dim Fenster = Application.OpenForms.Cast(Of Form).ToList()
-        Testumgebung.Einstellungen.UseInternPDFViewer = True
         Try
             Testumgebung.Klicke(F.btn_lager)
             Testumgebung.Klicke(F.btn_Lagerzugang)
@@ -153,13 +157,14 @@ Public Class KassenbuchLagerTests
                 Testumgebung.Klicke(F.btn_LagerZubuchen)
             Next
         Finally
-            Testumgebung.Einstellungen.UseInternPDFViewer = False
             For Each Vorschau In Application.OpenForms.Cast(Of Form).Except(Fenster).ToList()
                 Vorschau.Close()
             Next
         End Try
 
         Assert.AreEqual(15, Bestand(Artikel), 0.001)
+        ' Der Lagerzugangsbeleg ist geschrieben; dass Mono ihn nicht öffnen kann, hält die Buchung nicht auf.
+        CollectionAssert.Contains(Testumgebung.Meldungen, "Aufruf nicht möglich")
         LadeBestellungen(Artikel)
         Assert.AreEqual(2, AnzahlBestellungenGeladen)
         Assert.AreEqual({4.0, 6.0}, {Bestellungen(1).Menge, Bestellungen(2).Menge}.OrderBy(Function(m) m).ToArray())

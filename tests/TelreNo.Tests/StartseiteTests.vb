@@ -208,4 +208,25 @@ Public Class StartseiteTests
         Assert.IsTrue(Neu.Panel1.Visible)
     End Sub
 
+    <Test>
+    Public Sub Schnellzugriff_EinstellungenSpringenBeimAktivierenZuWeitereEinstellungen()
+        Dim F = Startseite()
+        Dim Individuell As Boolean
+        ' Der Sprung geschieht in Activated, das Mono nur mit einem Fenstermanager meldet.
+        Dim Uhr As New System.Windows.Forms.Timer With {.Interval = 2000}
+        AddHandler Uhr.Tick, Sub()
+                                 Dim E = Application.OpenForms.OfType(Of frm_Einstellungen).FirstOrDefault(Function(Fenster) Fenster.Modal)
+                                 If E Is Nothing Then Exit Sub
+                                 Uhr.Stop()
+                                 Individuell = E.Panel_Individuell.Visible
+                                 E.Close()
+                             End Sub
+        Uhr.Start()
+        Testumgebung.Klicke(F.btn_Quicklinks)
+        F.ContextMenuQuicklinks.Items.Cast(Of ToolStripItem).First(Function(i) i.Tag.ToString = "Settings").PerformClick()
+        Uhr.Stop()
+        Assert.IsTrue(Individuell)
+        Assert.IsFalse(SpringeZuWeitereEinstellungen)
+    End Sub
+
 End Class
