@@ -874,6 +874,28 @@ Partial Public Class frm_Hauptform
         End With
     End Sub
 
+    Private Sub ListView_Shopbilder_DragEnter(sender As Object, e As DragEventArgs) Handles ListView_Shopbilder.DragEnter
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Then e.Effect = DragDropEffects.Copy
+    End Sub
+
+    ''' <summary>
+    ''' Gezogene JPEG- und PDF-Dateien kommen als Produktfotos\&lt;Artikelnummer&gt;_n unter der
+    ''' nächsten freien Nummer n dazu (JPEG als .jpg, wie Etiketten und Vorschau es suchen).
+    ''' </summary>
+    Private Sub ListView_Shopbilder_DragDrop(sender As Object, e As DragEventArgs) Handles ListView_Shopbilder.DragDrop
+        Dim Ordner As String = IO.Path.Combine(TelreNo_DatenOrdner, "Produktfotos")
+        For Each Datei As String In CType(e.Data.GetData(DataFormats.FileDrop), String())
+            Dim Endung As String = IO.Path.GetExtension(Datei).ToLower.Replace(".jpeg", ".jpg")
+            If Endung <> ".jpg" And Endung <> ".pdf" Then Continue For
+            Dim n As Integer = 1
+            Do While IO.Directory.GetFiles(Ordner, AktuellerArtikel(1).Artikelnummer & "_" & n.ToString & ".*").Length > 0
+                n += 1
+            Loop
+            IO.File.Copy(Datei, IO.Path.Combine(Ordner, AktuellerArtikel(1).Artikelnummer & "_" & n.ToString & Endung))
+        Next
+        ZeigeShopbilder()
+    End Sub
+
     Private Function GewaehltesShopbild() As String
         If ListView_Shopbilder.SelectedItems.Count = 0 Then Return ""
         Return ListView_Shopbilder.SelectedItems(0).Tag.ToString

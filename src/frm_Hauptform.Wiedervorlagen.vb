@@ -188,11 +188,13 @@ Partial Public Class frm_Hauptform
         ZeigeWiedervorlageImEditor()
     End Sub
 
+    ''' <summary>
+    ''' Moves the due date to tomorrow ("auf morgen verschieben") and stores the reminder.
+    ''' </summary>
     Private Sub btn_WVerledigt_Click(sender As Object, e As EventArgs) Handles btn_WVerledigt.Click
         If WVInBearbeitung = 0 Then Exit Sub
-        Wiedervorlagen(WVInBearbeitung).erledigt = True
-        SpeichereWiedervorlage(WVInBearbeitung)
-        ZeigeWiedervorlagen(AktuellerWVZeitraum)
+        DateTimePicker_WVTermin.Value = Now.Date.AddDays(1)
+        btn_WVSpeichern_Click(sender, e)
     End Sub
 
     Private Sub btn_WVloeschen_Click(sender As Object, e As EventArgs) Handles btn_WVloeschen.Click

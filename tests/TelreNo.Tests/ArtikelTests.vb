@@ -354,4 +354,42 @@ Public Class ArtikelTests
         Testumgebung.Klicke(F.btn_NAAbbrechen)
     End Sub
 
+    ' Auf die Fotoliste gezogene Dateien kommen unter der nächsten freien Nummer nach Produktfotos und in den Shopexport.
+    <Test>
+    Public Sub Gezogenes_Foto_kommt_in_Liste_Ordner_und_Shopexport()
+        Dim Nummer = Testumgebung.NeueKennung("H11-")
+        Testumgebung.Klicke(F.btn_neuerArtikel)
+        F.TextBox_NAArtikelnummer.Text = Nummer
+        F.checkbox_NAWebaktiv.Checked = True
+        Testumgebung.Klicke(F.btn_NASpeichern)
+        WaehleArtikel(Nummer)
+        Testumgebung.Klicke(F.btn_ArtikelBearbeiten)
+        Testumgebung.Klicke(F.btn_NAShopbilderBearbeiten)
+        Dim Foto = Path.Combine(Testumgebung.Datenordner, "Kamera.JPEG"), Blatt = Path.Combine(Testumgebung.Datenordner, "Datenblatt.pdf")
+        Using Bild As New System.Drawing.Bitmap(40, 30)
+            Bild.Save(Foto, System.Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        File.WriteAllText(Blatt, "%PDF-1.4")
+        Dim Daten As New DataObject(DataFormats.FileDrop, New String() {Foto, Blatt})
+        Testumgebung.Aufruf(F.ListView_Shopbilder, "OnDragDrop", New DragEventArgs(Daten, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+        Assert.AreEqual({Nummer & "_1.jpg", Nummer & "_2.pdf"}, F.ListView_Shopbilder.Items.Cast(Of ListViewItem).Select(Function(l) l.Text).OrderBy(Function(t) t).ToArray())
+        Assert.IsTrue(File.Exists(Path.Combine(Testumgebung.Datenordner, "Produktfotos", Nummer & "_1.jpg")))
+        Testumgebung.Klicke(F.btn_NAAbbrechen)
+
+        Dim Desktop = Path.Combine(Testumgebung.Datenordner, "Desktop")
+        Directory.CreateDirectory(Desktop)
+        Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Desktop)
+        Testumgebung.Einstellungen.Onlineshop_Anbieter = 1
+        Testumgebung.Einstellungen.WIX_URL = "https://shop.test"
+        Try
+            Testumgebung.Klicke(F.btn_OSDBUpload)
+        Finally
+            Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Nothing)
+            Testumgebung.Einstellungen.Onlineshop_Anbieter = 0
+            Testumgebung.Einstellungen.WIX_URL = ""
+        End Try
+        Dim Zeile = File.ReadAllLines(Path.Combine(Desktop, "TelreNo_WIX_Artikelexport.csv")).Single(Function(z) z.StartsWith("""" & Nummer & """"))
+        StringAssert.Contains("https://shop.test/Produktfotos/" & Nummer & "_1.jpg;", Zeile)
+    End Sub
+
 End Class

@@ -69,13 +69,13 @@ Public Class WiedervorlagenTests
         Assert.AreEqual(Now.Date.AddDays(7).AddMonths(1), Gespeichert(Titel).FaelligkeitAlsDatum)
         Assert.AreEqual(1, Wiedervorlagen.Count(Function(w) w.Titel = Titel), "verschoben, nicht verdoppelt")
 
-        ' Erledigt bleibt grau in der Liste; im Archiv steht, was bis heute fällig war.
+        ' Als erledigt gespeichert bleibt grau in der Liste; im Archiv steht, was bis heute fällig war.
         Dim Erledigt As String = Testumgebung.NeueKennung("H12-")
         Lege(Erledigt, Now)
         Testumgebung.Klicke(F.btn_WVheute)
-        Zeile(Erledigt).Selected = True
-        Testumgebung.Klicke(F.btn_WVerledigt)
-        Assert.IsTrue(Gespeichert(Erledigt).erledigt)
+        Dim Index As Integer = CInt(Zeile(Erledigt).Tag)
+        Wiedervorlagen(Index).erledigt = True
+        SpeichereWiedervorlage(Index)
         Testumgebung.Klicke(F.btn_WVArchiv)
         Assert.AreEqual(System.Drawing.Color.Gray, Zeile(Erledigt).ForeColor)
         Assert.IsNull(Zeile(Titel), "noch nicht fällig")
@@ -84,6 +84,21 @@ Public Class WiedervorlagenTests
         Zeile(Erledigt).Selected = True
         Testumgebung.Klicke(F.btn_WVloeschen)
         Assert.IsNull(Zeile(Erledigt))
+    End Sub
+
+    ' "auf morgen verschieben" setzt die Fälligkeit auf morgen; die Wiedervorlage bleibt offen.
+    <Test>
+    Public Sub AufMorgenVerschieben_StehtUnterMorgen()
+        Dim Titel As String = Testumgebung.NeueKennung("H12-")
+        Lege(Titel, Now)
+        Testumgebung.Klicke(F.btn_WVheute)
+        Zeile(Titel).Selected = True
+        Testumgebung.Klicke(F.btn_WVerledigt)
+        Assert.IsNull(Zeile(Titel), "nicht mehr heute fällig")
+        Testumgebung.Klicke(F.btn_WValle)
+        Assert.AreEqual(Now.Date.AddDays(1).ToString("dd.MM.yyyy"), Zeile(Titel).Text)
+        Assert.AreNotEqual(System.Drawing.Color.Gray, Zeile(Titel).ForeColor)
+        Assert.IsFalse(Gespeichert(Titel).erledigt)
     End Sub
 
     ' Nach jedem Neuladen hat die Liste neue Indizes: Speichern darf keine andere Zeile treffen.
