@@ -291,6 +291,11 @@ Partial Public Class frm_Hauptform
             If IsDate(TextBox_Mahndatum1.Text) Then .Mahndatum1 = CDate(TextBox_Mahndatum1.Text) Else .Mahndatum1 = Nothing
             If IsDate(TextBox_Mahndatum2.Text) Then .Mahndatum2 = CDate(TextBox_Mahndatum2.Text) Else .Mahndatum2 = Nothing
             If IsDate(TextBox_Mahndatum3.Text) Then .Mahndatum3 = CDate(TextBox_Mahndatum3.Text) Else .Mahndatum3 = Nothing
+            ' The dunning level is the highest date that is set, however the dates were entered.
+            .Mahnstatus = 0
+            If .Mahndatum1 <> Nothing Then .Mahnstatus = 1
+            If .Mahndatum2 <> Nothing Then .Mahnstatus = 2
+            If .Mahndatum3 <> Nothing Then .Mahnstatus = 3
             If CheckBox_Auftraggedruckt.Checked Then .Gedruckt = 1 Else .Gedruckt = 0
             If CheckBox_AuftragGemailt.Checked Then .Geemailt = 1 Else .Geemailt = 0
             lbl_neuerauftragTitel.Text = AuftragsTypen(.Art).Bezeichnung
@@ -754,6 +759,11 @@ Partial Public Class frm_Hauptform
         ' The order list must read the database again.
         AuftraegeGeladen = False
         If AktuellerAuftrag(1).aktiv = 1 Then lbl_AuftragStatus.Text = "abgeschlossen" Else lbl_AuftragStatus.Text = "gespeichert"
+        ' After a stock booking the order can't be cancelled, only saved: saving ends it.
+        If AuftragsAbbruchWegenLagerBuchungNichtMehrMoeglich = True Then
+            AuftragsAbbruchWegenLagerBuchungNichtMehrMoeglich = False
+            btn_auftragabbrechen_Click(sender, e)
+        End If
     End Sub
 
     ''' <summary>
@@ -924,8 +934,8 @@ Partial Public Class frm_Hauptform
 #Region "Mahnwesen"
 
     ''' <summary>
-    ''' Sets (or clears) the dunning date of Stufe to today; the dunning level is the highest date
-    ''' that is set.
+    ''' Sets (or clears) the dunning date of Stufe to today; UebernehmeAuftragsfelder works out the
+    ''' dunning level.
     ''' </summary>
     Private Sub SetzeMahndatum(ByVal Stufe As Integer, ByVal Setzen As Boolean)
         Dim Datum As String = ""
@@ -939,12 +949,6 @@ Partial Public Class frm_Hauptform
                 TextBox_Mahndatum3.Text = Datum
         End Select
         UebernehmeAuftragsfelder()
-        With AktuellerAuftrag(1)
-            .Mahnstatus = 0
-            If .Mahndatum1 <> Nothing Then .Mahnstatus = 1
-            If .Mahndatum2 <> Nothing Then .Mahnstatus = 2
-            If .Mahndatum3 <> Nothing Then .Mahnstatus = 3
-        End With
     End Sub
 
     Private Sub btn_SetMahnDatum_Click(sender As Object, e As EventArgs) Handles btn_SetMahnDatum1.Click, btn_SetMahnDatum2.Click, btn_SetMahnDatum3.Click

@@ -27,6 +27,8 @@ Partial Public Class frm_Hauptform
         btn_kaufen.Visible = DemoModus
         ' im Designer verborgen; sonst öffnet nichts die Einstellungen
         btn_einstellungen.Visible = True
+        ' Monos eigenes Kontextmenü jeder TextBox käme vor ContextMenuPreis (Preisrechner)
+        Txt_ArtNeuNormalpreis.ContextMenu = Nothing
 
         CheckBox_Präsentationsmodus.Checked = My.Settings.Praesentationsmodus
         CheckBox_Detailsuche.Checked = My.Settings.DetailsucheInDenPositionen

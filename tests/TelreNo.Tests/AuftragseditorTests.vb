@@ -159,6 +159,39 @@ Public Class AuftragseditorTests
     End Sub
 
     <Test>
+    Public Sub Abrechnen_NachLagerbuchungBeendetSpeichernDenAuftrag()
+        Testumgebung.Klicke(F.btn_neuRechnung)
+        NimmArtikel(Artikel2, "1")
+        BeantworteBarbeleg("55")
+        Testumgebung.Klicke(F.btn_AuftragAbrechnenInAuftrag)
+        Testumgebung.Meldungen.Clear()
+        Testumgebung.Klicke(F.btn_auftragabbrechen)
+        CollectionAssert.Contains(Testumgebung.Meldungen, "Abbruch nicht möglich")
+        Assert.IsTrue(AuftragistOffen)
+
+        Testumgebung.Klicke(F.btn_AuftragSpeichern)
+        Assert.IsFalse(AuftragistOffen, "Speichern beendet den Auftrag")
+        Assert.IsFalse(F.Panel_NeuerAuftrag.Visible)
+    End Sub
+
+    <Test>
+    Public Sub Mahnstufe_FolgtGetipptenUndUngueltigenMahndaten()
+        Testumgebung.Klicke(F.btn_neuRechnung)
+        Dim Nummer As String = AktuellerAuftrag(1).Auftragsnummer
+        Testumgebung.Klicke(F.btn_SetMahnDatum1)
+        F.TextBox_Mahndatum2.Text = "02.03.2026"
+        Testumgebung.Aufruf(F.TextBox_Mahndatum2, "OnLostFocus", EventArgs.Empty)
+        Assert.AreEqual(2, AktuellerAuftrag(1).Mahnstatus)
+
+        ' Ein ungültiges Datum wird als leer gespeichert und senkt die Stufe.
+        F.TextBox_Mahndatum2.Text = "31.02.2026"
+        Testumgebung.Aufruf(F.TextBox_Mahndatum2, "OnLostFocus", EventArgs.Empty)
+        Testumgebung.Klicke(F.btn_AuftragSpeichern)
+        LadeAuftragUndPositionen(Nummer)
+        Assert.AreEqual(1, AktuellerAuftrag(1).Mahnstatus)
+    End Sub
+
+    <Test>
     Public Sub Abrechnen_MitEFSTA_RegistriertDenBarbelegUndVermerktIhnImKassenbuch()
         ' Ein Register auf 127.0.0.1:5618 (fester Port in SendEFSTA_V2), das einen Beleg annimmt.
         Dim Register As New System.Net.HttpListener
