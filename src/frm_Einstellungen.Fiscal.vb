@@ -103,12 +103,7 @@ Partial Public Class frm_Einstellungen
 
     Private Sub ErstelleNullbelegUndListe(ArtDesNullbeleges As String)
         Cursor = Cursors.WaitCursor
-        Try
-            ErstelleEFSTANullBeleg(ArtDesNullbeleges)
-        Catch ex As System.ComponentModel.Win32Exception
-            ' Der Beleg ist als PDF geschrieben; ohne Programm für PDF-Dateien bleibt er im Ordner pdf.
-            MessageBox.Show("Der Beleg wurde als PDF im Ordner " & IO.Path.Combine(TelreNo_DatenOrdner, "pdf") & " gespeichert.", "Beleg gespeichert", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
-        End Try
+        ErstelleEFSTANullBeleg(ArtDesNullbeleges)
         ZeigeFiscalBelegeInListView()
         Cursor = Cursors.Default
     End Sub
@@ -172,11 +167,7 @@ Partial Public Class frm_Einstellungen
     Private Sub ListView_Fiscalbelege_DoubleClick(sender As Object, e As EventArgs) Handles ListView_Fiscalbelege.DoubleClick
         If AktuellerFiscalBelegIndex = 0 Then Exit Sub
         With FiscalBelege(AktuellerFiscalBelegIndex)
-            Try
-                DruckeBarbeleg(.BarBelegNummer, "Nachdruck " & .Auftragsnummer, .Datum, .Zahlart, .Betrag, .EFSTA_Code, .EFSTA_Label)
-            Catch ex As System.ComponentModel.Win32Exception
-                MessageBox.Show("Der Beleg wurde als PDF im Ordner " & IO.Path.Combine(TelreNo_DatenOrdner, "pdf") & " gespeichert.", "Beleg gespeichert", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
-            End Try
+            DruckeBarbeleg(.BarBelegNummer, "Nachdruck " & .Auftragsnummer, .Datum, .Zahlart, .Betrag, .EFSTA_Code, .EFSTA_Label)
         End With
     End Sub
 

@@ -334,13 +334,8 @@ Partial Public Class frm_Hauptform
     End Sub
 
     Private Sub ToolStripMenuItem7_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem7.Click
-        Try
-            ' The columns (1070 pixels) are scaled to 25.5 cm, so they end with the page header at 27 cm.
-            DruckeListeA4(listview_Auftraege, lbl_Auftragtitel.Text, ComboBox_AuftragsTyp.Text & " " & ComboBox_Auftragsjahr.Text, 0.0238)
-        Catch ex As System.ComponentModel.Win32Exception
-            ' The list is written as PDF first; without a program for PDF files it stays in the pdf folder.
-            MessageBox.Show("Die Auftragsliste wurde als PDF im Ordner " & IO.Path.Combine(TelreNo_DatenOrdner, "pdf") & " gespeichert.", "Auftragsliste drucken", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
-        End Try
+        ' The columns (1070 pixels) are scaled to 25.5 cm, so they end with the page header at 27 cm.
+        DruckeListeA4(listview_Auftraege, lbl_Auftragtitel.Text, ComboBox_AuftragsTyp.Text & " " & ComboBox_Auftragsjahr.Text, 0.0238)
     End Sub
 
     ''' <summary>

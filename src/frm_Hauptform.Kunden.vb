@@ -691,36 +691,19 @@ Partial Public Class frm_Hauptform
         UebernehmePLZOrt(PLZOrtTreffer(ListBox_PLZOrt.SelectedIndex))
     End Sub
 
-    ''' <summary>
-    ''' GoogleMapsSuche öffnet die Adresse im Browser; ohne Browser (etwa unter Mono) wirft
-    ''' Process.Start, dann wird die Adresse aus GlobalGoogleMapsURL gezeigt.
-    ''' </summary>
-    Private Sub ZeigeAdresseInGoogleMaps(ByVal Strasse As String, ByVal PLZ As String, ByVal Ort As String)
-        Try
-            GoogleMapsSuche(Strasse, PLZ, Ort)
-        Catch ex As System.ComponentModel.Win32Exception
-            MessageBox.Show("Der Browser konnte nicht geöffnet werden:" & vbCrLf & GlobalGoogleMapsURL, "Google Maps", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        End Try
-    End Sub
-
     Private Sub PictureBox_GoogleMapsR_Click(sender As Object, e As EventArgs) Handles PictureBox_GoogleMapsR.Click
-        ZeigeAdresseInGoogleMaps(TextBox_NKStrasseR.Text, TextBox_NKPLZR.Text, TextBox_NKOrtR.Text)
+        GoogleMapsSuche(TextBox_NKStrasseR.Text, TextBox_NKPLZR.Text, TextBox_NKOrtR.Text)
     End Sub
 
     Private Sub PictureBox_GoogleMapsL_Click(sender As Object, e As EventArgs) Handles PictureBox_GoogleMapsL.Click
-        ZeigeAdresseInGoogleMaps(TextBox_NKStrasseL.Text, TextBox_NKPLZL.Text, TextBox_NKOrtL.Text)
+        GoogleMapsSuche(TextBox_NKStrasseL.Text, TextBox_NKPLZL.Text, TextBox_NKOrtL.Text)
     End Sub
 
     Private Sub btn_EdiktSuche_Click(sender As Object, e As EventArgs) Handles btn_EdiktSuche.Click
         ' Ediktsdatei der Justiz: Suche nach der Firma, sonst nach dem Nachnamen.
         Dim Suchbegriff As String = Trim(TextBox_NKFirmaR.Text)
         If Suchbegriff = "" Then Suchbegriff = Trim(TextBox_NKNachnameR.Text)
-        ' Ohne Browser (etwa unter Mono) wirft Process.Start in EdiktSuche.
-        Try
-            EdiktSuche(Suchbegriff)
-        Catch ex As System.ComponentModel.Win32Exception
-            MessageBox.Show("Der Browser konnte nicht geöffnet werden:" & vbCrLf & ex.Message, "Ediktsdatei", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        End Try
+        EdiktSuche(Suchbegriff)
     End Sub
 
     ''' <summary>

@@ -966,7 +966,7 @@ EndOfSub:
         UrlGoogleMaps = UrlGoogleMaps.Replace("PPPP", PPPP.Replace(" ", "+"))
         UrlGoogleMaps = UrlGoogleMaps.Replace("OOOO", OOOO.Replace(" ", "+"))
         GlobalGoogleMapsURL = UrlGoogleMaps
-        Process.Start(UrlGoogleMaps)
+        OeffneLink(UrlGoogleMaps)
         Return
     End Sub
 #End Region
@@ -977,7 +977,7 @@ EndOfSub:
         Dim UrlEdikt As String
         UrlEdikt = "https://edikte.justiz.gv.at/edikte/id/idedi8.nsf/suchedi?SearchView&subf=v&SearchOrder=4&FT=#KUNDE#&SDatArt1=&SDatWert3=&SDatWert4=&SDatWert1=&SDatWert2=&ftquery=Neustadt&query=%28%28#KUNDE#%29%29"
         UrlEdikt = UrlEdikt.Replace("#KUNDE#", SuchString)
-        Process.Start(UrlEdikt)
+        OeffneLink(UrlEdikt)
         Return
     End Sub
 
