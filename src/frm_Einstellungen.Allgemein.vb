@@ -163,6 +163,8 @@ Partial Public Class frm_Einstellungen
         Textbox_UserCodeConfig.Text = Mitarbeiter(AktuellerUserInBearbeitung).Code
         ComboBox_UserRechteConfig.SelectedIndex = Mitarbeiter(AktuellerUserInBearbeitung).Rechte - 1
         checkbox_UserNameImmerAngemeldet.Checked = (Mitarbeiter(AktuellerUserInBearbeitung).Name = My.Settings.LokalerStandardUser)
+        btn_SpeichereUserName.Enabled = True
+        btn_LoescheUserName.Enabled = True
     End Sub
 
     Private Sub btn_NeuUserName_Click(sender As Object, e As EventArgs) Handles btn_NeuUserName.Click
@@ -231,6 +233,8 @@ Partial Public Class frm_Einstellungen
         Dim Index As Integer = ListView_Zahlungsbedingungen.SelectedItems(0).SubItems(0).Text
         TextBox_ZahlungsbedingungKurz.Text = Zahlungsbedingungen(Index).Bezeichnung
         TextBox_ZahlungsbedingungLang.Text = Zahlungsbedingungen(Index).Text
+        btn_ZahlungsbedingungSpeichern.Enabled = True
+        btn_ZahlungsbedingungLoeschen.Enabled = True
     End Sub
 
     Private Sub btn_ZahlungsbedingungNeu_Click(sender As Object, e As EventArgs) Handles btn_ZahlungsbedingungNeu.Click
@@ -272,6 +276,8 @@ Partial Public Class frm_Einstellungen
         Dim Index As Integer = ListView_Textbausteine.SelectedItems(0).SubItems(0).Text
         TextBox_TextbausteineKurztext.Text = Textbausteine(Index).Bezeichnung
         TextBox_TextbausteineLangtext.Text = Textbausteine(Index).Text
+        btn_TextbausteineSpeichern.Enabled = True
+        btn_textbausteineLoeschen.Enabled = True
     End Sub
 
     Private Sub btn_TextbausteineNeu_Click(sender As Object, e As EventArgs) Handles btn_TextbausteineNeu.Click
@@ -614,6 +620,7 @@ Partial Public Class frm_Einstellungen
         ReDim SpeedTestDaten(1)
         ProgressBar_Speedtest.Value = 2
         lbl_MessergebnisMS.Text = Uhr.ElapsedMilliseconds.ToString & " ms"
+        lbl_MessergebnisMS.Visible = True
         Cursor = Cursors.Default
     End Sub
 

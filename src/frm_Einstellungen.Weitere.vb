@@ -127,6 +127,8 @@ Partial Public Class frm_Einstellungen
         QuickLinkIndex = ListView_Quicklinks.SelectedItems(0).SubItems(0).Text
         TextBox_QuicklinkBezeichnung.Text = Quicklinks(QuickLinkIndex).Bezeichnung
         TextBox_QuicklinkURL.Text = Quicklinks(QuickLinkIndex).URL
+        btn_QuicklinkSpeichern.Enabled = True
+        btn_QuicklinkLoeschen.Enabled = True
     End Sub
 
     Private Sub btn_QuicklinkNeu_Click(sender As Object, e As EventArgs) Handles btn_QuicklinkNeu.Click

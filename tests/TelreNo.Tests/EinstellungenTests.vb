@@ -100,6 +100,28 @@ Public Class EinstellungenTests
     End Sub
 
     <Test>
+    Public Sub ListenAuswahl_GibtSpeichernUndLoeschenFrei()
+        NeuLaden()
+        ' Unter Mono meldet eine Liste ihre Auswahl erst, wenn ihr Bereich einmal gezeigt war
+        Testumgebung.Klicke(E.btn_individuell)
+        Testumgebung.Klicke(E.btn_sonstiges)
+        E.TextBox_ZahlungsbedingungKurz.Text = Eindeutig()
+        Testumgebung.Klicke(E.btn_ZahlungsbedingungNeu)
+        E.TextBox_TextbausteineKurztext.Text = Eindeutig()
+        Testumgebung.Klicke(E.btn_TextbausteineNeu)
+        Dim Listen As New Dictionary(Of ListView, Button()) From {{E.ListView_Benutzer, {E.btn_SpeichereUserName, E.btn_LoescheUserName}},
+            {E.ListView_Zahlungsbedingungen, {E.btn_ZahlungsbedingungSpeichern, E.btn_ZahlungsbedingungLoeschen}},
+            {E.ListView_Textbausteine, {E.btn_TextbausteineSpeichern, E.btn_textbausteineLoeschen}}, {E.ListView_Quicklinks, {E.btn_QuicklinkSpeichern, E.btn_QuicklinkLoeschen}}}
+        For Each Liste In Listen
+            Assert.IsFalse(Liste.Value.Any(Function(b) b.Enabled), Liste.Key.Name)
+            Liste.Key.Items(0).Selected = True
+            Assert.IsTrue(Liste.Value.All(Function(b) b.Enabled), Liste.Key.Name)
+        Next
+        Testumgebung.Klicke(E.btn_ZahlungsbedingungLoeschen)
+        Testumgebung.Klicke(E.btn_textbausteineLoeschen)
+    End Sub
+
+    <Test>
     Public Sub Zahlungsbedingung_NeuAendernLoeschen_NachNeuladen()
         Dim Name As String = Eindeutig()
         Testumgebung.Klicke(E.btn_sonstiges)
