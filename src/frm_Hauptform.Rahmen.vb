@@ -88,7 +88,8 @@ Partial Public Class frm_Hauptform
     ''' page). PerformClick needs the visible window, so this runs on Shown, not on Load.
     ''' </summary>
     Private Sub frm_Hauptform_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
-        frm_startfenster.Close()
+        ' Dispose, nicht Close: Mono überhört Close eines Fensters, solange dieses modale offen ist
+        frm_startfenster.Dispose()
 
         Select Case My.Settings.StartAufgabeZeigeAnWelcheDaten
             Case 1

@@ -117,7 +117,8 @@ Public Class Testumgebung
                                  If Haupt.Visible Then
                                      Uhr.Stop()
                                      HauptformWarSichtbar = True
-                                     StartseiteWarSichtbar = Haupt.Panel1.Visible And Haupt.Panel3.Visible And Not Haupt.Panel_Auftrag.Visible
+                                     ' Startseite ohne Auftragsliste, das Startfenster geschlossen
+                                     StartseiteWarSichtbar = Haupt.Panel1.Visible And Haupt.Panel3.Visible And Not Haupt.Panel_Auftrag.Visible And Not Application.OpenForms.OfType(Of frm_startfenster).Any()
                                      Haupt.Close()
                                  End If
                              End Sub
