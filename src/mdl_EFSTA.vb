@@ -84,6 +84,8 @@ Module mdl_EFSTA
 
                 Dim resStream As System.IO.Stream = response.GetResponseStream()
                 Dim StatemEFSTATen As String = New System.IO.StreamReader(resStream).ReadToEnd()
+                resStream.Close()
+                response.Close()
 
                 frm_EFSTA_Ausgabefenster.RichTextBox1.Text &= vbCrLf & "RECEIVE: " & vbCrLf & StatemEFSTATen & vbCrLf
 
@@ -127,6 +129,7 @@ Module mdl_EFSTA
                 My.Settings.EFSTA_STATE_AnzahlAusgefallenTotal += 1
 
                 frm_EFSTA_Ausgabefenster.RichTextBox1.Text &= "ERROR: " & response.StatusCode.ToString & vbCrLf
+                response.Close()
                 MessageBox.Show("Register konnte nicht korrekt angesprochen werden", "EFSTA-Register Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
                 EFSTA_TRAC_ResultRC = ""

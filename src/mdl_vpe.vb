@@ -2351,6 +2351,9 @@ VerschiebeErsterPreis:
                     NettoGesamt += Auftragsliste(x).Nettobetrag
                     ErloesGesamt += Auftragsliste(x).Erloes
 
+                    ' An empty payment type is grouped as "n/a", as in the payment section below,
+                    ' so it does not match a free slot.
+                    If Auftragsliste(x).Zahlart = "" Then Auftragsliste(x).Zahlart = "n/a"
                     For Zahlart As Integer = 1 To 200
                         If Auftragsliste(x).Zahlart = ArrayZahlart(Zahlart) Then
                             ArrayZahlartSumme(Zahlart) += Auftragsliste(x).Nettobetrag

@@ -1025,7 +1025,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Etikettenformular 1 (60mm)")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1 Barcode, Preis, Text, 30 * 60 mm")>  _
         Public Property EtikettenLayout() As String
             Get
                 Return CType(Me("EtikettenLayout"),String)

@@ -159,7 +159,7 @@ Namespace Global.IDEALSoftware.VpeProfessional
         End Property
         Private _PageFormat As PageFormat
 
-        ' Querformat tauscht Breite und Höhe, sodass die Seite breiter als hoch ist (und umgekehrt)
+        ' Querformat tauscht Breite und Höhe einer hochkant gesetzten Seite; Hochformat lässt die Seite, wie der Aufrufer sie gesetzt hat
         Public Property PageOrientation As PageOrientation
             Get
                 Return mPageOrientation
@@ -167,7 +167,7 @@ Namespace Global.IDEALSoftware.VpeProfessional
             Set(value As PageOrientation)
                 mPageOrientation = value
                 Dim Quer As Boolean = (value = Global.IDEALSoftware.VpeProfessional.PageOrientation.Landscape)
-                If Quer = (PageWidth < PageHeight) Then
+                If Quer And PageWidth < PageHeight Then
                     Dim h As Double = PageWidth
                     PageWidth = PageHeight
                     PageHeight = h

@@ -303,16 +303,23 @@ Public Class ArtikelTests
         WaehleArtikel(Nummer)
         Dim Druckordner = Path.Combine(Path.GetTempPath(), "TelreNo_Druck")
         Dim Vorher = If(Directory.Exists(Druckordner), Directory.GetFiles(Druckordner).Length, 0)
-        ' Im Dialog Layout 2 und 3 Stück wählen und "Etiketten drucken" drücken.
+        ' Wie nach der Installation das voreingestellte Layout lassen, im Dialog 3 Stück wählen und "Etiketten drucken" drücken.
+        Testumgebung.Einstellungen.EtikettenLayout = CStr(Testumgebung.Einstellungen.Properties("EtikettenLayout").DefaultValue)
         KlickeMitDialog(F.btn_etikettendrucken, Sub(Dialog)
                                                     Dim Etiketten = CType(Dialog, frm_Etikettendruck)
-                                                    Etiketten.ComboBox_Etikettenlayout.Text = "2 Preis, Text, 30 * 60 mm"
                                                     Etiketten.NumericUpDown1.Value = 3
                                                     Etiketten.btn_drucken.PerformClick()
                                                 End Sub)
         Assert.AreEqual(3, Etikettenanzahl_Druck)
-        Assert.AreEqual("2 Preis, Text, 30 * 60 mm", EtikettenFormular_Druck)
+        Assert.AreEqual("1 Barcode, Preis, Text, 30 * 60 mm", EtikettenFormular_Druck)
         Assert.Greater(Directory.GetFiles(Druckordner).Length, Vorher)
+        Dim Pdf = Path.Combine(Testumgebung.Datenordner, Nummer & ".pdf")
+        VPEReport.WriteDoc(Pdf)
+        Dim Inhalt = File.ReadAllText(Pdf, Text.Encoding.GetEncoding(28591))
+        ' Barcode (ohne EAN die Artikelnummer), Preis und Text aus Nummer und Bezeichnung
+        StringAssert.Contains("(" & Nummer & ")", Inhalt)
+        StringAssert.Contains("(0,00)", Inhalt)
+        StringAssert.Contains("(" & Nummer & " Etikett)", Inhalt)
     End Sub
 
     <Test>

@@ -293,6 +293,15 @@ Public Class EinstellungenBTests
     End Sub
 
     <Test>
+    Public Sub FuenfBelegeHintereinander_ErreichenAlleDasRegister()
+        StarteRegister()
+        For i As Integer = 1 To 5
+            Assert.AreEqual("OK", SendEFSTA_V2("<Tra><ESR D='2026-01-01T00:00:00' TT='H16' TN='Folge" & i & "'></ESR></Tra>"), "Beleg " & i)
+        Next
+        CollectionAssert.DoesNotContain(Testumgebung.Meldungen, "EFSTA Webservice nicht erreichbar!")
+    End Sub
+
+    <Test>
     Public Sub DEPExportUndRegistersicherung_SchreibenIhreDateien()
         StarteRegister()
         Dim Ziel As String = Path.Combine(Ordner, "DEP")

@@ -14,9 +14,9 @@ Public Class KassenbuchLagerTests
         Return F.listview_kassenbuch.Items.Cast(Of ListViewItem).Where(Function(l) l.SubItems(3).Text.EndsWith(Zusatz)).ToList()
     End Function
 
-    Private Sub SpeichereAuftrag(Nummer As String, Art As Integer, Datum As Date, Netto As Double, Erloes As Double, Optional Position As AuftragPosStructure = Nothing, Optional Aktiv As Integer = 0)
+    Private Sub SpeichereAuftrag(Nummer As String, Art As Integer, Datum As Date, Netto As Double, Erloes As Double, Optional Position As AuftragPosStructure = Nothing, Optional Aktiv As Integer = 0, Optional Zahlart As String = "")
         Testumgebung.SpeichereAuftrag(New AuftragsStructure With {.Auftragsnummer = Nummer, .Art = Art, .Auftragsdatum = Datum, .Zahldatum = Datum, .Faelligkeitsdatum = Datum, .Lieferdatum = Datum,
-            .Nettobetrag = Netto, .Bruttobetrag = Netto * 1.2, .Erloes = Erloes, .Kundennummer = "K" & Nummer.Substring(0, 14), .Firma = "Firma " & Nummer, .steuerbar = 1, .aktiv = Aktiv}, Position)
+            .Nettobetrag = Netto, .Bruttobetrag = Netto * 1.2, .Erloes = Erloes, .Kundennummer = "K" & Nummer.Substring(0, 14), .Firma = "Firma " & Nummer, .steuerbar = 1, .aktiv = Aktiv, .Zahlart = Zahlart}, Position)
         ReDim AktuellerAuftrag(1)
         ReDim AuftragsPositionen(MaxAuftragsPosAnzeige)
     End Sub
@@ -92,7 +92,7 @@ Public Class KassenbuchLagerTests
         Dim Nummer = Testumgebung.NeueKennung("H14-")
         SpeichereAuftrag(Nummer & "a", 1, New Date(1987, 3, 5), 100, 40)
         ' Die zweite ist bezahlt (aktiv = 1) und zählt ebenso, auch im Bericht.
-        SpeichereAuftrag(Nummer & "b", 1, New Date(1987, 3, 20), 50, 10, Aktiv:=1)
+        SpeichereAuftrag(Nummer & "b", 1, New Date(1987, 3, 20), 50, 10, Aktiv:=1, Zahlart:="Barzahlung")
         SpeichereAuftrag(Nummer & "c", 1, New Date(1987, 7, 1), 20, 5)
         ' Ein Angebot zählt nicht zum Umsatz.
         SpeichereAuftrag(Nummer & "d", 0, New Date(1987, 3, 6), 999, 999)
@@ -123,6 +123,9 @@ Public Class KassenbuchLagerTests
         StringAssert.DoesNotContain(Nummer & "c", Inhalt)
         ' Summe netto der Auftragseingänge
         StringAssert.Contains(" 150,00)", Inhalt)
+        ' Zahlarten netto: die offene ohne Zahlart und die bar bezahlte je mit eigener Summe
+        StringAssert.Contains("(n/a)", Inhalt)
+        StringAssert.Contains(" 50,00)", Inhalt)
         F.ComboBox_FUE_Art.Text = "Umsatz"
     End Sub
 
