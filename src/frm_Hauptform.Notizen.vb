@@ -199,6 +199,9 @@ Partial Public Class frm_Hauptform
         Dim i As Integer = NotizDesMenues
         If i = 0 Then Exit Sub
         If MessageBox.Show("Soll die Notiz """ & Notiz(i).Titel & """ gelöscht werden?", "Notiz löschen", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
+        ' Disposing a focused box raises its Leave, which would copy the old text back.
+        RemoveHandler NotizControls(i).Control_TextboxTitel.Leave, AddressOf NotizTextbox_Leave
+        RemoveHandler NotizControls(i).Control_TextboxNotiz.Leave, AddressOf NotizTextbox_Leave
         Notiz(i) = New NotizStruct
         SpeichereNotizen()
         ZeigeNotizen()

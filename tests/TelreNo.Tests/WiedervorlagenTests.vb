@@ -156,9 +156,9 @@ Public Class WiedervorlagenTests
         Dim Neu = Benutzte().Except(Vorher).ToArray()
         Dim A As Integer = Neu(0), B As Integer = Neu(1)
 
-        ' Text, Farbe über das Menü der Notiz, Verschieben an der Titelleiste.
+        ' Text, Farbe über das Menü der Notiz (der Text ist noch im Feld), Verschieben an der Titelleiste.
         NotizControls(A).Control_TextboxNotiz.Text = "Einkauf"
-        Testumgebung.Aufruf(NotizControls(A).Control_TextboxNotiz, "OnLeave", EventArgs.Empty)
+        NotizControls(A).Control_TextboxNotiz.Focus()
         Menue(A)
         F.ToolStripMenuItem23.PerformClick()
         F.ContextMenuStripEinzelNotiz.Close()
@@ -171,9 +171,14 @@ Public Class WiedervorlagenTests
         Dim Oben As Integer = NotizControls(A).ProjektonsPanel.Top
         Assert.AreEqual(LinksVorher + 30, Links)
 
+        ' Eine Notiz, in die eben geschrieben wurde, bleibt gelöscht.
+        NotizControls(B).Control_TextboxNotiz.Text = "Entwurf"
+        NotizControls(B).Control_TextboxNotiz.Focus()
+        Assert.IsTrue(NotizControls(B).Control_TextboxNotiz.Focused)
         Menue(B)
         F.NotizLöschenToolStripMenuItem.PerformClick()
         F.ContextMenuStripEinzelNotiz.Close()
+        Assert.IsNull(NotizControls(B).ProjektonsPanel)
 
         LadeNotizen()
         Assert.AreEqual("Einkauf", Notiz(A).Notiz)
