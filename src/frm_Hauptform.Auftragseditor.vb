@@ -205,6 +205,19 @@ Partial Public Class frm_Hauptform
         LadeSchnellTastenInhalt()
         btn_Schnelltastenautombefuellen.Visible = (MaxSchnelltastenGeladen = 0)
 
+        ' The payment buttons show the first three active payment types marked for quick sale.
+        Dim Zahltasten() As Button = {btn_SVZahlung1, btn_SVZahlung2, btn_SVZahlung3}
+        Dim n As Integer = 0
+        For x As Integer = 1 To 20
+            If n < 3 And Zahlarten(x).Aktiv = True And Zahlarten(x).Schnellverkauf = True And Zahlarten(x).Bezeichnung <> "" Then
+                Zahltasten(n).Text = Zahlarten(x).Bezeichnung
+                n += 1
+            End If
+        Next
+        For x As Integer = 0 To 2
+            Zahltasten(x).Visible = (x < n)
+        Next
+
         Dim Breite As Integer = 120
         Dim Hoehe As Integer = 46
         ' Right of the payment buttons, which the form may have scaled.
@@ -831,9 +844,9 @@ Partial Public Class frm_Hauptform
 #Region "Abrechnen"
 
     ''' <summary>
-    ''' Settles Betrag of the open order with Zahlart. With EFSTA on, the cash receipt is
-    ''' registered, stored and printed; a cash-book payment type books the cash book (with the
-    ''' receipt number). The paid sum grows by Betrag; once it covers the
+    ''' Settles Betrag of the open order with Zahlart. With EFSTA on and Zahlart marked EFSTA, the
+    ''' cash receipt is registered, stored and printed; a cash-book payment type books the cash book
+    ''' (with the receipt number). The paid sum grows by Betrag; once it covers the
     ''' gross amount the order is closed (aktiv = 1), and an invoice or credit note books its master
     ''' articles out of or back into stock. The order is stored and shown again.
     ''' </summary>
@@ -849,7 +862,7 @@ Partial Public Class frm_Hauptform
         Next
 
         Dim Barbelegnummer As Long = 0
-        If My.Settings.EFSTA_Aktiv = True Then
+        If My.Settings.EFSTA_Aktiv = True And Zahlarten(ZahlartIndex).Fiscal = True Then
             EFSTA_Belegnummer = GetEFSTADatenbankNeuenEintrag()
             Dim Belegdatum As DateTime = Now
             ' Same receipt form as ErstelleEFSTANullBeleg; TN is the receipt number.

@@ -212,18 +212,23 @@ Public Class AuftragseditorTests
         Dim Einstellungen = Testumgebung.Einstellungen
         Dim FensterVorher = Application.OpenForms.Cast(Of Form).ToList()
         Einstellungen.EFSTA_Aktiv = True : Einstellungen.EFSTA_IP = "127.0.0.1" : Einstellungen.EFSTA_Kassennummer = "K9" : Einstellungen.UseInternPDFViewer = False
+        ' Nur die Barzahlung trägt das Kennzeichen EFSTA.
+        LadeZahlarten() : Zahlarten(1).Fiscal = True : SchreibeZahlarten()
         Try
             Testumgebung.Klicke(F.btn_neuRechnung)
             Dim Nummer As String = AktuellerAuftrag(1).Auftragsnummer
             NimmArtikel(Artikel2, "1")
-            F.RechneAuftragAb("Barzahlung", 55)
+            F.RechneAuftragAb("Banküberweisung", 5)
+            Assert.IsFalse(Antwort.IsCompleted, "Banküberweisung ohne Register")
+            F.RechneAuftragAb("Barzahlung", 50)
             Assert.IsTrue(Antwort.Wait(5000))
             StringAssert.StartsWith("<Tra><ESR D='", Empfangen)
             StringAssert.Contains("TT='K9'", Empfangen)
 
             LadeFiscalBelege(Nummer)
             Assert.AreEqual(Code, FiscalBelege(1).EFSTA_Code)
-            Assert.AreEqual(55.0, FiscalBelege(1).Betrag, 0.001)
+            Assert.AreEqual(50.0, FiscalBelege(1).Betrag, 0.001)
+            Assert.AreEqual(0, FiscalBelege(2).BarBelegNummer)
             Assert.AreEqual("Barbeleg " & FiscalBelege(1).BarBelegNummer.ToString, Kassenbucheintraege(Nummer).Single().Buchungstext_Zusatz)
             Assert.AreEqual("", EFSTA_TRAC_Code, "für den nächsten Beleg geleert")
             ' Der Barbeleg ist geschrieben; dass Mono ihn nicht öffnen kann, hält die Zahlung nicht auf.
@@ -231,6 +236,7 @@ Public Class AuftragseditorTests
             Assert.AreEqual(55.0, AktuellerAuftrag(1).Abschlag, 0.001)
         Finally
             Einstellungen.EFSTA_Aktiv = False
+            LadeZahlarten() : Zahlarten(1).Fiscal = False : SchreibeZahlarten()
             Register.Stop()
             ' Belegvorschau und EFSTA-Ausgabefenster schließen
             For Each Fenster In Application.OpenForms.Cast(Of Form).Except(FensterVorher).ToList()
@@ -240,29 +246,33 @@ Public Class AuftragseditorTests
     End Sub
 
     <Test>
-    Public Sub Schnellverkauf_ZweiTastenMitKarte_SpeichertDenVerkaufOhneKassenbuchUndOeffnetDenNaechsten()
+    Public Sub Schnellverkauf_ZweiTastenMitPayPal_SpeichertDenVerkaufOhneKassenbuchUndOeffnetDenNaechsten()
+        ' Die Zahltasten zeigen die Zahlarten mit Schnellverkauf: EC-Karte nicht mehr, PayPal dazu.
+        LadeZahlarten() : Zahlarten(2).Schnellverkauf = False : Zahlarten(6).Schnellverkauf = True : SchreibeZahlarten()
         Testumgebung.Klicke(F.btn_neuRechnung)
         Dim Nummer As String = AktuellerAuftrag(1).Auftragsnummer
         Testumgebung.Klicke(F.btn_schnellverkauf)
         Try
             Assert.IsTrue(F.Panel_Schnellverkauf.Visible)
+            Assert.AreEqual({"Barzahlung", "Kreditkarte", "PayPal"}, {F.btn_SVZahlung1.Text, F.btn_SVZahlung2.Text, F.btn_SVZahlung3.Text})
             Dim Tasten = F.Panel_Schnellverkauf.Controls.OfType(Of Button)().Where(Function(b) b.Name.StartsWith("Schnelltaste_")).ToList()
             Testumgebung.Klicke(Tasten.First(Function(b) b.Text = "Bohrmaschine " & Kennung))
             Testumgebung.Klicke(Tasten.First(Function(b) b.Text = "Bohrer " & Kennung))
             Assert.AreEqual(2, F.ListView_AuftragsPosInAuftrag.Items.Count)
 
-            Testumgebung.Klicke(F.btn_SVZahlung2)   ' EC-Karte
-            Assert.AreEqual(0, Kassenbucheintraege(Nummer).Count, "EC-Karte bucht nicht ins Kassenbuch")
+            Testumgebung.Klicke(F.btn_SVZahlung3)
+            Assert.AreEqual(0, Kassenbucheintraege(Nummer).Count, "PayPal bucht nicht ins Kassenbuch")
             Assert.AreNotEqual(Nummer, AktuellerAuftrag(1).Auftragsnummer, "nächster Verkauf offen")
             Assert.AreEqual(0, F.ListView_AuftragsPosInAuftrag.Items.Count)
             Assert.IsTrue(F.Panel_Schnellverkauf.Visible)
 
             LadeAuftragUndPositionen(Nummer)
             Assert.AreEqual(175.0, AktuellerAuftrag(1).Bruttobetrag, 0.001)   ' 100 x 1,2 + 50 x 1,1
-            Assert.AreEqual("EC-Karte", AktuellerAuftrag(1).Zahlart)
+            Assert.AreEqual("PayPal", AktuellerAuftrag(1).Zahlart)
             Assert.AreEqual(1, AktuellerAuftrag(1).aktiv)
         Finally
             Testumgebung.Klicke(F.btn_Schnellverkaufbeenden)
+            LadeZahlarten() : Zahlarten(2).Schnellverkauf = True : Zahlarten(6).Schnellverkauf = False : SchreibeZahlarten()
         End Try
         Assert.IsFalse(F.Panel_Schnellverkauf.Visible)
     End Sub
