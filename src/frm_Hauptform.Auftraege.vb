@@ -334,8 +334,7 @@ Partial Public Class frm_Hauptform
     End Sub
 
     Private Sub ToolStripMenuItem7_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem7.Click
-        ' The columns (1070 pixels) are scaled to 25.5 cm, so they end with the page header at 27 cm.
-        DruckeListeA4(listview_Auftraege, lbl_Auftragtitel.Text, ComboBox_AuftragsTyp.Text & " " & ComboBox_Auftragsjahr.Text, 0.0238)
+        DruckeListeA4(listview_Auftraege, lbl_Auftragtitel.Text, ComboBox_AuftragsTyp.Text & " " & ComboBox_Auftragsjahr.Text)
     End Sub
 
     ''' <summary>

@@ -1248,7 +1248,8 @@ Module mdl_vpe
     ''' <summary>
     ''' Prints a ListView as a landscape A4 list with title, additional title, page number and
     ''' company name on each page. Skalierung converts a column's pixel width into cm: the default
-    ''' 0.027 turns a 100-pixel column into 2.7 cm. Columns of width 0 are left out. The result is
+    ''' 0.027 turns a 100-pixel column into 2.7 cm, less where the columns would pass 27 cm.
+    ''' Columns of width 0 are left out. The result is
     ''' shown in the internal preview or written as a PDF to the data folder's pdf subfolder and
     ''' opened with its associated program.
     ''' </summary>
@@ -1261,6 +1262,13 @@ Module mdl_vpe
         Dim X As Double = 1.5
 
         Dim ListBoxwidth As Double
+
+        ' Columns wider than the page up to the header's right edge at 27 cm are scaled to fit.
+        Dim Spaltenbreiten As Integer = 0
+        For Each Spalte As ColumnHeader In LView.Columns
+            Spaltenbreiten += Math.Max(0, Spalte.Width)
+        Next
+        If Spaltenbreiten * Skalierung > 27 - X Then Skalierung = (27 - X) / Spaltenbreiten
 
         Dim VPEDialog As New IDEALSoftware.VpeProfessional.VpeControl
 

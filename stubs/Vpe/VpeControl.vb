@@ -266,6 +266,8 @@ Namespace Global.IDEALSoftware.VpeProfessional
 
         Public Sub WriteBox(x1 As Double, y1 As Double, x2 As Double, y2 As Double, Text As String)
             Dim Zeilen As List(Of String) = Umbrechen(Text, x2 - x1, Schriftgroesse, TextBold)
+            ' ein Kasten mit fester Unterkante zeigt nur die Zeilen, die hineinpassen, mindestens eine
+            If y2 <> VFREE Then Zeilen = Zeilen.Take(Math.Max(1, CInt(Int((y2 - y1) / ZeilenHoehe(Schriftgroesse))))).ToList()
             _nHeight = If(y2 = VFREE, Zeilen.Count * ZeilenHoehe(Schriftgroesse), y2 - y1)
             NeuerText(x1, y1, x2, Zeilen, Schriftgroesse, TextBold, TextAlignment)
             If PenSize > 0 Then NeueLinie(2, x1, y1, x2, y1 + _nHeight, PenColor)

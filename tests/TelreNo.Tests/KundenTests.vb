@@ -163,6 +163,18 @@ Public Class KundenTests
     End Sub
 
     <Test>
+    Public Sub ListeDrucken_AlleSpaltenEndenAmRechtenRandDesKopfes()
+        Testumgebung.Einstellungen.UseInternPDFViewer = False
+        Dim F = ZeigeUndMarkiere("H10")
+        F.KundenlisteDruckenToolStripMenuItem.PerformClick()
+        Dim Pdf As String = File.ReadAllText(Path.Combine(Testumgebung.Datenordner, "pdf", F.lbl_KundenVerwaltungTitel.Text & "  _TelreNo.pdf"), System.Text.Encoding.GetEncoding(28591))
+        ' Die Linie unter den Spaltenköpfen endet mit der letzten Spalte: bei 27 cm (765,4 Punkte) oder davor.
+        Dim Rand As Double = 27 * 72 / 2.54
+        Assert.LessOrEqual(Val(Text.RegularExpressions.Regex.Match(Pdf, "m ([\d.]+) [\d.]+ l S").Groups(1).Value), Rand)
+        Assert.IsTrue(Text.RegularExpressions.Regex.Matches(Pdf, "([\d.]+) [\d.]+ Td").Cast(Of Text.RegularExpressions.Match).All(Function(m) Val(m.Groups(1).Value) < Rand))
+    End Sub
+
+    <Test>
     Public Sub Postleitzahl_SetztOrt_OrtsanfangZeigtAuswahl()
         Dim F = Testumgebung.Hauptfenster()
         Testumgebung.Klicke(F.btn_kundeneu)
