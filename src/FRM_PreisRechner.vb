@@ -1,5 +1,7 @@
 Public Class FRM_PreisRechner
 
+    Private Geoeffnet As Boolean
+
     Private Sub FRM_PreisRechner_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ListView_Laender.Left = 0
@@ -13,10 +15,13 @@ Public Class FRM_PreisRechner
 
     Private Sub FRM_PreisRechner_Activated(sender As Object, e As EventArgs) Handles Me.Activated
 
+        If Geoeffnet Then Exit Sub
+        Geoeffnet = True
+
         TextBox_Bruttopreis.Text = ""
         TextBox_nettopreis.Text = ""
 
-        ' Activated fires on every reactivation, not only at open. Gross is cleared first, so the
+        ' Activated fires on every reactivation; only the first one after opening resets. Gross is cleared first, so the
         ' rate's TextChanged computes nothing from an old gross.
         TextBox_Steuersatz.Text = My.Settings.SteuersatzInPreisberechnung
 
@@ -29,6 +34,7 @@ Public Class FRM_PreisRechner
         ' Runs on every close, including cancel and the close box, so whatever rate is shown then
         ' is kept.
         My.Settings.SteuersatzInPreisberechnung = TextBox_Steuersatz.Text
+        Geoeffnet = False
 
     End Sub
 
@@ -96,6 +102,8 @@ Public Class FRM_PreisRechner
 
     Private Sub btn_AuftragSpeichern_Click(sender As Object, e As EventArgs) Handles btn_AuftragSpeichern.Click
 
+        ' Without a net price there is nothing to take.
+        If TextBox_nettopreis.Text = "" Then Exit Sub
         PreisBerechnung_Steuer = TextBox_Steuersatz.Text
         PreisBerechnung_Netto = TextBox_nettopreis.Text
 
@@ -125,7 +133,8 @@ Public Class FRM_PreisRechner
 
     Private Sub BerechneSteuer()
 
-        ' Empty or non-numeric input leaves the previous net price shown.
+        ' Empty or non-numeric input leaves the net price empty.
+        TextBox_nettopreis.Text = ""
         If TextBox_Bruttopreis.Text = "" Then Exit Sub
         If TextBox_Steuersatz.Text = "" Then Exit Sub
         If Not IsNumeric(TextBox_Bruttopreis.Text) OrElse Not IsNumeric(TextBox_Steuersatz.Text) Then Exit Sub

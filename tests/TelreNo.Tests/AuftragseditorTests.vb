@@ -296,6 +296,18 @@ Public Class AuftragseditorTests
     End Sub
 
     <Test>
+    Public Sub Preisrechner_NettoAusBrutto_GeleertesBruttoWirdNichtUebernommen()
+        Dim R = Global.TelreNo.My.MyProject.Forms.FRM_PreisRechner
+        R.TextBox_Steuersatz.Text = "20,00"
+        R.TextBox_Bruttopreis.Text = "120"
+        Assert.AreEqual("100,0000", R.TextBox_nettopreis.Text)
+        R.TextBox_Bruttopreis.Text = ""
+        PreisBerechnung_Netto = 0
+        Testumgebung.Klicke(R.btn_AuftragSpeichern)
+        Assert.AreEqual(0, PreisBerechnung_Netto)
+    End Sub
+
+    <Test>
     Public Sub Position_BearbeitenVerschiebenLoeschen_ArbeitetAmGewaehltenPlatz()
         Testumgebung.Klicke(F.btn_neuRechnung)
         NimmArtikel(Artikel1, "1")
