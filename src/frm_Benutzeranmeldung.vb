@@ -41,6 +41,7 @@ Public Class frm_Benutzeranmeldung
     End Sub
 
     Private Sub Textbox_Login_KeyUp(sender As Object, e As KeyEventArgs) Handles Textbox_Passwort.KeyUp
+        Link_Passwortaendern.Visible = False
         For Mitarbeiter_idx As Integer = 1 To 100
             If Mitarbeiter(Mitarbeiter_idx).Code = Textbox_Passwort.Text And Mitarbeiter(Mitarbeiter_idx).Name = ComboBox_Benutzer.Text Then
                 AktuellerBenutzer = Mitarbeiter_idx
@@ -53,6 +54,7 @@ Public Class frm_Benutzeranmeldung
 
     Private Sub ComboBox_Benutzer_LostFocus(sender As Object, e As EventArgs) Handles ComboBox_Benutzer.LostFocus
         Textbox_Passwort.Text = ""
+        Link_Passwortaendern.Visible = False
     End Sub
 
     Private Sub Textbox_Passwort_TextChanged(sender As Object, e As EventArgs) Handles Textbox_Passwort.TextChanged
@@ -65,12 +67,19 @@ Public Class frm_Benutzeranmeldung
             Return
         End If
 
+        Dim Gefunden As Boolean = False
         For i As Integer = 1 To 100
             If Mitarbeiter(i).Code = Textbox_Passwort.Text And Mitarbeiter(i).Name = ComboBox_Benutzer.Text Then
                 Mitarbeiter(i).Code = NeuesPasswort
+                Gefunden = True
                 Exit For
             End If
         Next
+        If Not Gefunden Then
+            MessageBox.Show("Ihr Passwort wurde nicht geändert!", "Änderung abgebrochen", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Link_Passwortaendern.Visible = False
+            Return
+        End If
         SpeichereMitarbeiter()
     End Sub
 
