@@ -205,7 +205,9 @@ Partial Public Class frm_Einstellungen
         ' 99, which paints pixels 0 to 199 and 0 to 99 and keeps the right and bottom edges
         ' visible.
         Dim Rect As New Rectangle(0, 0, AktPanel.Width - 1, AktPanel.Height - 1)
-        e.Graphics.DrawRectangle(New Pen(Farbe_PanelRahmen, 1), Rect)
+        Using RahmenStift As New Pen(Farbe_PanelRahmen, 1)
+            e.Graphics.DrawRectangle(RahmenStift, Rect)
+        End Using
 
     End Sub
 
@@ -307,12 +309,30 @@ Partial Public Class frm_Einstellungen
     ''' enables its own import option.
     ''' </summary>
     Private Sub btn_BAOrdnerSuchen_Click(sender As Object, e As EventArgs) Handles btn_BAOrdnerSuchen.Click
-        FolderBrowserDialog1.ShowDialog()
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' Leaves without changes when no folder path is set.
         If FolderBrowserDialog1.SelectedPath = "" Then Exit Sub
 
         Dim gueltigesVerzeichnis As Boolean = False
-        ' A file that is not present leaves its checkbox exactly as it was.
+        ' A file that is not present leaves its checkbox unticked and disabled.
+        checkbox_AIMPAuftraege.Checked = False
+        checkbox_AIMPAuftraege.Enabled = False
+        checkbox_AIMPFiscal.Checked = False
+        checkbox_AIMPFiscal.Enabled = False
+        checkbox_AIMPBestellungen.Checked = False
+        checkbox_AIMPBestellungen.Enabled = False
+        checkbox_AIMPArtikel.Checked = False
+        checkbox_AIMPArtikel.Enabled = False
+        checkbox_AIMPKunden.Checked = False
+        checkbox_AIMPKunden.Enabled = False
+        checkbox_AIMPGlobal.Checked = False
+        checkbox_AIMPGlobal.Enabled = False
+        CheckBox_AIMPKassenbuch.Checked = False
+        CheckBox_AIMPKassenbuch.Enabled = False
+        checkbox_AIMPProduktbilder.Checked = False
+        checkbox_AIMPProduktbilder.Enabled = False
+        CheckBox_AIMPscans.Checked = False
+        CheckBox_AIMPscans.Enabled = False
         If IO.File.Exists(IO.Path.Combine(FolderBrowserDialog1.SelectedPath, "Auftrag_Auftrag.mdb")) Then
             checkbox_AIMPAuftraege.Checked = True
             checkbox_AIMPAuftraege.Enabled = True
@@ -369,9 +389,9 @@ Partial Public Class frm_Einstellungen
             gueltigesVerzeichnis = True
         End If
 
-        ' Import is enabled when at least one item was found. A folder with none of them leaves
-        ' the button's state unchanged.
-        If gueltigesVerzeichnis = True Then btn_BAimportstarten.Enabled = True
+        ' Import is enabled when at least one item was found. A folder with none of them disables
+        ' the button.
+        btn_BAimportstarten.Enabled = gueltigesVerzeichnis
 
     End Sub
 
