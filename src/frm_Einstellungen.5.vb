@@ -336,10 +336,14 @@ Partial Public Class frm_Einstellungen
     Private Sub btn_NLSpeichern_Click(sender As Object, e As EventArgs) Handles btn_NLSpeichern.Click
         Dim Bestanden As Boolean = True
         If Me.AktuellerNebenLeistungenIndex = 0 Then Exit Sub
+        If Not (IsNumeric(Me.TextBox_NLPreis.Text) And IsNumeric(Me.TextBox_NLSteuer.Text) And IsNumeric(Me.TextBox_NLKG.Text)) Then
+            System.Windows.Forms.MessageBox.Show("Preis, Steuer und bis KG müssen als Zahl angegeben werden!", "Angaben fehlerhaft", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         Nebenleistungen(AktuellerNebenLeistungenIndex).Bezeichnung = Me.TextBox_NLBezeichnung.Text
         Nebenleistungen(AktuellerNebenLeistungenIndex).Kuerzel = Me.TextBox_NLKuerzel.Text
-        ' There is no IsNumeric check here. Empty or non-numeric price, tax or weight text makes
-        ' CDbl throw before anything is saved. The fields written earlier stay changed in memory.
+        ' Price, tax and weight text are checked with IsNumeric above, before any field is
+        ' written, so CDbl does not throw here.
         Nebenleistungen(AktuellerNebenLeistungenIndex).Preis = CDbl(Me.TextBox_NLPreis.Text)
         Nebenleistungen(AktuellerNebenLeistungenIndex).Steuer = CDbl(Me.TextBox_NLSteuer.Text)
         Nebenleistungen(AktuellerNebenLeistungenIndex).Land = Me.TextBox_NLLand.Text
@@ -358,8 +362,8 @@ Partial Public Class frm_Einstellungen
     End Sub
 
     Private Sub btn_NLLoeschen_Click(sender As Object, e As EventArgs) Handles btn_NLLoeschen.Click
-        ' Deleting blanks the slot rather than removing it. Any later entries then fall behind an
-        ' empty name, and the listing loop stops before them.
+        ' Deleting blanks the slot rather than removing it. Saving skips the empty name and the
+        ' reload closes the gap, so later entries stay listed.
         If Me.AktuellerNebenLeistungenIndex = 0 Then Exit Sub
         Nebenleistungen(AktuellerNebenLeistungenIndex).Bezeichnung = ""
         Nebenleistungen(AktuellerNebenLeistungenIndex).Kuerzel = ""

@@ -186,6 +186,23 @@ Public Class EinstellungenTests
     End Sub
 
     <Test>
+    Public Sub Nebenleistung_NeuOhnePreisWirdAbgelehnt_Loeschen()
+        Testumgebung.Klicke(E.btn_warengruppen)
+        Testumgebung.Klicke(E.btn_NLNeu)
+        Dim Neu As String = E.ListView_Nebenleistungen.Items.Cast(Of ListViewItem).First(Function(l) l.SubItems(1).Text.StartsWith("NEU ")).SubItems(1).Text
+        Waehle(E.ListView_Nebenleistungen, 1, Neu)
+        E.TextBox_NLBezeichnung.Text = Eindeutig()
+        E.TextBox_NLPreis.Text = ""
+        Testumgebung.Klicke(E.btn_NLSpeichern)
+        CollectionAssert.Contains(Testumgebung.Meldungen, "Angaben fehlerhaft")
+        Assert.IsTrue(Nebenleistungen.Any(Function(n) n.Bezeichnung = Neu))
+
+        Waehle(E.ListView_Nebenleistungen, 1, Neu)
+        Testumgebung.Klicke(E.btn_NLLoeschen)
+        Assert.IsFalse(Nebenleistungen.Any(Function(n) n.Bezeichnung = Neu))
+    End Sub
+
+    <Test>
     Public Sub Nummernkreis_SpeichernSetztNichtZurueckWasBelegeInzwischenVergaben()
         Testumgebung.Klicke(E.btn_zahlarten)
         Dim Lieferschein As Long = NummerInDatenbank("Lieferschein")
