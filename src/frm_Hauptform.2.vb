@@ -197,6 +197,10 @@ Partial Public Class frm_Hauptform
 
         ' A position opened for editing is overwritten in place instead of using the free slot.
         If AuftragsPosInBearbeitung <> 0 Then AuftragsPosition = AuftragsPosInBearbeitung
+        If AuftragsPosition = 0 Then
+            MessageBox.Show("Maximale Anzahl Positionen erreicht!", "Positionen", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
 
         Select Case ComboBox_PositionArt.Text
             Case "Stammartikel"
@@ -205,6 +209,8 @@ Partial Public Class frm_Hauptform
                 If IsNumeric(Txt_ArtNeuNormalpreis.Text) = False Then Exit Sub
                 If IsNumeric(Txt_ArtNeuEK.Text) = False Then Exit Sub
                 If IsNumeric(Txt_ArtNeuSteuer.Text) = False Then Exit Sub
+                If IsNumeric(txt_ArtNeuGewicht.Text) = False Then Exit Sub
+                If IsNumeric(txt_ArtNeuGarantie.Text) = False Then Exit Sub
 
                 If Trim(lbl_ArtNrPlatzhalter.Text) = "" Then Exit Sub
                 If Trim(Txt_ArtNeuArtikelbezeichnung.Text) = "" Then Exit Sub

@@ -288,6 +288,10 @@ Public Class AuftragseditorTests
         NimmArtikel(Artikel1, "")
         CollectionAssert.Contains(Testumgebung.Meldungen, "Menge kontrollieren")
         Assert.AreEqual(0, F.ListView_AuftragsPosInAuftrag.Items.Count)
+        F.Txt_ArtNeuMenge.Text = "1"
+        F.txt_ArtNeuGewicht.Text = ""
+        Testumgebung.Klicke(F.btn_ArtNeuUebernehmen)
+        Assert.AreEqual(0, F.ListView_AuftragsPosInAuftrag.Items.Count)
 
         ' Verwerfen leert auch die verborgenen Felder, damit eine Textposition keine EAN erbt.
         Testumgebung.Klicke(F.btn_ArtNeuVerwerfen)
