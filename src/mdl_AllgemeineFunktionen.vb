@@ -326,8 +326,8 @@ EndOfSub:
         MaxPOSA = Ende
         frm_Hauptform.ProgressBar_LadeAlles.Value = 90
         Application.DoEvents()
-        For x As Integer = 1 To MaxPOSA
-            For y As Integer = 1 To MaxPOSA
+        For x As Integer = 0 To MaxPOSA - 1
+            For y As Integer = 0 To MaxPOSA - 1
                 If AuftragPosAuswertung(x).Preis > AuftragPosAuswertung(y).Preis Then
                     
                     Dim dbl1, dbl2, dbl3, dbl4 As Double
@@ -657,10 +657,10 @@ EndOfSub:
         Zahlarten(15).Bezeichnung = "Shop Nachnahme"
         Zahlarten(16).Bezeichnung = "Shop Selbstabholung"
         Zahlarten(17).Bezeichnung = "Shop Auf Rechnung"
-        Zahlarten(7).Aktiv = False
         For x As Integer = 1 To 17
             Zahlarten(x).Aktiv = True
         Next
+        Zahlarten(7).Aktiv = False
     End Sub
 
 #End Region
@@ -900,12 +900,13 @@ EndOfSub:
             If Not IO.File.Exists(DateiName) Then
                 SchreibeEmailVorlagen()
             Else
-                Dim fs As New FileStream(DateiName, FileMode.Open, FileAccess.Read)
-                EmailVorlagen = Deserialize(Of EmailvorlagenStructure())(fs)
-                fs.Dispose()
+                Using fs As New FileStream(DateiName, FileMode.Open, FileAccess.Read)
+                    EmailVorlagen = Deserialize(Of EmailvorlagenStructure())(fs)
+                End Using
             End If
             Return
-        Catch 
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Email-Vorlagen", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
 #End Region    
@@ -1117,7 +1118,7 @@ EndOfSub:
     Public Function ExportListViewToCSV(filename As String, lv As ListView) As Boolean
         If IO.File.Exists(filename) Then IO.File.Delete(filename)
         Try
-            Dim sw As New StreamWriter(filename, True, System.Text.Encoding.UTF8)
+            Using sw As New StreamWriter(filename, True, System.Text.Encoding.UTF8)
             For x As Integer = 0 To lv.Columns.Count - 1
                 sw.Write("""" & lv.Columns(x).Text.Replace("""", """""") & """;")
             Next
@@ -1128,7 +1129,7 @@ EndOfSub:
                 Next
                 sw.WriteLine()
             Next
-            sw.Close()
+            End Using
         Catch ex As Exception
             Return False
         End Try
@@ -1552,7 +1553,9 @@ EndOfSub:
             File.Delete(Datei)
         Next
         Warte(0.1)
-        ZipFile.OpenRead(ZipDatei).ExtractToDirectory(TempOrdner)
+        Using Archiv As ZipArchive = ZipFile.OpenRead(ZipDatei)
+            Archiv.ExtractToDirectory(TempOrdner)
+        End Using
         Warte(0.1)
         Quelle = IO.Path.Combine(TelreNo_LokalerOrdner, "Temp", dbName)
         Ziel = IO.Path.Combine(TelreNo_DatenOrdner, dbName)
@@ -1648,15 +1651,19 @@ EndOfSub:
             Hoehe = CInt(Hoehe * Faktor)
         End If
         Bild = OriginalBildBox.Image
+        Dim AltesBild As Image = ZielBildBox.Image
         ZielBildBox.Image = New Bitmap(Breite, Hoehe, System.Drawing.Imaging.PixelFormat.Format32bppArgb)
+        If AltesBild IsNot Nothing AndAlso AltesBild IsNot Bild Then AltesBild.Dispose()
         g = Graphics.FromImage(ZielBildBox.Image)
         Bereich = New Rectangle(0, 0, Breite, Hoehe)
         g.DrawImage(Bild, Bereich)
-        Dim Matrix As Single()() = {New Single() {Contrast, 0, 0, 0, 0}, New Single() {0, Contrast, 0, 0, 0}, New Single() {0, 0, Contrast, 0, 0}, New Single() {0, 0, 0, Contrast, 0}, New Single() {Brightness, Brightness, Brightness, 0, 1}}
+        Dim Matrix As Single()() = {New Single() {Contrast, 0, 0, 0, 0}, New Single() {0, Contrast, 0, 0, 0}, New Single() {0, 0, Contrast, 0, 0}, New Single() {0, 0, 0, 1, 0}, New Single() {Brightness, Brightness, Brightness, 0, 1}}
         Dim cm As New System.Drawing.Imaging.ColorMatrix(Matrix)
         Dim Attribute As New System.Drawing.Imaging.ImageAttributes
         Attribute.SetColorMatrix(cm, System.Drawing.Imaging.ColorMatrixFlag.Default, System.Drawing.Imaging.ColorAdjustType.Bitmap)
         g.DrawImage(Bild, Bereich, 0, 0, Bild.Width, Bild.Height, GraphicsUnit.Pixel, Attribute)
+        Attribute.Dispose()
+        g.Dispose()
         ZielBildBox.BackColor = Color.White
         ZielBildBox.Refresh()
     End Sub
@@ -1986,6 +1993,7 @@ EndOfSub:
             ZipFile.CreateFromDirectory(TempOrdner, IO.Path.Combine(My.Settings.DatensicherungsPfad, ZipName), CompressionLevel.Optimal, False, System.Text.Encoding.GetEncoding(850))
         Catch ex As Exception
             DatenSicherungsMeldungen = ex.Message
+            Return
         End Try
         DatenSicherungsMeldungen = "Datensicherung abgeschlossen!"
         DatenSicherungsProgress = DatenSicherungsProgressMax

@@ -95,10 +95,10 @@ Public Class KassenbuchLagerTests
     <Test>
     Public Sub Firmenuebersicht_und_Monatsbericht_summieren_die_Rechnungen_eines_Monats()
         Dim Nummer = Testumgebung.NeueKennung("H14-")
-        SpeichereAuftrag(Nummer & "a", 1, New Date(1987, 3, 5), 100, 40)
+        SpeichereAuftrag(Nummer & "a", 1, New Date(1987, 3, 5), 100, 40, New AuftragPosStructure With {.Artikelnummer = Nummer & "Z", .Menge = 1, .Preis = 5})
         ' Die zweite ist bezahlt (aktiv = 1) und zählt ebenso, auch im Bericht.
         SpeichereAuftrag(Nummer & "b", 1, New Date(1987, 3, 20), 50, 10, Aktiv:=1, Zahlart:="Barzahlung")
-        SpeichereAuftrag(Nummer & "c", 1, New Date(1987, 7, 1), 20, 5)
+        SpeichereAuftrag(Nummer & "c", 1, New Date(1987, 7, 1), 20, 5, New AuftragPosStructure With {.Artikelnummer = Nummer & "A", .Menge = 1, .Preis = 50})
         ' Ein Angebot zählt nicht zum Umsatz.
         SpeichereAuftrag(Nummer & "d", 0, New Date(1987, 3, 6), 999, 999)
 
@@ -115,6 +115,11 @@ Public Class KassenbuchLagerTests
         F.ComboBox_FUE_Art.Text = "Kundenumsätze"
         Testumgebung.Klicke(F.btn_ChartsAktualisieren)
         Assert.AreEqual("170,00", F.ListView_Umsatzstatistik.Items.Cast(Of ListViewItem).First(Function(l) l.Text = "K" & Nummer).SubItems(3).Text)
+
+        ' Die Artikelliste beginnt mit dem höchsten Umsatz, auch vor der höchsten Artikelnummer.
+        F.ComboBox_FUE_Art.Text = "Artikelumsätze"
+        Testumgebung.Klicke(F.btn_ChartsAktualisieren)
+        Assert.AreEqual({Nummer & "A", Nummer & "Z"}, F.ListView_Umsatzstatistik.Items.Cast(Of ListViewItem).Select(Function(l) l.Text).ToArray())
 
         Testumgebung.Klicke(F.btn_berichte)
         F.Checkbox_Berichtdetails.Checked = False
