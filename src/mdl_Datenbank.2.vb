@@ -71,9 +71,9 @@ Partial Module mdl_Datenbank
         Befehl.Dispose()
 
         ' The setting holds the next invoice number to issue; with prefix "RE-", nummer 1005 and
-        ' an empty suffix this checks "RE-1005". Only a count of exactly 1 raises the warning and
+        ' an empty suffix this checks "RE-1005". A count of 1 or more raises the warning and
         ' returns True.
-        If DieRechnungExistiertBereits(Prefix & Vergleichsnummer.ToString & Suffix) = 1 Then
+        If DieRechnungExistiertBereits(Prefix & Vergleichsnummer.ToString & Suffix) >= 1 Then
             MessageBox.Show("Achtung!!!" & vbNewLine & vbNewLine & "Belegnummernkreise sind überlappend. Überprüfen Sie die Nummernkreise bevor Sie neue Aufträge erstellen!" & vbNewLine & vbNewLine & "Die nächste Belegnummer in den Nummernkreiseinstellungen mus um 1 höher sein als die zuletzt verwendete Belegnummer. Beleg '" & Prefix & Vergleichsnummer.ToString & Suffix & "' wurde bereits erstellt und darf daher nicht in der Einstellung verwendet werden, da sonst diese Belegnummer doppelt vergeben wird!", "Nummernkreise überlappend!", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return True
         Else
@@ -288,11 +288,11 @@ VerbindungOeffnen:
 
         DR = Befehl.ExecuteReader
 
-        Dim PositionsZaehler As Integer = 1
+        Dim PositionsZaehler As Integer = MaxAuftragsPosAnzeige + 1
 
         ' The array is not reset, because merged rows are appended after the positions already
         ' loaded. The first slot with an empty article number is the append point. If every slot
-        ' is filled, the counter stays 1 and rows are written from slot 1.
+        ' is filled, the counter points past the last slot.
         For i As Integer = 1 To MaxAuftragsPosAnzeige
             If AuftragsPositionen(i).Artikelnummer = "" Then
                 PositionsZaehler = i

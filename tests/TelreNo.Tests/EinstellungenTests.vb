@@ -237,6 +237,15 @@ Public Class EinstellungenTests
         Testumgebung.Klicke(E.btn_NMKSpeichern)
         CollectionAssert.Contains(Testumgebung.Meldungen, "Nummernkreise überlappend!")
 
+        ' Auch eine schon zweimal vergebene Nummer wird gemeldet.
+        Testumgebung.SpeichereAuftrag(New AuftragsStructure With {.Auftragsnummer = Prefix & Vorhanden.ToString, .Art = 1, .Auftragsdatum = Now, .Zahldatum = Now, .Faelligkeitsdatum = Now, .Lieferdatum = Now, .Kundennummer = "H15", .Firma = "H15"})
+        ReDim AktuellerAuftrag(1)
+        Testumgebung.Meldungen.Clear()
+        Waehle(E.ListView_Nummernkreise, 1, "Rechnung")
+        E.txt_NMKNummer.Text = Vorhanden.ToString
+        Testumgebung.Klicke(E.btn_NMKSpeichern)
+        CollectionAssert.Contains(Testumgebung.Meldungen, "Nummernkreise überlappend!")
+
         Testumgebung.Meldungen.Clear()
         Waehle(E.ListView_Nummernkreise, 1, "Rechnung")
         E.txt_NMKNummer.Text = (Vorhanden + 1).ToString
