@@ -80,6 +80,7 @@ Db_Oeffnen:
                 GoTo DB_schliessen
             End If
         End Try
+        Try
         Daten = cmd.ExecuteReader
         ' Articles are stored from index 1. Slot 0 stays empty.
         x = 1
@@ -157,7 +158,10 @@ Db_Oeffnen:
 
             x = x + 1
         End While
-        Daten.Close()
+        Finally
+            If Daten IsNot Nothing Then Daten.Close()
+            dbconalt.Close()
+        End Try
 
 DB_schliessen:
         dbconalt.Close()
@@ -205,6 +209,7 @@ Db_Oeffnen:
         ' Reached only after a successful open. If the open failed, the previous AktuellerKunde is
         ' kept. If no customer matches, slot 1 keeps only default values.
         ReDim AktuellerKunde(1)
+        Try
         Daten = cmd.ExecuteReader
         While Daten.Read
 
@@ -268,7 +273,11 @@ Db_Oeffnen:
             If Not IsDBNull(Daten("StandardAnsprechPartner")) Then AktuellerKunde(1).StandardAnsprechPartner = Daten("StandardAnsprechPartner")
 
         End While
-        Daten.Close()
+        Finally
+            If Daten IsNot Nothing Then Daten.Close()
+            dbconalt.Close()
+            frm_Hauptform.Cursor = Cursors.Default
+        End Try
 
 Db_schliessen:
         dbconalt.Close()
@@ -296,15 +305,15 @@ Db_schliessen:
         If Not EAN = "" Then
             cmd.CommandText = "SELECT TOP 1 * FROM Artikel WHERE (artikelnummer = ? or EAN like ?)"
             cmd.Parameters.AddWithValue("?", Artikel)
-            cmd.Parameters.AddWithValue("?", "%" & Artikel & "%")
+            cmd.Parameters.AddWithValue("?", "%" & EAN & "%")
         Else
             cmd.CommandText = "SELECT TOP 1 * FROM Artikel WHERE artikelnummer = ?"
             cmd.Parameters.AddWithValue("?", Artikel)
         End If
 
 
-        ' Same retry rule: 10 attempts, then the query is skipped and the previous
-        ' AktuellerArtikel is kept.
+        ' Same retry rule: 10 attempts, then the query is skipped and
+        ' AktuellerArtikel is marked as not found.
         Dim wiederholungszaehler As Integer = 0
 Db_Oeffnen:
         Try
@@ -316,6 +325,8 @@ Db_Oeffnen:
             If wiederholungszaehler < 10 Then
                 GoTo Db_Oeffnen
             Else
+                ReDim AktuellerArtikel(1)
+                AktuellerArtikel(1).Bezeichnung = "n/a"
                 GoTo Db_schliessen
             End If
         End Try
