@@ -191,9 +191,9 @@ Partial Module mdl_Datenbank
         DatenbankCom.ExecuteNonQuery()
         DatenbankCom.Dispose()
 
-        ' The four free fields and bemerkung are joined with single spaces. Null parts leave
-        ' doubled spaces inside, as in the Telefon update.
-        sql = "UPDATE Kunden SET freifeld4 = trim(freifeld5 & ' '  & freifeld6 & ' '  & freifeld7 & ' '  & freifeld8 & ' '& bemerkung);"
+        ' The old freifeld4 (kept in Tempfeld), the four free fields and bemerkung are joined with
+        ' single spaces. Null parts leave doubled spaces inside, as in the Telefon update.
+        sql = "UPDATE Kunden SET freifeld4 = trim(Tempfeld & ' '  & freifeld5 & ' '  & freifeld6 & ' '  & freifeld7 & ' '  & freifeld8 & ' '& bemerkung);"
         DatenbankCom = New OleDbCommand(sql, DatenbankCon)
         DatenbankCom.ExecuteNonQuery()
         DatenbankCom.Dispose()
