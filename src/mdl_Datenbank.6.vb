@@ -15,8 +15,9 @@ Partial Module mdl_Datenbank
         myDB.Open()
         ' Positions use indices 1 to 3000; index 0 stays unused.
         ReDim AuftragsPositionenKundenVorschau(3000)
-        Dim myReader As OleDbDataReader
+        Dim myReader As OleDbDataReader = Nothing
         Dim i As Integer = 1
+        Try
         myCommand.CommandText = "SELECT * FROM Artikel WHERE auftragsnummer =?"
         ' OLE DB binds ? placeholders by position, not by name. Nothing is passed as an empty
         ' string, which matches no order.
@@ -44,10 +45,13 @@ Partial Module mdl_Datenbank
         myReader.Close()
         ' i starts at 1 and counts up after each row; 3 rows leave i at 4, giving 3 positions.
         MaxPosInVorschau = i - 1
+        Finally
+        If myReader IsNot Nothing Then myReader.Close()
         myDB.Close()
         myCommand.Dispose()
 
         frm_Hauptform.Cursor = Cursors.Default
+        End Try
     End Sub
 #End Region
 
@@ -178,9 +182,8 @@ Partial Module mdl_Datenbank
         reader = myCommand.ExecuteReader()
         Dim i = 1
 
-        ' Fills at most slots 1 to 99, while SpeichereMitarbeiter writes slots 1 to 100, so a
-        ' 100th staff member is not read back.
-        While reader.Read And i < 100
+        ' Fills at most slots 1 to 100, the same slots SpeichereMitarbeiter writes.
+        While reader.Read And i < 101
             ' Doubled apostrophes are collapsed to one, so a name stored with '' is read back with
             ' a single apostrophe.
             If Not IsDBNull(reader("Mitarbeiter")) Then Mitarbeiter(i).Name = Replace(reader("Mitarbeiter").ToString, "''", "'")
