@@ -75,8 +75,9 @@ Partial Module mdl_Datenbank
             Warte(2)
             comKassenBuch.ExecuteNonQuery()
             comKassenBuch.Dispose()
+        Finally
+            conKassenBuch.Close()
         End Try
-        conKassenBuch.Close()
 
     End Sub
 
@@ -119,7 +120,11 @@ Partial Module mdl_Datenbank
 
         com = New OleDbCommand(sql, con)
         com.Parameters.AddWithValue("?", If(artnr, ""))
-        com.ExecuteNonQuery()
+        Try
+            com.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
 Aktualisierung_Ende:
         con.Close()
         com.Dispose()
@@ -190,9 +195,9 @@ Aktualisierung_Ende:
     Public Sub LadeArtikelEKAusBestellungen(ByVal Artikelnummer As String)
 
         ' The array is cleared before the empty check. With an empty Artikelnummer the array ends
-        ' up empty and AnzahlBestellungenGeladen keeps its previous value.
+        ' up empty and AnzahlBestellungenGeladen is set to 0.
         Bestellungen = New BestellungenStruct(5000) {}
-        If Artikelnummer = "" Then Exit Sub
+        If Artikelnummer = "" Then AnzahlBestellungenGeladen = 0 : Exit Sub
         Dim conBest As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & Path.Combine(TelreNo_DatenOrdner, "Bestellungen_DB.erp2") & ";Mode=Read ; Jet OLEDB:Database Password=" & DatenbankPasswort & ";")
         Dim comBest As OleDbCommand = New OleDbCommand()
         comBest.Connection = conBest
