@@ -19,8 +19,8 @@ Public Module mdl_Einstellungen
                 If setting.Property.PropertyType.ToString = "System.Drawing.Color" Then
                     sw.WriteLine(setting.Property.PropertyType.ToString & strSpltr & setting.Name & strSpltr & CType(setting.PropertyValue, System.Drawing.Color).ToArgb.ToString)
                 Else
-                    ' Every line has the form type;name;value. Import reads only the third field,
-                    ' so a value containing ';' is cut off at that point on import.
+                    ' Every line has the form type;name;value. Import splits only at the first two
+                    ' ';', so a value containing ';' is restored whole.
                     sw.WriteLine(setting.Property.PropertyType.ToString & strSpltr & setting.Name & strSpltr & setting.SerializedValue.ToString)
                 End If
             Next
@@ -65,7 +65,7 @@ Public Module mdl_Einstellungen
             Using sr As New IO.StreamReader(dateiGlobaleParameter)
                 Do Until sr.Peek <= 0
                     Dim zeile As String = sr.ReadLine
-                    Dim zeilenteile() As String = zeile.Split(CChar(strSpltr))
+                    Dim zeilenteile() As String = zeile.Split(New Char() {CChar(strSpltr)}, 3)
                     ' Only Boolean, String, Int32, Double and Color are restored. Lines of any
                     ' other type are exported but skipped here.
                     Select Case zeilenteile(0)
