@@ -174,10 +174,12 @@ Module mdl_Email
                 If supportsStartTLS Then smtp1.StartTLS()
                 smtp1.UseBestLogin(EmailKonten(SenderKontoIndex).Login, EmailKonten(SenderKontoIndex).Password)
                 Dim result As ISendMessageResult = smtp1.SendMessage(email)
-                ' If sending does not end in Success and nothing throws, GlobalEmailError keeps
-                ' its previous value.
+                ' If sending does not end in Success and nothing throws, GlobalEmailError holds
+                ' the returned status.
                 If result.Status = SendMessageStatus.Success Then
                     GlobalEmailError = "Email erfolgreich gesendet."
+                Else
+                    GlobalEmailError = "Fehler beim Versenden der Email: " & result.Status.ToString()
                 End If
                 smtp1.Close()
             Catch ex As Exception
@@ -218,6 +220,8 @@ Module mdl_Email
 
                 If result.Status = SendMessageStatus.Success Then
                     GlobalEmailError = "SMTP Verbindungstest erfolgreich!" & vbNewLine & "Prüfen Sie Ihren Posteingang. Es sollte sich eine Testemail darin befinden."
+                Else
+                    GlobalEmailError = "Fehler beim Senden über SMTP: " & result.Status.ToString()
                 End If
 
                 smtp1.Close()
