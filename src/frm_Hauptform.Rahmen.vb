@@ -341,7 +341,9 @@ Partial Public Class frm_Hauptform
     Private Sub PanelGenerell_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles Panel_ExterneCSVListen.Paint, Panel_KundenFunktion1.Paint, Panel_Spezial.Paint, Panel_TSE.Paint, Panel_LieferAdresseAuftragsbezogen.Paint, Panel_NeuerAuftrag.Paint, Panel_RundUmAuftragsPositionen.Paint, Panel_RundUmLieferadresse.Paint, Panel_RundUmRechnungsadresse.Paint, Panel_Firmenuebersicht.Paint, Panel_UmUmsatzstatistiklistview.Paint, Panel_Volltextsuche.Paint, Panel_PDFAnsicht.Paint, Panel_PDFRahmen.Paint, Panel_NArundumArtikeltext.Paint, Panel_NeuerArtikel.Paint, Panel_KundeMaps.Paint, Panel_NK_rundumRechnungsadresse.Paint, Panel_NeuerKunde.Paint, Panel_ganzunten.Paint, Panel_RundumWiederVorlageListview.Paint, Panel_Wiedervorlage.Paint, Panel_AdresseVomKunden.Paint, Panel_Kunden.Paint, Panel_rundUmKundenListview.Paint, Panel_rundumKundenUmsatzVorschau.Paint, Panel_Berichte.Paint, Panel_BerichteUmVPE.Paint, Panel_Mailbox.Paint, Panel_RundUmEmailInhalt.Paint, Panel_rundUmEmailListe.Paint, Panel_rundumneueEmailText.Paint, Panel_Artikel.Paint, Panel_Artikelhistory.Paint, Panel_rundUmArtikelListview.Paint, Panel_rundumArtikelInfos.Paint, Panel_Lager.Paint, Panel_LagerZugangDetail.Paint, Panel_Lagerlisten.Paint, Panel_Lagerzugang.Paint, Panel_Lieferscheinsuche.Paint, Panel_Scanvorschau.Paint, Panel_AdresseVomAuftrag.Paint, Panel_Auftrag.Paint, Panel_rundUmAuftragsListview.Paint, Panel_rundumAuftragPositionenVorschau.Paint, Panel_ExterneSuche.Paint, Panel_RundUmExterneSucheListbox.Paint, Panel1.Paint, Panel3.Paint, Panel4.Paint, Panel_RundUmListviewInPanel4.Paint, Panel5.Paint, Panel_Kassenbuch.Paint, Panel_RundumKassenbuch.Paint, Panel_LinksOben.Paint, Panel_Onlineshop.Paint, Panel_Webseite.Paint, Panel_Schnellverkauf.Paint
         Dim AktPanel As Panel = CType(sender, Panel)
         Dim Rect As New Rectangle(0, 0, AktPanel.Width - 1, AktPanel.Height - 1)
-        e.Graphics.DrawRectangle(New Pen(Farbe_PanelRahmen, 1), Rect)
+        Using RahmenStift As New Pen(Farbe_PanelRahmen, 1)
+            e.Graphics.DrawRectangle(RahmenStift, Rect)
+        End Using
     End Sub
 
 End Class
