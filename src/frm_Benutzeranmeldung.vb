@@ -1,15 +1,15 @@
 Public Class frm_Benutzeranmeldung
     Private Sub frm_Benutzeranmeldung_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim IstDerGeuelgSoftwareadministratoren_Code_perListe_VorgangaengerVersion_Enthatlten_und_nicht_eingeloggt_Benutzer_hatFehlermeldung_Gegegen As Boolean
+        Dim StandardcodeVorhanden As Boolean
         Link_Passwortaendern.Visible = False
 
 
         ComboBox_Benutzer.Items.Clear()
         Dim i As Integer
-        For i = 0 + 1 To 100
+        For i = 1 To 100
             If Mitarbeiter(i).Name <> "" Then
                 ComboBox_Benutzer.Items.Add(Mitarbeiter(i).Name)
-                If Mitarbeiter(i).Code = "100" Then IstDerGeuelgSoftwareadministratoren_Code_perListe_VorgangaengerVersion_Enthatlten_und_nicht_eingeloggt_Benutzer_hatFehlermeldung_Gegegen = True
+                If Mitarbeiter(i).Code = "100" Then StandardcodeVorhanden = True
             Else
                 Exit For
             End If
@@ -40,7 +40,7 @@ Public Class frm_Benutzeranmeldung
         End
     End Sub
 
-    Private Sub Textbox_Login_KeyUp(sender As Object, e As KeyEventArgs) Handles Textbox_Passwort.KeyUp
+    Private Sub Textbox_Passwort_KeyUp(sender As Object, e As KeyEventArgs) Handles Textbox_Passwort.KeyUp
         Link_Passwortaendern.Visible = False
         For Mitarbeiter_idx As Integer = 1 To 100
             If Mitarbeiter(Mitarbeiter_idx).Code = Textbox_Passwort.Text And Mitarbeiter(Mitarbeiter_idx).Name = ComboBox_Benutzer.Text Then

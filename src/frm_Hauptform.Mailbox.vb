@@ -166,7 +166,7 @@ Partial Public Class frm_Hauptform
         lbl_EmailBetreff.Text = Emails(i).Betreff
         lbl_Gesendetamvon.Text = Emails(i).ErhaltenAm.ToString("dd.MM.yyyy HH:mm") & "  an: " & Emails(i).Empfaenger
         ' The stored content is HTML; the reading pane shows its text.
-        RichTextBox_EmailText.Text = convertHTMLToRTF(LadeEmailInhalt(Emails(i).UniqueID))
+        RichTextBox_EmailText.Text = WandleHTMLInText(LadeEmailInhalt(Emails(i).UniqueID))
 
         ' Attachments are kept as MailAttachements/<UniqueID>*.
         ListBox_EmailAnhang.Items.Clear()
@@ -309,7 +309,7 @@ Partial Public Class frm_Hauptform
             "Gesendet: " & Emails(i).ErhaltenAm.ToString("dd.MM.yyyy HH:mm") & vbNewLine &
             "An: " & Emails(i).Empfaenger & vbNewLine &
             "Betreff: " & Emails(i).Betreff & vbNewLine & vbNewLine &
-            convertHTMLToRTF(LadeEmailInhalt(Emails(i).UniqueID))
+            WandleHTMLInText(LadeEmailInhalt(Emails(i).UniqueID))
     End Function
 
     ''' <summary>

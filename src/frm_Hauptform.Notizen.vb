@@ -22,9 +22,9 @@ Partial Public Class frm_Hauptform
 
         ' Alte Notizen entfernen
         For i As Integer = 1 To 100
-            If NotizControls(i).ProjektonsPanel IsNot Nothing Then
-                Panel_Spezial.Controls.Remove(NotizControls(i).ProjektonsPanel)
-                NotizControls(i).ProjektonsPanel.Dispose()
+            If NotizControls(i).NotizPanel IsNot Nothing Then
+                Panel_Spezial.Controls.Remove(NotizControls(i).NotizPanel)
+                NotizControls(i).NotizPanel.Dispose()
             End If
         Next
         ReDim NotizControls(100)
@@ -35,15 +35,15 @@ Partial Public Class frm_Hauptform
             If Notiz(i).Titel = "" And Notiz(i).Notiz = "" Then Continue For
 
             With NotizControls(i)
-                .ProjektonsPanel = New Panel
-                .ProjektonsPanel.Tag = i
-                .ProjektonsPanel.Left = Notiz(i).links
-                .ProjektonsPanel.Top = Notiz(i).oben
-                .ProjektonsPanel.Width = NotitzHoehe
-                .ProjektonsPanel.Height = NotitzHoehe
-                .ProjektonsPanel.BackColor = Notiz(i).Farbe
-                .ProjektonsPanel.ContextMenuStrip = ContextMenuStripEinzelNotiz
-                AddHandler .ProjektonsPanel.MouseDown, AddressOf NotizPanel_MouseDown
+                .NotizPanel = New Panel
+                .NotizPanel.Tag = i
+                .NotizPanel.Left = Notiz(i).links
+                .NotizPanel.Top = Notiz(i).oben
+                .NotizPanel.Width = NotitzHoehe
+                .NotizPanel.Height = NotitzHoehe
+                .NotizPanel.BackColor = Notiz(i).Farbe
+                .NotizPanel.ContextMenuStrip = ContextMenuStripEinzelNotiz
+                AddHandler .NotizPanel.MouseDown, AddressOf NotizPanel_MouseDown
 
                 ' The title bar is the handle for moving the note; the title box leaves its right
                 ' end free to grab.
@@ -80,10 +80,10 @@ Partial Public Class frm_Hauptform
                 AddHandler .Control_TextboxNotiz.Leave, AddressOf NotizTextbox_Leave
 
                 .TitelPanel.Controls.Add(.Control_TextboxTitel)
-                .ProjektonsPanel.Controls.Add(.Control_TextboxNotiz)
-                .ProjektonsPanel.Controls.Add(.TitelPanel)
-                Panel_Spezial.Controls.Add(.ProjektonsPanel)
-                .ProjektonsPanel.BringToFront()
+                .NotizPanel.Controls.Add(.Control_TextboxNotiz)
+                .NotizPanel.Controls.Add(.TitelPanel)
+                Panel_Spezial.Controls.Add(.NotizPanel)
+                .NotizPanel.BringToFront()
             End With
         Next
 
@@ -120,7 +120,7 @@ Partial Public Class frm_Hauptform
 
     Private Sub NotizTitelPanel_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs)
         If e.Button <> MouseButtons.Left Then Return
-        Dim NotizPanel As Panel = NotizControls(CInt(CType(sender, Control).Tag)).ProjektonsPanel
+        Dim NotizPanel As Panel = NotizControls(CInt(CType(sender, Control).Tag)).NotizPanel
         NotizPanel.Left += e.X - NotizGreifpunkt.X
         NotizPanel.Top += e.Y - NotizGreifpunkt.Y
     End Sub
@@ -128,8 +128,8 @@ Partial Public Class frm_Hauptform
     Private Sub NotizTitelPanel_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
         If e.Button <> MouseButtons.Left Then Return
         Dim i As Integer = CInt(CType(sender, Control).Tag)
-        Notiz(i).links = NotizControls(i).ProjektonsPanel.Left
-        Notiz(i).oben = NotizControls(i).ProjektonsPanel.Top
+        Notiz(i).links = NotizControls(i).NotizPanel.Left
+        Notiz(i).oben = NotizControls(i).NotizPanel.Top
         SpeichereNotizen()
     End Sub
 

@@ -283,7 +283,7 @@ Partial Public Class frm_Hauptform
         Dim NormalpreisNetto As Double = 0
         Dim PreisNetto As Double = 0
         Dim EinkaufNetto As Double = 0
-        Dim SteuerBrutto(18) As Double
+        Dim NettoJeSteuersatz(18) As Double
         Dim Umsatzsteuer As Double
         Dim Rabatt As Double
         Dim RechnungsbetragBrutto As Double = 0
@@ -295,9 +295,9 @@ Partial Public Class frm_Hauptform
                     ' Steuer equals one of Steuersaetze(1) to (18). Otherwise it is left out of
                     ' every sum below.
                     If AuftragsPositionen(iPosArt).Steuer = Steuersaetze(iPosSteuer) Then
-                        ' Despite its name, SteuerBrutto collects net amounts per rate, indexed
+                        ' Despite its name, NettoJeSteuersatz collects net amounts per rate, indexed
                         ' like Steuersaetze.
-                        SteuerBrutto(iPosSteuer) += AuftragsPositionen(iPosArt).Preis * AuftragsPositionen(iPosArt).Menge
+                        NettoJeSteuersatz(iPosSteuer) += AuftragsPositionen(iPosArt).Preis * AuftragsPositionen(iPosArt).Menge
                         NormalpreisNetto += AuftragsPositionen(iPosArt).Normalpreis * AuftragsPositionen(iPosArt).Menge
                         EinkaufNetto += AuftragsPositionen(iPosArt).Einkaufspreis * AuftragsPositionen(iPosArt).Menge
                         Exit For
@@ -308,14 +308,14 @@ Partial Public Class frm_Hauptform
 
         'alle Positionen in Nettosumme zusammenfassen, Rabatt und Mwst. nach Sätzen errechnen
         For iSteuer As Integer = 1 To 18
-            PreisNetto += SteuerBrutto(iSteuer)
+            PreisNetto += NettoJeSteuersatz(iSteuer)
         Next
         ' Positive when positions were sold below list price; the summary shows it negated.
         Rabatt = NormalpreisNetto - PreisNetto
         For iSteuer2 As Integer = 1 To 18
-            If SteuerBrutto(iSteuer2) <> 0 Then
+            If NettoJeSteuersatz(iSteuer2) <> 0 Then
                 ' Example: net 100 at rate 19 gives 100 / 100 * 119 = 119.
-                RechnungsbetragBrutto += (SteuerBrutto(iSteuer2) / 100 * (100 + Steuersaetze(iSteuer2)))
+                RechnungsbetragBrutto += (NettoJeSteuersatz(iSteuer2) / 100 * (100 + Steuersaetze(iSteuer2)))
             End If
         Next
         Umsatzsteuer = RechnungsbetragBrutto - PreisNetto

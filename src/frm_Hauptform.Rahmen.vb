@@ -1,11 +1,5 @@
 Partial Public Class frm_Hauptform
 
-    ''' <summary>
-    ''' The designer's text of txt_Suche, shown in grey while no search is typed. The loaders treat
-    ''' a search text starting with "Volltextsuche" as no search.
-    ''' </summary>
-    Private Const SuchPlatzhalter As String = "Volltextsuche in Aufträgen, Kunden, Artikeln, Emails, Wiedervorlagen, Notizen und Seriennummern"
-
 #Region "Hauptfenster: Start und Ende"
 
     Private Sub frm_Hauptform_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
@@ -262,7 +256,7 @@ Partial Public Class frm_Hauptform
     Private Sub txt_Suche_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txt_Suche.KeyUp
         If e.KeyCode <> Keys.Enter Then Exit Sub
         Dim Suchbegriff As String = Trim(txt_Suche.Text)
-        If Suchbegriff = SuchPlatzhalter Then Suchbegriff = ""
+        If Suchbegriff = VolltextSucheStandardBeschriftung Then Suchbegriff = ""
         If Suchbegriff <> "" And Len(Suchbegriff) < 3 Then Exit Sub
         Volltextsuche(Suchbegriff)
     End Sub
@@ -273,9 +267,9 @@ Partial Public Class frm_Hauptform
     ''' option shows while a search text is entered.
     ''' </summary>
     Private Sub txt_Suche_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txt_Suche.TextChanged
-        If txt_Suche.ForeColor = Color.Silver And txt_Suche.Text <> SuchPlatzhalter Then
+        If txt_Suche.ForeColor = Color.Silver And txt_Suche.Text <> VolltextSucheStandardBeschriftung Then
             txt_Suche.ForeColor = Farbe_TextDunkel
-            Dim Mehr As Integer = Len(txt_Suche.Text) - Len(SuchPlatzhalter)
+            Dim Mehr As Integer = Len(txt_Suche.Text) - Len(VolltextSucheStandardBeschriftung)
             If Mehr > 0 Then
                 txt_Suche.Text = txt_Suche.Text.Substring(Math.Max(txt_Suche.SelectionStart - Mehr, 0), Mehr)
                 txt_Suche.SelectionStart = Mehr
@@ -283,7 +277,7 @@ Partial Public Class frm_Hauptform
                 txt_Suche.Text = ""
             End If
         End If
-        If txt_Suche.Text = SuchPlatzhalter Then
+        If txt_Suche.Text = VolltextSucheStandardBeschriftung Then
             txt_Suche.ForeColor = Color.Silver
             CheckBox_Detailsuche.Visible = False
         Else
@@ -293,14 +287,14 @@ Partial Public Class frm_Hauptform
     End Sub
 
     Private Sub txt_Suche_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txt_Suche.LostFocus
-        If Trim(txt_Suche.Text) = "" Then txt_Suche.Text = SuchPlatzhalter
+        If Trim(txt_Suche.Text) = "" Then txt_Suche.Text = VolltextSucheStandardBeschriftung
     End Sub
 
     ''' <summary>
     ''' "Suche zurücksetzen": back to the hint text, and the lists lose an active search.
     ''' </summary>
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
-        txt_Suche.Text = SuchPlatzhalter
+        txt_Suche.Text = VolltextSucheStandardBeschriftung
         If GlobalSuchString <> "" Then Volltextsuche("")
     End Sub
 

@@ -62,19 +62,19 @@ Module mdl_AllgemeineFunktionen
 #Region "Warten"
     
     Public Sub Warte(Sekunden As Double)
-        Dim TickCountStart, WenigEvents As Double
-        WenigEvents = Sekunden / 100000
+        Dim Startzeit, WartezeitInTagen As Double
+        WartezeitInTagen = Sekunden / 100000
         
-        TickCountStart = Now.ToOADate
+        Startzeit = Now.ToOADate
         
-        Do While Now.ToOADate < TickCountStart + WenigEvents
+        Do While Now.ToOADate < Startzeit + WartezeitInTagen
             Threading.Thread.Sleep(1)
             
             Application.DoEvents()
         Loop
         
-        TickCountStart = 0
-        WenigEvents = 0
+        Startzeit = 0
+        WartezeitInTagen = 0
     End Sub
 
 #End Region
@@ -172,16 +172,16 @@ Module mdl_AllgemeineFunktionen
         frm_Hauptform.ProgressBar_LadeAlles.Maximum = 12 * AnzJahre
             frm_Hauptform.ProgressBar_LadeAlles.Value = 0
         frm_Hauptform.ProgressBar_LadeAlles.Visible = True
-        Dim conos1 As Integer = 0
-            conos1 = 0
+        Dim Versuche As Integer = 0
+            Versuche = 0
             Do 
                 Try
                 Verbindung3.Open()
                             Catch
                                 Verbindung3.Close()
                 Warte(2)
-                conos1 += 1
-                If conos1 >= 10 Then
+                Versuche += 1
+                If Versuche >= 10 Then
                     GoTo EndOfSub
                 Else
                     Continue Do
@@ -245,15 +245,15 @@ EndOfSub:
         Dim Ende, ArtikelExists1 As Integer
         Dim artnum As String
         Dim ArtAuftragsart As Integer
-        Dim conos1 As Integer = 0
+        Dim Versuche As Integer = 0
             Do 
                 Try
                 Verbindung3.Open()
                             Catch
                                 Verbindung3.Close()
                 Warte(2)
-                conos1 += 1
-                If conos1 >= 10 Then
+                Versuche += 1
+                If Versuche >= 10 Then
                     GoTo EndOfSub
                 Else
                     Continue Do
@@ -708,31 +708,31 @@ EndOfSub:
     End Sub
     Public Sub StueckListeDeCodieren()
         ReDim Stueckliste(100)
-        Dim craz As String
-        craz = AktuellerArtikel(1).Stueckliste
+        Dim RestStueckliste As String
+        RestStueckliste = AktuellerArtikel(1).Stueckliste
         
-        If craz.Length < 200 Then Exit Sub
+        If RestStueckliste.Length < 200 Then Exit Sub
         
         Dim x As Integer = 1
-        Do While craz.Length > 200
-            Stueckliste(x).Artikelnummer = Trim(Left(craz, 50))
-            craz = Right(craz, Len(craz) - 50)
-            Stueckliste(x).bezeichnung = Trim(Left(craz, 150))
-            craz = Right(craz, Len(craz) - 150)
-            Stueckliste(x).Menge = Left(craz, 9)
-            craz = Right(craz, Len(craz) - 9)
-            Stueckliste(x).ek = Left(craz, 9)
-            craz = Right(craz, Len(craz) - 9)
-            Stueckliste(x).steuersatz = Left(craz, 5)
-            craz = Right(craz, Len(craz) - 5)
-            Stueckliste(x).Einheit = Trim(Left(craz, 20))
-            craz = Right(craz, Len(craz) - 20)
-            Stueckliste(x).gewicht = Left(craz, 9)
+        Do While RestStueckliste.Length > 200
+            Stueckliste(x).Artikelnummer = Trim(Left(RestStueckliste, 50))
+            RestStueckliste = Right(RestStueckliste, Len(RestStueckliste) - 50)
+            Stueckliste(x).bezeichnung = Trim(Left(RestStueckliste, 150))
+            RestStueckliste = Right(RestStueckliste, Len(RestStueckliste) - 150)
+            Stueckliste(x).Menge = Left(RestStueckliste, 9)
+            RestStueckliste = Right(RestStueckliste, Len(RestStueckliste) - 9)
+            Stueckliste(x).ek = Left(RestStueckliste, 9)
+            RestStueckliste = Right(RestStueckliste, Len(RestStueckliste) - 9)
+            Stueckliste(x).steuersatz = Left(RestStueckliste, 5)
+            RestStueckliste = Right(RestStueckliste, Len(RestStueckliste) - 5)
+            Stueckliste(x).Einheit = Trim(Left(RestStueckliste, 20))
+            RestStueckliste = Right(RestStueckliste, Len(RestStueckliste) - 20)
+            Stueckliste(x).gewicht = Left(RestStueckliste, 9)
             x += 1
-            If Len(craz) > 9 Then
-                craz = Right(craz, Len(craz) - 9)
+            If Len(RestStueckliste) > 9 Then
+                RestStueckliste = Right(RestStueckliste, Len(RestStueckliste) - 9)
             Else
-                craz = ""
+                RestStueckliste = ""
             End If
         Loop
     End Sub
@@ -951,7 +951,7 @@ EndOfSub:
 
 #Region "GoogleMaps anzeigen"
     
-    Public Sub GoogleMapsSuche(SSSS As String, PPPP As String, OOOO As String)
+    Public Sub GoogleMapsSuche(Strasse As String, Postleitzahl As String, Ort As String)
         
         Dim UrlGoogleMaps As String = ""
         Dim eigeneAdresse As String
@@ -963,9 +963,9 @@ EndOfSub:
             UrlGoogleMaps = "https://www.google.com/maps/dir/" & eigeneAdresse & "/SSSS,+PPPP+OOOO"
         End If
         
-        UrlGoogleMaps = UrlGoogleMaps.Replace("SSSS", SSSS.Replace(" ", "+"))
-        UrlGoogleMaps = UrlGoogleMaps.Replace("PPPP", PPPP.Replace(" ", "+"))
-        UrlGoogleMaps = UrlGoogleMaps.Replace("OOOO", OOOO.Replace(" ", "+"))
+        UrlGoogleMaps = UrlGoogleMaps.Replace("SSSS", Strasse.Replace(" ", "+"))
+        UrlGoogleMaps = UrlGoogleMaps.Replace("PPPP", Postleitzahl.Replace(" ", "+"))
+        UrlGoogleMaps = UrlGoogleMaps.Replace("OOOO", Ort.Replace(" ", "+"))
         GlobalGoogleMapsURL = UrlGoogleMaps
         OeffneLink(UrlGoogleMaps)
         Return
@@ -1499,7 +1499,7 @@ EndOfSub:
         Return Adresse.ToString
     End Function
 
-    Public Sub PruefeHyberboot()
+    Public Sub DeaktiviereHiberboot()
         Try
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Session Manager\Power", "HiberbootEnabled", 0)
         Catch ex As Exception

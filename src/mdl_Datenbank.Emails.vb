@@ -108,7 +108,7 @@ WeitergehtMitKopfdaten:
         Dim DB_Suchbefehl As String = ""
         Dim leer As String = ""
         Dim tagnummer As Int64 = 0
-        Dim dbProjekteAnzahlWert As Int64 = 0
+        Dim AnzahlTreffer As Int64 = 0
 
         For z = 0 To EmailsAmServer.Count - 1
             ' Empty entries are skipped.
@@ -117,10 +117,10 @@ WeitergehtMitKopfdaten:
                 ' finds the row inserted a moment earlier and is skipped.
                 DB_Suchbefehl = "SELECT COUNT(UniqueID) FROM emails WHERE UniqueID='" & Replace(EmailsAmServer(z), "'", "''") & "'"
                 dbBefehl = New OleDbCommand(DB_Suchbefehl, Verbindung)
-                dbProjekteAnzahlWert = dbBefehl.ExecuteScalar
+                AnzahlTreffer = dbBefehl.ExecuteScalar
                 dbBefehl.Dispose()
 
-                If dbProjekteAnzahlWert = 0 Then
+                If AnzahlTreffer = 0 Then
                     ' The placeholder has empty text fields, 0 for Attachements and MailGroesse, a
                     ' received date of 01.01.2001 in Posteingang, and all flags False. The date
                     ' string is parsed and formatted with the current culture.
@@ -168,12 +168,12 @@ WeitergehtMitKopfdaten:
 
         DB_Suchbefehl = "SELECT COUNT(UniqueID) FROM emails WHERE UniqueID='" & Replace(Emails(ListIndex).UniqueID, "'", "''") & "'"
         dbBefehl = New OleDbCommand(DB_Suchbefehl, Verbindung)
-        Dim dbProjekteAnzahlWert As Int64 = dbBefehl.ExecuteScalar
+        Dim AnzahlTreffer As Int64 = dbBefehl.ExecuteScalar
         dbBefehl.Dispose()
 
         ' Replacing means a delete followed by a separate insert, with no transaction around them.
         ' If the insert fails, the old row is already gone.
-        If dbProjekteAnzahlWert <> 0 Then
+        If AnzahlTreffer <> 0 Then
             DB_Suchbefehl = "DELETE FROM emails WHERE UniqueID='" & Replace(Emails(ListIndex).UniqueID, "'", "''") & "'"
             dbBefehl = New OleDbCommand(DB_Suchbefehl, Verbindung)
             dbBefehl.ExecuteNonQuery()
@@ -369,10 +369,10 @@ WeitergehtMitKopfdaten:
 
         DB_Suchbefehl = "SELECT COUNT(EmailAdresse) FROM einstellungen WHERE EmailAdresse='" & Replace(EmailKonten(KontoIndex).EmailAdresse, "'", "''") & "'"
         dbBefehl = New OleDbCommand(DB_Suchbefehl, Verbindung)
-        Dim dbProjekteAnzahlWert As Int64 = dbBefehl.ExecuteScalar
+        Dim AnzahlTreffer As Int64 = dbBefehl.ExecuteScalar
         dbBefehl.Dispose()
 
-        If dbProjekteAnzahlWert <> 0 Then
+        If AnzahlTreffer <> 0 Then
             DB_Suchbefehl = "DELETE FROM einstellungen WHERE EmailAdresse='" & Replace(EmailKonten(KontoIndex).EmailAdresse, "'", "''") & "'"
             dbBefehl = New OleDbCommand(DB_Suchbefehl, Verbindung)
             dbBefehl.ExecuteNonQuery()

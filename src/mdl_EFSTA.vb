@@ -83,17 +83,17 @@ Module mdl_EFSTA
             If response.StatusCode = Net.HttpStatusCode.OK Then
 
                 Dim resStream As System.IO.Stream = response.GetResponseStream()
-                Dim StatemEFSTATen As String = New System.IO.StreamReader(resStream).ReadToEnd()
+                Dim RegisterAntwort As String = New System.IO.StreamReader(resStream).ReadToEnd()
                 resStream.Close()
                 response.Close()
 
-                frm_EFSTA_Ausgabefenster.RichTextBox1.Text &= vbCrLf & "RECEIVE: " & vbCrLf & StatemEFSTATen & vbCrLf
+                frm_EFSTA_Ausgabefenster.RichTextBox1.Text &= vbCrLf & "RECEIVE: " & vbCrLf & RegisterAntwort & vbCrLf
 
-                EFSTA_TRAC_ResultRC = LeseWertAusItem(StatemEFSTATen, "Result RC")
-                EFSTA_TRAC_Link = LeseWertAusXML(StatemEFSTATen, "/TraC/Fis/Link")
-                EFSTA_TRAC_Code = LeseWertAusXML(StatemEFSTATen, "/TraC/Fis/Code")
-                EFSTA_TRAC_Label = LeseWertAusXML(StatemEFSTATen, "/TraC/Fis/Tag")
-                EFSTA_TRAC_UserMessage = LeseWertAusXML(StatemEFSTATen, "/TraC/Result/UserMessage")
+                EFSTA_TRAC_ResultRC = LeseWertAusItem(RegisterAntwort, "Result RC")
+                EFSTA_TRAC_Link = LeseWertAusXML(RegisterAntwort, "/TraC/Fis/Link")
+                EFSTA_TRAC_Code = LeseWertAusXML(RegisterAntwort, "/TraC/Fis/Code")
+                EFSTA_TRAC_Label = LeseWertAusXML(RegisterAntwort, "/TraC/Fis/Tag")
+                EFSTA_TRAC_UserMessage = LeseWertAusXML(RegisterAntwort, "/TraC/Result/UserMessage")
 
                 ' A code without a link still means the receipt was signed, so the printout gets
                 ' this text instead of an empty link.
@@ -101,12 +101,12 @@ Module mdl_EFSTA
                     EFSTA_TRAC_Link = "Beleg digital signiert"
                 End If
 
-                If InStr(StatemEFSTATen, "Sicherheitseinrichtung ausgefallen") <> 0 Then
+                If InStr(RegisterAntwort, "Sicherheitseinrichtung ausgefallen") <> 0 Then
                     EFSTA_TRAC_Label = "Sicherheitseinrichtung ausgefallen"
                     EFSTA_TRAC_Warning = "ER000: Signaturkarte nicht erreichbar"
                 End If
 
-                EFSTA_TRAC_Warning = LeseWertAusXML(StatemEFSTATen, "/TraC/Result/Warning")
+                EFSTA_TRAC_Warning = LeseWertAusXML(RegisterAntwort, "/TraC/Result/Warning")
 
                 ' The modal message blocks until confirmed, so the restart only happens after the
                 ' user clicks OK. AnzahlAusgefallen counts consecutive failures and is reset on
@@ -180,9 +180,9 @@ Module mdl_EFSTA
 
             Dim response As System.Net.HttpWebResponse = DirectCast(webRequest.GetResponse(), System.Net.HttpWebResponse)
             Dim respStream As System.IO.Stream = response.GetResponseStream(), reader As New System.IO.StreamReader(respStream)
-            Dim StatemEFSTATen As String = reader.ReadToEnd()
+            Dim RegisterAntwort As String = reader.ReadToEnd()
 
-            frm_EFSTA_Ausgabefenster.RichTextBox1.Text &= StatemEFSTATen & vbCrLf
+            frm_EFSTA_Ausgabefenster.RichTextBox1.Text &= RegisterAntwort & vbCrLf
 
             reader.Close()
             respStream.Close()
@@ -194,27 +194,27 @@ Module mdl_EFSTA
 
             ' Case-insensitive check that the answer looks like a state document before any XML
             ' parsing.
-            If InStr(UCase(StatemEFSTATen), "STATE") <> 0 Then
-                EFSTA_STATE_version = LeseWertAusXML(StatemEFSTATen, "/State/version")
-                EFSTA_STATE_SC = LeseWertAusXML(StatemEFSTATen, "/State/SC")
-                EFSTA_STATE_Recorder = LeseWertAusXML(StatemEFSTATen, "/State/Recorder")
-                EFSTA_STATE_Online = LeseWertAusXML(StatemEFSTATen, "/State/Online")
-                EFSTA_STATE_Company = LeseWertAusXML(StatemEFSTATen, "/State/Company")
-                EFSTA_STATE_RN = LeseWertAusXML(StatemEFSTATen, "/State/RN")
+            If InStr(UCase(RegisterAntwort), "STATE") <> 0 Then
+                EFSTA_STATE_version = LeseWertAusXML(RegisterAntwort, "/State/version")
+                EFSTA_STATE_SC = LeseWertAusXML(RegisterAntwort, "/State/SC")
+                EFSTA_STATE_Recorder = LeseWertAusXML(RegisterAntwort, "/State/Recorder")
+                EFSTA_STATE_Online = LeseWertAusXML(RegisterAntwort, "/State/Online")
+                EFSTA_STATE_Company = LeseWertAusXML(RegisterAntwort, "/State/Company")
+                EFSTA_STATE_RN = LeseWertAusXML(RegisterAntwort, "/State/RN")
                 ' Strips the "def" marker from the number, e.g. "3def" becomes "3".
                 EFSTA_STATE_RN = Trim(Replace(EFSTA_STATE_RN, "def", ""))
 
-                EFSTA_STATE_RNcloud = LeseWertAusXML(StatemEFSTATen, "/State/EFR")
+                EFSTA_STATE_RNcloud = LeseWertAusXML(RegisterAntwort, "/State/EFR")
 
                 If Trim(EFSTA_STATE_RNcloud) = "" Then
                     EFSTA_STATE_RNcloud = "-"
                 End If
 
                 EFSTA_NichtGefunden = False
-                Return ("EFSTA Register IP: " & My.Settings.EFSTA_IP & vbCrLf & vbCrLf & StatemEFSTATen)
+                Return ("EFSTA Register IP: " & My.Settings.EFSTA_IP & vbCrLf & vbCrLf & RegisterAntwort)
             Else
                 EFSTA_NichtGefunden = True
-                Return ("EFSTA Register nicht erreichbar bzw. falsche Rückmeldung vom Register:" & vbCrLf & vbCrLf & StatemEFSTATen)
+                Return ("EFSTA Register nicht erreichbar bzw. falsche Rückmeldung vom Register:" & vbCrLf & vbCrLf & RegisterAntwort)
             End If
         Catch ex As Exception
             EFSTA_NichtGefunden = False

@@ -43,7 +43,7 @@ Module mdl_Email
     ''' </summary>
     Public EmailsAmServer(1) As String
 
-    Public Function convertHTMLToRTF(ByVal HTML_Text As String) As String
+    Public Function WandleHTMLInText(ByVal HTML_Text As String) As String
         Dim mail As sevMailActiveX.sevMail = New sevMailActiveX.sevMail
         Return mail.HTM2Text(HTML_Text)
     End Function

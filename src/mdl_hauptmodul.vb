@@ -198,7 +198,7 @@ Module mdl_hauptmodul
 
     <Serializable()>
     Public Structure NotizControlStruct
-        Dim ProjektonsPanel As Panel
+        Dim NotizPanel As Panel
         Dim TitelPanel As Panel
         Dim Control_TextboxTitel As TextBox
         Dim Control_TextboxNotiz As TextBox

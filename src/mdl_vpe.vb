@@ -642,8 +642,7 @@ Module mdl_vpe
             .Line(dblXOffset, Y, dblBoxWidth, Y)
             Y = Y + .nHeight + 0.3
 
-            Dim Gewinn As Double = 0
-            Dim GewinntText As String = ""
+            Dim RabattProzent As Double = 0
             ' Slots 1–18 hold the net sum per tax rate. The slot number matches the index in
             ' Steuersaetze, and slot 0 is not used. A position whose rate equals none of the 18
             ' rates is left out of the tax lines.
@@ -731,23 +730,23 @@ Module mdl_vpe
                         .TextAlignment = IDEALSoftware.VpeProfessional.TextAlignment.Right
                         ' This is the percentage change from list price to charged price. For
                         ' example, Normalpreis 50, Preis 40 and quantity 2 give 100 / 100 × 80 −
-                        ' 100 = −20, and Boerse = (50 − 40) × 2 = 20, printed as "-20,00 % /
+                        ' 100 = −20, and RabattBetrag = (50 − 40) × 2 = 20, printed as "-20,00 % /
                         ' -20,00 €".
-                        Gewinn = 100.0 / (AuftragsPositionen(x).Normalpreis * AuftragsPositionen(x).Menge) * (AuftragsPositionen(x).Preis * AuftragsPositionen(x).Menge) - 100
-                        Dim Boerse As Double = (AuftragsPositionen(x).Normalpreis - AuftragsPositionen(x).Preis) * AuftragsPositionen(x).Menge
+                        RabattProzent = 100.0 / (AuftragsPositionen(x).Normalpreis * AuftragsPositionen(x).Menge) * (AuftragsPositionen(x).Preis * AuftragsPositionen(x).Menge) - 100
+                        Dim RabattBetrag As Double = (AuftragsPositionen(x).Normalpreis - AuftragsPositionen(x).Preis) * AuftragsPositionen(x).Menge
                         ' CInt rounds to the nearest integer with ties to even, so a discount of
                         ' 0.5 % or less rounds to 0 and is not printed. Price increases are never
                         ' printed.
-                        If CInt(Gewinn) < 0 Then
+                        If CInt(RabattProzent) < 0 Then
                             ' TEXT and SPED rows did not advance Y for a number line, so the
                             ' discount is moved one line down to clear the description.
                             If AuftragsPositionen(x).Artikelnummer = "TEXT" Or AuftragsPositionen(x).Artikelnummer = "SPED" Then Y = Y + .nHeight
                             Select Case SpracheIstEnglisch
                                 Case False
-                                    .WriteBox(dblXOffset + 10, Y, dblBoxWidth, .VFREE, "Rabatt: " & FormatNumber(Gewinn, 2) & " % / -" & FormatNumber(Boerse, 2) & " €")
+                                    .WriteBox(dblXOffset + 10, Y, dblBoxWidth, .VFREE, "Rabatt: " & FormatNumber(RabattProzent, 2) & " % / -" & FormatNumber(RabattBetrag, 2) & " €")
 
                                 Case Englischplatzhalter
-                                    .WriteBox(dblXOffset + 10, Y, dblBoxWidth, .VFREE, "discount: " & FormatNumber(Gewinn, 2) & " % / -" & FormatNumber(Boerse, 2) & " €")
+                                    .WriteBox(dblXOffset + 10, Y, dblBoxWidth, .VFREE, "discount: " & FormatNumber(RabattProzent, 2) & " % / -" & FormatNumber(RabattBetrag, 2) & " €")
                             End Select
 
                         End If
@@ -1882,10 +1881,10 @@ VerschiebeErsterPreis:
         ' gives 'Nullbeleg-57'.
         If ArtDesNullbeleges <> "" Then EFSTA_BarBelegNr_String = "-" & ArtDesNullbeleges & EFSTA_BarBelegNr_String
         Dim Nullbeleg As String = "<Tra><ESR D=" & ESRDatumString & " TT='" & My.Settings.EFSTA_Kassennummer & "' TN='Nullbeleg" & EFSTA_BarBelegNr_String & "'></ESR></Tra>"
-        Dim ESTA_Result As String = SendEFSTA_V2(Nullbeleg)
+        Dim EFSTA_Ergebnis As String = SendEFSTA_V2(Nullbeleg)
         ' Any result other than "ERROR" counts as success. The number taken above is used either
         ' way.
-        If ESTA_Result <> "ERROR" Then
+        If EFSTA_Ergebnis <> "ERROR" Then
             SchreibeEFSTADatenbank(EFSTA_Belegnummer, "Nullbeleg" & EFSTA_BarBelegNr_String, ESRDatum, "", 0, EFSTA_TRAC_Code, EFSTA_TRAC_Label)
             DruckeBarbeleg(EFSTA_Belegnummer, "Nullbeleg (" & ArtDesNullbeleges & ")", ESRDatum, "", 0, EFSTA_TRAC_Code, EFSTA_TRAC_Label)
         End If
@@ -2345,13 +2344,13 @@ VerschiebeErsterPreis:
             ' 200 is missing from the breakdown.
             Dim ArrayZahlart(200) As String
             Dim ArrayZahlartSumme(200) As Double
-            Dim MachtSchon As Boolean = False
+            Dim ZahlartGefunden As Boolean = False
 
             .SetFont("Arial", 9)
             .TextBold = False
             'Auftragsliste
             For x As Integer = 1 To MaxAuftraegeGeladen
-                MachtSchon = False
+                ZahlartGefunden = False
                 ' Only Art 1 and Art 3 orders are counted. Their amounts are added exactly as
                 ' stored.
                 If Auftragsliste(x).Art = 1 Or Auftragsliste(x).Art = 3 Then
@@ -2365,12 +2364,12 @@ VerschiebeErsterPreis:
                     For Zahlart As Integer = 1 To 200
                         If Auftragsliste(x).Zahlart = ArrayZahlart(Zahlart) Then
                             ArrayZahlartSumme(Zahlart) += Auftragsliste(x).Nettobetrag
-                            MachtSchon = True
+                            ZahlartGefunden = True
                             Exit For
                         End If
                     Next
 
-                    If MachtSchon = False Then
+                    If ZahlartGefunden = False Then
                         For Zahlart As Integer = 1 To 200
                             If ArrayZahlart(Zahlart) = "" Then
                                 ArrayZahlart(Zahlart) = Auftragsliste(x).Zahlart
@@ -2595,7 +2594,7 @@ VerschiebeErsterPreis:
             ' gross amounts.
             ReDim ArrayZahlart(100)
             ReDim ArrayZahlartSumme(100)
-            Dim MachtSchonZahlart As Boolean = False
+            Dim BruttoZahlartGefunden As Boolean = False
             'Auftragsliste
             For x As Integer = 1 To MaxAuftraegeGeladen
                 ' An empty payment type is shown and grouped as "n/a". The value is written back
@@ -2614,18 +2613,18 @@ VerschiebeErsterPreis:
                     YPos = YPos + .nHeight + 0.1
                     YPos = NaechsteSeite(YPos, VPEReport, False, True)
                 End If
-                MachtSchonZahlart = False
+                BruttoZahlartGefunden = False
                 ' This loop has no Exit For and adds to every equal slot. Each slot holds a
                 ' different type, so only one ever matches.
                 For Zahlart As Integer = 1 To 100
                     If ArrayZahlart(Zahlart) = Auftragsliste(x).Zahlart Then
-                        MachtSchonZahlart = True
+                        BruttoZahlartGefunden = True
                         ArrayZahlartSumme(Zahlart) += Auftragsliste(x).Bruttobetrag
                     End If
 
                 Next
 
-                If MachtSchonZahlart = False Then
+                If BruttoZahlartGefunden = False Then
                     For Zahlart As Integer = 1 To 100
                         If ArrayZahlart(Zahlart) = "" Then
                             ArrayZahlart(Zahlart) = Auftragsliste(x).Zahlart

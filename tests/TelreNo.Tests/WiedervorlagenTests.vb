@@ -24,8 +24,8 @@ Public Class WiedervorlagenTests
 
     <Test>
     Public Sub Zeitraeume_ZeigenJeweilsDieFaelligen()
-        Dim Heute As String = Testumgebung.NeueKennung("H12-")
-        Dim Naechster As String = Testumgebung.NeueKennung("H12-")
+        Dim Heute As String = Testumgebung.NeueKennung("WVL-")
+        Dim Naechster As String = Testumgebung.NeueKennung("WVL-")
         Lege(Heute, Now)
         Lege(Naechster, Now.AddMonths(1))
 
@@ -54,7 +54,7 @@ Public Class WiedervorlagenTests
 
     <Test>
     Public Sub Verschieben_ErledigtUndArchiv()
-        Dim Titel As String = Testumgebung.NeueKennung("H12-") & " O'Brien"
+        Dim Titel As String = Testumgebung.NeueKennung("WVL-") & " O'Brien"
         Lege(Titel, Now)
         Testumgebung.Klicke(F.btn_WValle)
         Zeile(Titel).Selected = True
@@ -70,7 +70,7 @@ Public Class WiedervorlagenTests
         Assert.AreEqual(1, Wiedervorlagen.Count(Function(w) w.Titel = Titel), "verschoben, nicht verdoppelt")
 
         ' Als erledigt gespeichert bleibt grau in der Liste; im Archiv steht, was bis heute fällig war.
-        Dim Erledigt As String = Testumgebung.NeueKennung("H12-")
+        Dim Erledigt As String = Testumgebung.NeueKennung("WVL-")
         Lege(Erledigt, Now)
         Testumgebung.Klicke(F.btn_WVheute)
         Dim Index As Integer = CInt(Zeile(Erledigt).Tag)
@@ -89,7 +89,7 @@ Public Class WiedervorlagenTests
     ' "auf morgen verschieben" setzt die Fälligkeit auf morgen; die Wiedervorlage bleibt offen.
     <Test>
     Public Sub AufMorgenVerschieben_StehtUnterMorgen()
-        Dim Titel As String = Testumgebung.NeueKennung("H12-")
+        Dim Titel As String = Testumgebung.NeueKennung("WVL-")
         Lege(Titel, Now)
         Testumgebung.Klicke(F.btn_WVheute)
         Zeile(Titel).Selected = True
@@ -104,8 +104,8 @@ Public Class WiedervorlagenTests
     ' Nach jedem Neuladen hat die Liste neue Indizes: Speichern darf keine andere Zeile treffen.
     <Test>
     Public Sub Speichern_NachNeuladen_TrifftKeineAndereZeile()
-        Dim A As String = Testumgebung.NeueKennung("H12-")
-        Dim B As String = Testumgebung.NeueKennung("H12-")
+        Dim A As String = Testumgebung.NeueKennung("WVL-")
+        Dim B As String = Testumgebung.NeueKennung("WVL-")
         Lege(A, Now)
         Testumgebung.Klicke(F.btn_WVSpeichern)
         Lege(B, Now.AddMonths(1))
@@ -121,10 +121,10 @@ Public Class WiedervorlagenTests
 
     <Test>
     Public Sub Referenz_OeffnetDenAuftrag()
-        Dim Nummer As String = Testumgebung.NeueKennung("H12-")
+        Dim Nummer As String = Testumgebung.NeueKennung("WVL-")
         Testumgebung.SpeichereAuftrag(New AuftragsStructure With {.Auftragsnummer = Nummer, .Art = 1, .Auftragsdatum = Now, .Zahldatum = Now, .Faelligkeitsdatum = Now, .Lieferdatum = Now, .Firma = "Firma " & Nummer})
         Try
-            Lege(Testumgebung.NeueKennung("H12-"), Now, "Auftrag", Nummer)
+            Lege(Testumgebung.NeueKennung("WVL-"), Now, "Auftrag", Nummer)
             Testumgebung.Klicke(F.btn_ReferenzAufrufen)
             Assert.IsTrue(F.Panel_NeuerAuftrag.Visible)
             Assert.AreEqual(Nummer, AktuellerAuftrag(1).Auftragsnummer)
@@ -134,9 +134,9 @@ Public Class WiedervorlagenTests
         End Try
 
         ' Unbekannte Nummer und Kategorie ohne Referenzziel: nur eine Meldung.
-        Lege(Testumgebung.NeueKennung("H12-"), Now, "Kunde", "gibt-es-nicht")
+        Lege(Testumgebung.NeueKennung("WVL-"), Now, "Kunde", "gibt-es-nicht")
         Testumgebung.Klicke(F.btn_ReferenzAufrufen)
-        Lege(Testumgebung.NeueKennung("H12-"), Now, "Anruf", "0664 123")
+        Lege(Testumgebung.NeueKennung("WVL-"), Now, "Anruf", "0664 123")
         Testumgebung.Klicke(F.btn_ReferenzAufrufen)
         Assert.AreEqual({"Referenz aufrufen", "Referenz aufrufen"}, Testumgebung.Meldungen.ToArray())
         Assert.IsTrue(F.Panel_Wiedervorlage.Visible)
@@ -163,12 +163,12 @@ Public Class WiedervorlagenTests
         F.ToolStripMenuItem23.PerformClick()
         F.ContextMenuStripEinzelNotiz.Close()
         Dim Titel As Panel = NotizControls(A).TitelPanel
-        Dim LinksVorher As Integer = NotizControls(A).ProjektonsPanel.Left
+        Dim LinksVorher As Integer = NotizControls(A).NotizPanel.Left
         Testumgebung.Aufruf(Titel, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
         Testumgebung.Aufruf(Titel, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 40, 30, 0))
         Testumgebung.Aufruf(Titel, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 40, 30, 0))
-        Dim Links As Integer = NotizControls(A).ProjektonsPanel.Left
-        Dim Oben As Integer = NotizControls(A).ProjektonsPanel.Top
+        Dim Links As Integer = NotizControls(A).NotizPanel.Left
+        Dim Oben As Integer = NotizControls(A).NotizPanel.Top
         Assert.AreEqual(LinksVorher + 30, Links)
 
         ' Eine Notiz, in die eben geschrieben wurde, bleibt gelöscht.
@@ -178,7 +178,7 @@ Public Class WiedervorlagenTests
         Menue(B)
         F.NotizLöschenToolStripMenuItem.PerformClick()
         F.ContextMenuStripEinzelNotiz.Close()
-        Assert.IsNull(NotizControls(B).ProjektonsPanel)
+        Assert.IsNull(NotizControls(B).NotizPanel)
 
         LadeNotizen()
         Assert.AreEqual("Einkauf", Notiz(A).Notiz)
@@ -190,10 +190,10 @@ Public Class WiedervorlagenTests
         Testumgebung.Klicke(F.btn_spezial)
         F.CheckBox_grosseNotizen.Checked = False
         Testumgebung.Klicke(F.CheckBox_grosseNotizen)
-        Assert.AreEqual(300, NotizControls(A).ProjektonsPanel.Width)
+        Assert.AreEqual(300, NotizControls(A).NotizPanel.Width)
         F.CheckBox_grosseNotizen.Checked = True
         Testumgebung.Klicke(F.CheckBox_grosseNotizen)
-        Assert.AreEqual(200, NotizControls(A).ProjektonsPanel.Width)
+        Assert.AreEqual(200, NotizControls(A).NotizPanel.Width)
         F.AutomatischAnordnenToolStripMenuItem.PerformClick()
         LadeNotizen()
         Assert.AreEqual(0, (Notiz(A).links - 20) Mod 220, "im Raster")
@@ -209,7 +209,7 @@ Public Class WiedervorlagenTests
     Public Sub Notizen_DateiVonAussenGeaendert_WirdNeuGezeichnet()
         Testumgebung.Klicke(F.btn_spezial)
         GetType(frm_Hauptform).GetField("NotizenGeschriebenAm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(F, Date.MinValue)
-        Dim Titel As String = Testumgebung.NeueKennung("H12-")
+        Dim Titel As String = Testumgebung.NeueKennung("WVL-")
         LadeNotizen()
         Notiz(100).Titel = Titel
         SchreibeNotizen()
@@ -228,8 +228,8 @@ Public Class WiedervorlagenTests
 
     ' Rechtsklick auf die Notiz öffnet ihr Menü.
     Private Sub Menue(i As Integer)
-        Testumgebung.Aufruf(NotizControls(i).ProjektonsPanel, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
-        F.ContextMenuStripEinzelNotiz.Show(NotizControls(i).ProjektonsPanel, New System.Drawing.Point(5, 5))
+        Testumgebung.Aufruf(NotizControls(i).NotizPanel, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
+        F.ContextMenuStripEinzelNotiz.Show(NotizControls(i).NotizPanel, New System.Drawing.Point(5, 5))
     End Sub
 
     Private Shared Function Benutzte() As List(Of Integer)
