@@ -416,7 +416,7 @@ Partial Public Class frm_Einstellungen
 
     Private Sub ListView_Zahlarten_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListView_Zahlarten.SelectedIndexChanged
         If Me.ListView_Zahlarten.SelectedItems.Count = 0 Then Exit Sub
-        Dim Index As Integer = Me.ListView_Zahlarten.SelectedItems(0).SubItems(0).Text.ToString
+        Dim Index As Integer = Me.ListView_Zahlarten.SelectedItems(0).SubItems(0).Text
         Me.TextBox_ZABezeichnung.Text = Zahlarten(Index).Bezeichnung
         Me.CheckBox_ZAAktiv.Checked = Zahlarten(Index).Aktiv
         Me.CheckBox_ZAEfsta.Checked = Zahlarten(Index).Fiscal

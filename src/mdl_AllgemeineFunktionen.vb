@@ -397,9 +397,7 @@ EndOfSub:
 
     Public Function STZENTF(tempstring As String) As String
         ' Stringzeichenentferner = STZENTF // Entfernt Hochkommata für die Suchfunktion  
-        Dim tempString2 As String
-        tempString2 = Replace(tempstring, "'", "''")
-        Return tempString2
+        Return Replace(tempstring, "'", "''")
     End Function
     Public Sub InstalliereLokaleDateien()
         If Not File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "vpep3271.dll")) Then File.WriteAllBytes(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "vpep3271.dll"), My.Resources.vpep3271)
@@ -677,8 +675,7 @@ EndOfSub:
     End Function
     
     Public Function GeneriereNeueArtikelnummer() As String
-        Dim nnum As String = Format(Now(), "yyMMddHHmmss")
-        Return nnum
+        Return Format(Now(), "yyMMddHHmmss")
     End Function    
 #End Region
 
@@ -1139,8 +1136,7 @@ EndOfSub:
     Public Sub ExportDataGridContentToCSVFile(DatenContainer As DataGridView, Filename As String)
         Dim LetzteSpalte As Integer = DatenContainer.ColumnCount - 1
         Dim Tabelle As DataTable = CType(DatenContainer.DataSource, DataTable)
-        Dim Trenner As String = "Tab"
-        If Trenner = "Tab" Then Trenner = vbTab
+        Dim Trenner As String = vbTab
         Try
             Using sw As New StreamWriter(Filename, False, System.Text.Encoding.Unicode)
                 For x As Integer = 0 To LetzteSpalte
@@ -1888,7 +1884,7 @@ EndOfSub:
             Dim Sitzung As New at.gv.bmf.finanzonline_session.sessionService
             Sitzung.Timeout = 6000
             SessionID = Sitzung.login(My.Settings.UID_TID, My.Settings.UID_Benutzer, My.Settings.UID_Pin, My.Settings.UID_UID, rc, msg)
-            GepruefteUID_SessionID = SessionID.ToString
+            GepruefteUID_SessionID = SessionID
             Dim Abfrage As New at.gv.bmf.finanzonline.uidAbfrageService
             Dim FirmenName As String = ""
             Dim Meldung As String = ""

@@ -283,8 +283,7 @@ Ende:
         cmd = New OleDbCommand(SQL, Con)
         cmd.ExecuteNonQuery()
         cmd.Dispose()
-        Dim u As Integer = MaxAuftragsPosAnzeige
-        For pos As Integer = 1 To u
+        For pos As Integer = 1 To MaxAuftragsPosAnzeige
             If AuftragsPositionen(pos).Artikelnummer <> "" Then
                 SQL = "INSERT INTO artikel (auftragsnummer,dbPosition,Menge,Einheit,Preis,Normalpreis,Einkaufspreis,Steuer,Art,Artikelnummer,Artikelbezeichnung,Artikeltext,Seriennummer,Auftragsdatum,Aktiv,Auftragsart,GarantieInMonaten,EAN,Gewicht, Warengruppe) values (" _
                 & "'" & TempAuftragsNummer & "', " _
@@ -319,7 +318,7 @@ Ende:
         cmd.Dispose()
         stpw.Stop()
         If stpw.ElapsedMilliseconds > 3000 Then
-            ErrorLog("Dauer Auftrag speichern wenn länger als 3 Sekunden:" & stpw.ElapsedMilliseconds.ToString.ToString & " ms")
+            ErrorLog("Dauer Auftrag speichern wenn länger als 3 Sekunden:" & stpw.ElapsedMilliseconds.ToString & " ms")
         End If
         stpw.Reset() 'Zeitmesser
     End Sub

@@ -108,14 +108,14 @@ Module mdl_Email
         Dim email As IMail
         Try
             builder.From.Add(New MailBox(EmailKonten(SenderKontoIndex).EmailAdresse, EmailKonten(SenderKontoIndex).EmailKlartextName))
-            If EmailKonten(SenderKontoIndex).AntwortAdresse <> "" Then builder.ReplyTo.Add(CType(New MailBox(EmailKonten(SenderKontoIndex).AntwortAdresse, EmailKonten(SenderKontoIndex).EmailKlartextName), MailAddress))
+            If EmailKonten(SenderKontoIndex).AntwortAdresse <> "" Then builder.ReplyTo.Add(New MailBox(EmailKonten(SenderKontoIndex).AntwortAdresse, EmailKonten(SenderKontoIndex).EmailKlartextName))
             Dim arrEmpfaengerAdressen() As String
             Dim empftext As String = NeueEmailDaten(1).An
             empftext = Replace(empftext, ",", ";")
             empftext = Replace(empftext, " ", "")
             arrEmpfaengerAdressen = empftext.Split(CChar(";"))
             For i = 0 To arrEmpfaengerAdressen.Count - 1
-                builder.To.Add(CType(New MailBox(arrEmpfaengerAdressen(i), ""), MailAddress))
+                builder.To.Add(New MailBox(arrEmpfaengerAdressen(i), ""))
             Next
 
             If Trim(NeueEmailDaten(1).CC) <> "" Then
@@ -124,7 +124,7 @@ Module mdl_Email
                 empftext = Replace(empftext, " ", "")
                 arrEmpfaengerAdressen = empftext.Split(CChar(";"))
                 For i = 0 To arrEmpfaengerAdressen.Count - 1
-                    builder.Cc.Add(CType(New MailBox(arrEmpfaengerAdressen(i), ""), MailAddress))
+                    builder.Cc.Add(New MailBox(arrEmpfaengerAdressen(i), ""))
                 Next
             End If
 
@@ -134,7 +134,7 @@ Module mdl_Email
                 empftext = Replace(empftext, " ", "")
                 arrEmpfaengerAdressen = empftext.Split(CChar(";"))
                 For i = 0 To arrEmpfaengerAdressen.Count - 1
-                    builder.Bcc.Add(CType(New MailBox(arrEmpfaengerAdressen(i), ""), MailAddress))
+                    builder.Bcc.Add(New MailBox(arrEmpfaengerAdressen(i), ""))
                 Next
             End If
 
@@ -199,7 +199,7 @@ Module mdl_Email
 
         Try
             builder.From.Add(New MailBox(EmailKonten(KontoIndex).EmailAdresse, EmailKonten(KontoIndex).EmailKlartextName))
-            builder.To.Add(CType(New MailBox(EmailKonten(KontoIndex).EmailAdresse, EmailKonten(KontoIndex).EmailKlartextName), MailAddress))
+            builder.To.Add(New MailBox(EmailKonten(KontoIndex).EmailAdresse, EmailKonten(KontoIndex).EmailKlartextName))
             builder.Subject = "Verbindungstest TelreNo Business-Software erfolgreich #1? ß äüö ÄÜÖ"
             builder.Text = "Verbindungstest mit SMTP erfolgreich. Kontoname: " & EmailKonten(KontoIndex).Kontoname & " | Test Sonderzeichen und Umlaute #1? äüö ÄÜÖ"
             email = builder.Create()
