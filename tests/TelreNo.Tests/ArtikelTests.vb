@@ -50,17 +50,17 @@ Public Class ArtikelTests
 
     <Test>
     Public Sub Preise_und_Staffeln_werden_gespeichert_und_wieder_geladen()
-        Dim Nummer = Testumgebung.NeueKennung("H11-")
+        Dim Nummer = Testumgebung.NeueKennung("ART-")
         ' Eine Warengruppe mit 20 % nur für diesen Test, damit die Bruttoanzeige etwas umrechnet.
         Dim AlteAnzahl = MaxWarenGruppenGeladen
-        Warengruppen(AlteAnzahl + 1) = New WarengruppenStructure With {.Kuerzel = "H11", .Bezeichnung = "H11 Testgruppe", .MWST = 20}
+        Warengruppen(AlteAnzahl + 1) = New WarengruppenStructure With {.Kuerzel = "ART", .Bezeichnung = "ART Testgruppe", .MWST = 20}
         MaxWarenGruppenGeladen = AlteAnzahl + 1
         Try
             Testumgebung.Klicke(F.btn_neuerArtikel)
             Assert.IsTrue(F.Panel_NeuerArtikel.Visible)
             F.TextBox_NAArtikelnummer.Text = Nummer
             F.TextBox_NABezeichnung.Text = "Staffelartikel"
-            F.ComboBox_NAWG1.Text = "H11 Testgruppe"
+            F.ComboBox_NAWG1.Text = "ART Testgruppe"
             F.TextBox_NAStaffel1.Text = "5"
             F.TextBox_NAStaffel2.Text = "10"
             F.TextBox_NAStaffel3.Text = "50"
@@ -84,7 +84,7 @@ Public Class ArtikelTests
         Assert.IsTrue(F.Panel_Artikel.Visible)
         Dim A = ArtikelAusDatenbank(Nummer)
         Assert.AreEqual("Staffelartikel", A.Bezeichnung)
-        Assert.AreEqual("H11", A.Warengruppe)
+        Assert.AreEqual("ART", A.Warengruppe)
         Assert.AreEqual(20, A.Steuersatz)
         Assert.AreEqual(10.01, A.VK.Einzelpreis, 0.000001)
         Assert.AreEqual(9.5, A.VK.Staffelpreis1, 0.000001)
@@ -109,7 +109,7 @@ Public Class ArtikelTests
 
     <Test>
     Public Sub Vergebene_Artikelnummer_wird_abgelehnt()
-        Dim Nummer = Testumgebung.NeueKennung("H11-")
+        Dim Nummer = Testumgebung.NeueKennung("ART-")
         LegeArtikelAn(Nummer, "Erster")
         Assert.AreEqual(1, ExistiertDieseArtikelnummerBereits(Nummer))
 
@@ -130,7 +130,7 @@ Public Class ArtikelTests
         Assert.IsEmpty(Testumgebung.Meldungen)
         Assert.AreEqual("Erster, geändert", ArtikelAusDatenbank(Nummer).Bezeichnung)
 
-        Dim NeueNr = Testumgebung.NeueKennung("H11-")
+        Dim NeueNr = Testumgebung.NeueKennung("ART-")
         WaehleArtikel(Nummer)
         Testumgebung.Klicke(F.btn_ArtikelBearbeiten)
         F.TextBox_NAArtikelnummer.Text = NeueNr
@@ -170,8 +170,8 @@ Public Class ArtikelTests
 
     <Test>
     Public Sub Stueckliste_im_Editor_wird_mit_dem_Artikel_gespeichert_und_montiert()
-        Dim Teil = Testumgebung.NeueKennung("H11-")
-        Dim Satz = Testumgebung.NeueKennung("H11-")
+        Dim Teil = Testumgebung.NeueKennung("ART-")
+        Dim Satz = Testumgebung.NeueKennung("ART-")
         LegeArtikelAn(Teil, "Teil 'A'")
         WaehleArtikel(Teil)
         Testumgebung.Klicke(F.btn_ArtikelBearbeiten)
@@ -211,7 +211,7 @@ Public Class ArtikelTests
 
     <Test>
     Public Sub Artikel_kommt_in_den_Auftrag_und_in_die_Historie()
-        Dim Nummer = Testumgebung.NeueKennung("H11-")
+        Dim Nummer = Testumgebung.NeueKennung("ART-")
         LegeArtikelAn(Nummer, "Historienartikel")
         WaehleArtikel(Nummer)
         ' Ohne Verkäufe ist die Historie leer.
@@ -257,12 +257,12 @@ Public Class ArtikelTests
 
     <Test>
     Public Sub Warengruppenfilter_Suche_Schnellverkauf_und_Loeschen()
-        Dim NrA = Testumgebung.NeueKennung("H11-")
-        Dim NrB = Testumgebung.NeueKennung("H11-")
-        LegeArtikelAn(NrA, "Filterartikel A", "H11FA")
-        LegeArtikelAn(NrB, "Filterartikel B", "H11FB")
+        Dim NrA = Testumgebung.NeueKennung("ART-")
+        Dim NrB = Testumgebung.NeueKennung("ART-")
+        LegeArtikelAn(NrA, "Filterartikel A", "ARTFA")
+        LegeArtikelAn(NrB, "Filterartikel B", "ARTFB")
 
-        F.ComboBox_Warengruppe.Text = "H11FA"
+        F.ComboBox_Warengruppe.Text = "ARTFA"
         Testumgebung.Klicke(F.btn_Artikelaktualisieren)
         Dim Nummern = F.ListView_Artikel.Items.Cast(Of ListViewItem).Select(Function(l) l.Text).ToList()
         CollectionAssert.Contains(Nummern, NrA)
@@ -298,7 +298,7 @@ Public Class ArtikelTests
 
     <Test>
     Public Sub Etikett_wird_ueber_frm_Etikettendruck_gedruckt()
-        Dim Nummer = Testumgebung.NeueKennung("H11-")
+        Dim Nummer = Testumgebung.NeueKennung("ART-")
         LegeArtikelAn(Nummer, "Etikett " & Nummer)
         WaehleArtikel(Nummer)
         Dim Druckordner = Path.Combine(Path.GetTempPath(), "TelreNo_Druck")
@@ -324,7 +324,7 @@ Public Class ArtikelTests
 
     <Test>
     Public Sub Produktfoto_wird_verkleinert_beschnitten_und_wiederhergestellt()
-        Dim Nummer = Testumgebung.NeueKennung("H11-")
+        Dim Nummer = Testumgebung.NeueKennung("ART-")
         LegeArtikelAn(Nummer, "Fotoartikel")
         Dim Datei = Path.Combine(Testumgebung.Datenordner, "Produktfotos", Nummer & "_1.jpg")
         Using Bild As New System.Drawing.Bitmap(1200, 600)
@@ -364,7 +364,7 @@ Public Class ArtikelTests
     ' Auf die Fotoliste gezogene Dateien kommen unter der nächsten freien Nummer nach Produktfotos und in den Shopexport.
     <Test>
     Public Sub Gezogenes_Foto_kommt_in_Liste_Ordner_und_Shopexport()
-        Dim Nummer = Testumgebung.NeueKennung("H11-")
+        Dim Nummer = Testumgebung.NeueKennung("ART-")
         Testumgebung.Klicke(F.btn_neuerArtikel)
         F.TextBox_NAArtikelnummer.Text = Nummer
         F.checkbox_NAWebaktiv.Checked = True

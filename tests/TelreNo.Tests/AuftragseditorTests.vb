@@ -1,9 +1,9 @@
-' Auftragseditor und Schnellverkauf (issue 9): Nummernkreis, Summen mit Rabatt und Steuer,
+' Auftragseditor und Schnellverkauf: Nummernkreis, Summen mit Rabatt und Steuer,
 ' Abrechnen ins Kassenbuch, Schnellverkauf und die Ablehnung falscher Eingaben.
 Public Class AuftragseditorTests
     Inherits HauptfensterTests
 
-    Private Shared ReadOnly Kennung As String = "H9T" & Now.ToString("HHmmssfff")
+    Private Shared ReadOnly Kennung As String = "AET" & Now.ToString("HHmmssfff")
     Private ReadOnly Artikel1 As String = Kennung & "A1"   ' 100,00 netto, 20 %, Lagerartikel
     Private ReadOnly Artikel2 As String = Kennung & "A2"   ' 50,00 netto, 10 %
     Private ReadOnly EAN2 As String = Kennung & "EAN2"

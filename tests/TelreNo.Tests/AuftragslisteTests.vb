@@ -1,9 +1,9 @@
-' Auftragsliste, Belegansicht und Ausgabe (issue 8): Filter, Weiterführen in eine andere Belegart,
+' Auftragsliste, Belegansicht und Ausgabe: Filter, Weiterführen in eine andere Belegart,
 ' Status, Mailversand mit PDF-Anlage. Eigene Aufträge mit der Kennung dieses Laufs.
 Public Class AuftragslisteTests
     Inherits HauptfensterTests
 
-    Private Shared ReadOnly Kennung As String = "H8T" & Now.ToString("HHmmssfff")
+    Private Shared ReadOnly Kennung As String = "ALT" & Now.ToString("HHmmssfff")
     Private ReadOnly A As String = Kennung & "A"   ' Rechnung 2019, offen
     Private ReadOnly B As String = Kennung & "B"   ' Lieferschein 2019, archiviert
     Private ReadOnly C As String = Kennung & "C"   ' Rechnung heute, offen
@@ -161,7 +161,7 @@ Public Class AuftragslisteTests
     Public Sub Mailen_SendetBelegAlsPDFAnlageMitKundePositionenUndSumme()
         Dim Gegenstelle As New SmtpGegenstelle
         Dim Vorher As EmailKontenStruct = EmailKonten(0)
-        EmailKonten(0) = New EmailKontenStruct With {.Kontoname = "H8", .EmailAdresse = "buero@example.test", .smtpServer = "127.0.0.1", .smtpPort = Gegenstelle.Port}
+        EmailKonten(0) = New EmailKontenStruct With {.Kontoname = "AL", .EmailAdresse = "buero@example.test", .smtpServer = "127.0.0.1", .smtpPort = Gegenstelle.Port}
         Try
             WaehleAus(A)
             F.MenueAuftragMailen.PerformClick()

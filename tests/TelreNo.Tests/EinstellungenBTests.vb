@@ -9,7 +9,7 @@ Public Class EinstellungenBTests
     <OneTimeSetUp>
     Public Sub Vorbereiten()
         Testumgebung.StarteDialogWaechter()
-        Ordner = Path.Combine(Path.GetTempPath(), "TelreNoH16_" & Guid.NewGuid().ToString("N"))
+        Ordner = Path.Combine(Path.GetTempPath(), "TelreNoESB_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Ordner)
         E = Global.TelreNo.My.MyProject.Forms.frm_Einstellungen
         E.Show()
@@ -28,7 +28,7 @@ Public Class EinstellungenBTests
         Testumgebung.Antwort = DialogResult.Yes
         Testumgebung.Meldungen.Clear()
         Testumgebung.Einstellungen.EFSTA_IP = "127.0.0.1"
-        Testumgebung.Einstellungen.EFSTA_Kassennummer = "H16"
+        Testumgebung.Einstellungen.EFSTA_Kassennummer = "ESB"
         Testumgebung.Einstellungen.UseInternPDFViewer = False
     End Sub
 
@@ -86,7 +86,7 @@ Public Class EinstellungenBTests
     <Test>
     Public Sub Datensicherung_SchreibtZipDesDatenordnersOhnePdfOrdner()
         Testumgebung.Einstellungen.DatensicherungsPfad = Ordner
-        File.WriteAllText(Path.Combine(TelreNo_DatenOrdner, "pdf", "H16_nicht_sichern.pdf"), "x")
+        File.WriteAllText(Path.Combine(TelreNo_DatenOrdner, "pdf", "ESB_nicht_sichern.pdf"), "x")
         Dim Kontext = SynchronizationContext.Current
         SynchronizationContext.SetSynchronizationContext(New Fensterkontext(E))
         Try
@@ -121,7 +121,7 @@ Public Class EinstellungenBTests
 
     <Test>
     Public Sub CSVImport_DreiKunden_ZuordnungPerListeUndFehlendeSpalteBleibtLeer()
-        Dim Kennung As String = "H16K" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim Kennung As String = "ESBK" & Guid.NewGuid().ToString("N").Substring(0, 6)
         Testumgebung.Klicke(E.btn_importexport)
         E.ComboBox_Trennzeichen.Text = "auto"
         E.LeseCSVImportDatei(SchreibeCSV({"Kundennummer;Vorname;Nachname;PLZ;Stadt",
@@ -153,7 +153,7 @@ Public Class EinstellungenBTests
 
     <Test>
     Public Sub CSVImport_DreiArtikel_KommaUndPunktAlsDezimalzeichen_OhneNummerNeueNummern()
-        Dim Kennung As String = "H16A" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim Kennung As String = "ESBA" & Guid.NewGuid().ToString("N").Substring(0, 6)
         E.ComboBox_Trennzeichen.Text = "auto"
         E.LeseCSVImportDatei(SchreibeCSV({"Artikelnummer,Bezeichnung,Preis,Steuersatz",
                                          Kennung & "1,Hammer " & Kennung & ",""1.234,50"",20",
@@ -172,7 +172,7 @@ Public Class EinstellungenBTests
 
     <Test>
     Public Sub Shop24JSONExport_NurFreigegebeneWebartikel()
-        Dim Kennung As String = "H16J" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim Kennung As String = "ESBJ" & Guid.NewGuid().ToString("N").Substring(0, 6)
         For Each Artikel In {New With {.Nr = "W", .Web = 1, .Gesperrt = 0}, New With {.Nr = "N", .Web = 0, .Gesperrt = 0}, New With {.Nr = "G", .Web = 1, .Gesperrt = 1}}
             AktuellerArtikel(1) = New ArtikelStructure With {.Artikelnummer = Kennung & Artikel.Nr, .Bezeichnung = "Artikel " & Kennung, .Web = Artikel.Web, .gesperrt = Artikel.Gesperrt}
             AktuellerArtikel(1).VK.Einzelpreis = 12.5
@@ -194,7 +194,7 @@ Public Class EinstellungenBTests
 
     <Test>
     Public Sub Etikettenvorschau_ZeigtArtikel_BruttoSchalterSchreibtEinstellung()
-        Dim Kennung As String = "H16E" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim Kennung As String = "ESBE" & Guid.NewGuid().ToString("N").Substring(0, 6)
         AktuellerArtikel(1) = New ArtikelStructure With {.Artikelnummer = Kennung, .Bezeichnung = "Etikett " & Kennung, .Steuersatz = 20}
         AktuellerArtikel(1).VK.Einzelpreis = 12.5
         SpeichereAktuellenArtikel()
@@ -224,19 +224,19 @@ Public Class EinstellungenBTests
 
     <Test>
     Public Sub Fiscaleinstellungen_NeuesFensterZeigtSieUndUeberschreibtSieNicht()
-        Testumgebung.Einstellungen.EFSTA_Kassennummer = "H16X"
+        Testumgebung.Einstellungen.EFSTA_Kassennummer = "ESBX"
         Testumgebung.Einstellungen.EFSTA_Aktiv = True
         Try
             E.Close()
             E = Global.TelreNo.My.MyProject.Forms.frm_Einstellungen
             E.Show()
-            Assert.AreEqual("H16X", Testumgebung.Einstellungen.EFSTA_Kassennummer)
-            Assert.AreEqual("H16X", E.TextBox_Kassennummer.Text)
+            Assert.AreEqual("ESBX", Testumgebung.Einstellungen.EFSTA_Kassennummer)
+            Assert.AreEqual("ESBX", E.TextBox_Kassennummer.Text)
             Assert.AreEqual("127.0.0.1", E.TextBox_EFSTA_IP.Text)
             Assert.IsTrue(E.CheckBox_EFSTAverwenden.Checked)
             Assert.IsTrue(E.btn_statetest.Enabled)
-            E.TextBox_Kassennummer.Text = "H16Y"
-            Assert.AreEqual("H16Y", Testumgebung.Einstellungen.EFSTA_Kassennummer)
+            E.TextBox_Kassennummer.Text = "ESBY"
+            Assert.AreEqual("ESBY", Testumgebung.Einstellungen.EFSTA_Kassennummer)
         Finally
             Testumgebung.Einstellungen.EFSTA_Aktiv = False
         End Try
@@ -264,8 +264,8 @@ Public Class EinstellungenBTests
             LadeFiscalBelege("")
             Assert.AreEqual(Nummer, FiscalBelege(1).BarBelegNummer)
             Assert.AreEqual("Nullbeleg-" & Nummer.ToString, FiscalBelege(1).Auftragsnummer)
-            StringAssert.StartsWith("_R1-AT0_H16_Nullbeleg-" & Nummer.ToString & "_", FiscalBelege(1).EFSTA_Code)
-            StringAssert.StartsWith("Kasse H16 Beleg", FiscalBelege(1).EFSTA_Label)
+            StringAssert.StartsWith("_R1-AT0_ESB_Nullbeleg-" & Nummer.ToString & "_", FiscalBelege(1).EFSTA_Code)
+            StringAssert.StartsWith("Kasse ESB Beleg", FiscalBelege(1).EFSTA_Label)
             Assert.AreEqual(0.0, FiscalBelege(1).Betrag)
             Assert.AreEqual(Nummer.ToString, E.ListView_Fiscalbelege.Items(0).SubItems(1).Text, "neuer Beleg oben in der Liste")
             ' Nachdruck per Doppelklick auf den Beleg
@@ -274,13 +274,13 @@ Public Class EinstellungenBTests
             Testumgebung.DoppelKlicke(E.ListView_Fiscalbelege)
             Dim Nachdruck As String = Path.Combine(TelreNo_DatenOrdner, "pdf", "Barbeleg_Nachdruck Nullbeleg-" & Nummer.ToString & "_" & Now.ToShortDateString & ".pdf")
             Assert.IsTrue(File.Exists(Nachdruck), Nachdruck)
-            StringAssert.Contains("(_R1-AT0_H16_Nullbeleg-" & Nummer.ToString, File.ReadAllText(Nachdruck, System.Text.Encoding.GetEncoding(28591)))
+            StringAssert.Contains("(_R1-AT0_ESB_Nullbeleg-" & Nummer.ToString, File.ReadAllText(Nachdruck, System.Text.Encoding.GetEncoding(28591)))
 
             Assert.IsTrue(File.Exists(Pdf), Pdf)
             Dim Inhalt As String = File.ReadAllText(Pdf, System.Text.Encoding.GetEncoding(28591))
-            StringAssert.Contains("Kassen-ID: H16", Inhalt)
+            StringAssert.Contains("Kassen-ID: ESB", Inhalt)
             StringAssert.Contains("Belegnummer: " & Nummer.ToString, Inhalt)
-            StringAssert.Contains("_R1-AT0_H16", Inhalt)
+            StringAssert.Contains("_R1-AT0_ESB", Inhalt)
 
             Assert.IsTrue(Global.TelreNo.My.MyProject.Forms.frm_EFSTA_Ausgabefenster.Visible)
             StringAssert.Contains("OUTGOING XML:", Global.TelreNo.My.MyProject.Forms.frm_EFSTA_Ausgabefenster.RichTextBox1.Text)
@@ -296,7 +296,7 @@ Public Class EinstellungenBTests
     Public Sub FuenfBelegeHintereinander_ErreichenAlleDasRegister()
         StarteRegister()
         For i As Integer = 1 To 5
-            Assert.AreEqual("OK", SendEFSTA_V2("<Tra><ESR D='2026-01-01T00:00:00' TT='H16' TN='Folge" & i & "'></ESR></Tra>"), "Beleg " & i)
+            Assert.AreEqual("OK", SendEFSTA_V2("<Tra><ESR D='2026-01-01T00:00:00' TT='ESB' TN='Folge" & i & "'></ESR></Tra>"), "Beleg " & i)
         Next
         CollectionAssert.DoesNotContain(Testumgebung.Meldungen, "EFSTA Webservice nicht erreichbar!")
     End Sub
@@ -307,13 +307,13 @@ Public Class EinstellungenBTests
         Dim Ziel As String = Path.Combine(Ordner, "DEP")
         Directory.CreateDirectory(Ziel)
         EfstaDEPExport(Ziel)
-        Dim Dep As String = Path.Combine(Ziel, "DEP_H16_" & Now.ToString("yyyyMMdd") & ".json")
+        Dim Dep As String = Path.Combine(Ziel, "DEP_ESB_" & Now.ToString("yyyyMMdd") & ".json")
         Assert.IsTrue(File.Exists(Dep), String.Join(", ", Directory.GetFiles(Ziel)))
         StringAssert.StartsWith("{""Belege"":[", File.ReadAllText(Dep))
 
         GetEFSTA_STATE_V2()
         EFSTABackupV2(Ziel)
-        Using Archiv = System.IO.Compression.ZipFile.OpenRead(Path.Combine(Ziel, EFSTA_STATE_RNcloud & ".H16_Backup.zip"))
+        Using Archiv = System.IO.Compression.ZipFile.OpenRead(Path.Combine(Ziel, EFSTA_STATE_RNcloud & ".ESB_Backup.zip"))
             Assert.AreEqual("Belege.json", Archiv.Entries.Single().FullName)
         End Using
     End Sub
@@ -322,7 +322,7 @@ Public Class EinstellungenBTests
     Public Sub RegisterNichtErreichbar_ERRORUndAusfallLabel_NullbelegWirdNichtGespeichert()
         StoppeRegister()
         If RegisterAntwortet() Then Assert.Ignore("Port 5618 ist von einem anderen Prozess belegt")
-        Assert.AreEqual("ERROR", SendEFSTA_V2("<Tra><ESR D='2026-01-01T00:00:00' TT='H16' TN='X'></ESR></Tra>"))
+        Assert.AreEqual("ERROR", SendEFSTA_V2("<Tra><ESR D='2026-01-01T00:00:00' TT='ESB' TN='X'></ESR></Tra>"))
         Assert.AreEqual("Sicherheitseinrichtung ausgefallen", EFSTA_TRAC_Label)
         StringAssert.StartsWith("ER002", EFSTA_TRAC_Warning)
         Assert.AreEqual("", EFSTA_TRAC_Code)

@@ -22,7 +22,7 @@ Public Class EinstellungenTests
     End Sub
 
     Private Function Eindeutig() As String
-        Return "H15 " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Return "EST " & Guid.NewGuid().ToString("N").Substring(0, 8)
     End Function
 
     Private Sub Waehle(Liste As ListView, Spalte As Integer, Text As String)
@@ -229,7 +229,7 @@ Public Class EinstellungenTests
         Dim Vorher As Long = NummerInDatenbank("Rechnung")
         Dim Prefix As String = Nummernkreise.First(Function(n) n.Bezeichnung = "Rechnung").Prefix
         Dim Vorhanden As Long = 900000 + New Random().Next(90000)
-        Testumgebung.SpeichereAuftrag(New AuftragsStructure With {.Auftragsnummer = Prefix & Vorhanden.ToString, .Art = 1, .Auftragsdatum = Now, .Zahldatum = Now, .Faelligkeitsdatum = Now, .Lieferdatum = Now, .Kundennummer = "H15", .Firma = "H15"})
+        Testumgebung.SpeichereAuftrag(New AuftragsStructure With {.Auftragsnummer = Prefix & Vorhanden.ToString, .Art = 1, .Auftragsdatum = Now, .Zahldatum = Now, .Faelligkeitsdatum = Now, .Lieferdatum = Now, .Kundennummer = "EST", .Firma = "EST"})
         ReDim AktuellerAuftrag(1)
 
         Waehle(E.ListView_Nummernkreise, 1, "Rechnung")
@@ -238,7 +238,7 @@ Public Class EinstellungenTests
         CollectionAssert.Contains(Testumgebung.Meldungen, "Nummernkreise überlappend!")
 
         ' Auch eine schon zweimal vergebene Nummer wird gemeldet.
-        Testumgebung.SpeichereAuftrag(New AuftragsStructure With {.Auftragsnummer = Prefix & Vorhanden.ToString, .Art = 1, .Auftragsdatum = Now, .Zahldatum = Now, .Faelligkeitsdatum = Now, .Lieferdatum = Now, .Kundennummer = "H15", .Firma = "H15"})
+        Testumgebung.SpeichereAuftrag(New AuftragsStructure With {.Auftragsnummer = Prefix & Vorhanden.ToString, .Art = 1, .Auftragsdatum = Now, .Zahldatum = Now, .Faelligkeitsdatum = Now, .Lieferdatum = Now, .Kundennummer = "EST", .Firma = "EST"})
         ReDim AktuellerAuftrag(1)
         Testumgebung.Meldungen.Clear()
         Waehle(E.ListView_Nummernkreise, 1, "Rechnung")

@@ -37,7 +37,7 @@ Public Class KassenbuchLagerTests
     Public Sub Kassenbuch_Eingang_und_Ausgang_fuehren_den_Saldo_fort()
         Testumgebung.Klicke(F.btn_kassenbuch)
         Testumgebung.Klicke(F.btn_KB_reset)
-        Dim Zusatz = Testumgebung.NeueKennung("H14-")
+        Dim Zusatz = Testumgebung.NeueKennung("KBL-")
         Dim Vorher = LeseLetztesKassenbuchsaldo()
 
         Buche(False, "120,50", Zusatz)
@@ -64,7 +64,7 @@ Public Class KassenbuchLagerTests
     Public Sub Kassenbuch_Tag_Monat_Jahr_zeigen_die_Buchungen_ihres_Zeitraums()
         Testumgebung.Klicke(F.btn_kassenbuch)
         Testumgebung.Klicke(F.btn_KB_reset)
-        Dim Zusatz = Testumgebung.NeueKennung("H14-")
+        Dim Zusatz = Testumgebung.NeueKennung("KBL-")
         Buche(False, "5", Zusatz)
 
         Testumgebung.Klicke(F.RadioButton_KB_Tag)
@@ -94,7 +94,7 @@ Public Class KassenbuchLagerTests
 
     <Test>
     Public Sub Firmenuebersicht_und_Monatsbericht_summieren_die_Rechnungen_eines_Monats()
-        Dim Nummer = Testumgebung.NeueKennung("H14-")
+        Dim Nummer = Testumgebung.NeueKennung("KBL-")
         SpeichereAuftrag(Nummer & "a", 1, New Date(1987, 3, 5), 100, 40, New AuftragPosStructure With {.Artikelnummer = Nummer & "Z", .Menge = 1, .Preis = 5})
         ' Die zweite ist bezahlt (aktiv = 1) und zählt ebenso, auch im Bericht.
         SpeichereAuftrag(Nummer & "b", 1, New Date(1987, 3, 20), 50, 10, Aktiv:=1, Zahlart:="Barzahlung")
@@ -141,7 +141,7 @@ Public Class KassenbuchLagerTests
 
     <Test>
     Public Sub Lagerzugang_zur_Bestellung_erhoeht_den_Bestand_und_archiviert_die_erledigte_Bestellung()
-        Dim Artikel = Testumgebung.NeueKennung("H14-")
+        Dim Artikel = Testumgebung.NeueKennung("KBL-")
         Dim Bestellung = "BE-" & Artikel
         SpeichereArtikel(Artikel, 0, 0, 5)
         SpeichereAuftrag(Bestellung, 5, Now, 20, 0, New AuftragPosStructure With {.Artikelnummer = Artikel, .Artikelbezeichnung = "Artikel " & Artikel, .Menge = 10, .Einkaufspreis = 2})
@@ -213,7 +213,7 @@ Public Class KassenbuchLagerTests
 
     <Test>
     Public Sub Bestellvorschlag_fuellt_bis_zum_Mindestbestand_mindestens_die_Bestellmenge()
-        Dim Nummer = Testumgebung.NeueKennung("H14-")
+        Dim Nummer = Testumgebung.NeueKennung("KBL-")
         For Each Artikel In {New With {.Nr = "A", .Bestand = 3.0, .Bestellmenge = 0.0}, New With {.Nr = "B", .Bestand = 3.0, .Bestellmenge = 12.0}, New With {.Nr = "C", .Bestand = 20.0, .Bestellmenge = 12.0}}
             SpeichereArtikel(Nummer & Artikel.Nr, 0, 0, Artikel.Bestand)
             AktuellerArtikel(1).Mindestbestand = 10
@@ -229,7 +229,7 @@ Public Class KassenbuchLagerTests
 
     <Test>
     Public Sub Zubuchen_ohne_erfasste_Menge_bucht_nichts()
-        Dim Artikel = Testumgebung.NeueKennung("H14-")
+        Dim Artikel = Testumgebung.NeueKennung("KBL-")
         Dim Bestellung = "BE-" & Artikel
         SpeichereArtikel(Artikel, 0, 0, 5)
         SpeichereAuftrag(Bestellung, 5, Now, 20, 0, New AuftragPosStructure With {.Artikelnummer = Artikel, .Artikelbezeichnung = "Artikel " & Artikel, .Menge = 10})
@@ -247,7 +247,7 @@ Public Class KassenbuchLagerTests
 
     <Test>
     Public Sub CSV_Export_schreibt_nur_freigegebene_Webartikel()
-        Dim Nummer = Testumgebung.NeueKennung("H14-")
+        Dim Nummer = Testumgebung.NeueKennung("KBL-")
         SpeichereArtikel(Nummer & "W", 1, 0)
         SpeichereArtikel(Nummer & "N", 0, 0)
         SpeichereArtikel(Nummer & "G", 1, 1)
@@ -273,7 +273,7 @@ Public Class KassenbuchLagerTests
 
     <Test>
     Public Sub Shopartikelupload_ohne_FTP_Server_meldet_den_Fehler()
-        Dim Nummer = Testumgebung.NeueKennung("H14-")
+        Dim Nummer = Testumgebung.NeueKennung("KBL-")
         SpeichereArtikel(Nummer & "W", 1, 0)
         SpeichereArtikel(Nummer & "N", 0, 0)
         Testumgebung.Einstellungen.Onlineshop_Anbieter = 0

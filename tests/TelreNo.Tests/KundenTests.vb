@@ -62,22 +62,22 @@ Public Class KundenTests
 
     <Test>
     Public Sub Speichern_UndLaden_AuchUeberDenEditor_BehaeltJedesFeld()
-        Dim Kunde = KundeMitAllenFeldern("H10-EDITOR")
+        Dim Kunde = KundeMitAllenFeldern("KDT-EDITOR")
         AktuellerKunde(1) = Kunde
-        SpeichereAktuellenKunden("H10-EDITOR")
+        SpeichereAktuellenKunden("KDT-EDITOR")
         ReDim AktuellerKunde(1)
-        LadeEinzelKundenInfo("H10-EDITOR")
+        LadeEinzelKundenInfo("KDT-EDITOR")
         VergleicheAlleFelder(Kunde, AktuellerKunde(1))
 
         ' Bearbeiten und Speichern im Editor ändert kein Feld.
-        Dim F = ZeigeUndMarkiere("H10-EDITOR")
+        Dim F = ZeigeUndMarkiere("KDT-EDITOR")
         Testumgebung.Klicke(F.btn_Kundebearbeiten)
         Assert.IsTrue(F.Panel_NeuerKunde.Visible)
         Assert.AreEqual("Kunde bearbeiten", F.lbl_KundeBearbeitenTitel.Text)
         Testumgebung.Klicke(F.btn_KundeSpeichern)
         Assert.IsTrue(F.Panel_Kunden.Visible)
         ReDim AktuellerKunde(1)
-        LadeEinzelKundenInfo("H10-EDITOR")
+        LadeEinzelKundenInfo("KDT-EDITOR")
         VergleicheAlleFelder(Kunde, AktuellerKunde(1))
     End Sub
 
@@ -94,7 +94,7 @@ Public Class KundenTests
             Testumgebung.Klicke(F.btn_KundeAbbrechen)
             ' Textnummern zählen nicht, die höchste Zahl ab dem Start schon.
             Testumgebung.SpeichereKunden("9900000000004", "Hoch")
-            Testumgebung.SpeichereKunden("H10-TEXT", "Text")
+            Testumgebung.SpeichereKunden("KDT-TEXT", "Text")
             Testumgebung.Klicke(F.btn_kundeneu)
             Assert.AreEqual("9900000000005", F.textbox_NK_Kundennummer.Text)
             Testumgebung.Klicke(F.btn_KundeAbbrechen)
@@ -111,52 +111,52 @@ Public Class KundenTests
 
     <Test>
     Public Sub VergebeneNummer_WirdAbgelehnt_EigeneUndUmbenennenNicht()
-        Testumgebung.SpeichereKunden("H10-DOPPELT", "Erster")
+        Testumgebung.SpeichereKunden("KDT-DOPPELT", "Erster")
         Dim F = Testumgebung.Hauptfenster()
         Testumgebung.Klicke(F.btn_kundeneu)
-        F.textbox_NK_Kundennummer.Text = "H10-DOPPELT"
+        F.textbox_NK_Kundennummer.Text = "KDT-DOPPELT"
         F.TextBox_NKFirmaR.Text = "Zweiter"
         Testumgebung.Meldungen.Clear()
         Testumgebung.Klicke(F.btn_KundeSpeichern)
         CollectionAssert.Contains(Testumgebung.Meldungen, "Kundennummer vergeben")
         Assert.IsTrue(F.Panel_NeuerKunde.Visible)
         Testumgebung.Klicke(F.btn_KundeAbbrechen)
-        LadeEinzelKundenInfo("H10-DOPPELT")
+        LadeEinzelKundenInfo("KDT-DOPPELT")
         Assert.AreEqual("Erster", AktuellerKunde(1).Firma)
 
         ' Der eigene Satz unter seiner Nummer wird ersetzt, nicht abgelehnt.
-        ZeigeUndMarkiere("H10-DOPPELT")
+        ZeigeUndMarkiere("KDT-DOPPELT")
         Testumgebung.Klicke(F.btn_Kundebearbeiten)
         F.TextBox_NKFirmaR.Text = "Geändert"
         Testumgebung.Meldungen.Clear()
         Testumgebung.Klicke(F.btn_KundeSpeichern)
         Assert.IsEmpty(Testumgebung.Meldungen)
-        Assert.AreEqual(1, ExistiertDieseKundennummerBereits("H10-DOPPELT"))
+        Assert.AreEqual(1, ExistiertDieseKundennummerBereits("KDT-DOPPELT"))
 
         ' Eine geänderte, freie Nummer ersetzt den alten Satz.
-        ZeigeUndMarkiere("H10-DOPPELT")
+        ZeigeUndMarkiere("KDT-DOPPELT")
         Testumgebung.Klicke(F.btn_Kundebearbeiten)
-        F.textbox_NK_Kundennummer.Text = "H10-UMBENANNT"
+        F.textbox_NK_Kundennummer.Text = "KDT-UMBENANNT"
         Testumgebung.Klicke(F.btn_KundeSpeichern)
-        Assert.AreEqual(0, ExistiertDieseKundennummerBereits("H10-DOPPELT"))
-        LadeEinzelKundenInfo("H10-UMBENANNT")
+        Assert.AreEqual(0, ExistiertDieseKundennummerBereits("KDT-DOPPELT"))
+        LadeEinzelKundenInfo("KDT-UMBENANNT")
         Assert.AreEqual("Geändert", AktuellerKunde(1).Firma)
     End Sub
 
     <Test>
     Public Sub Suche_FindetNamenMitHochkomma_NurLieferantenFiltertDieListe()
-        Testumgebung.SpeichereKunden("H10-HOCH", "H10 d'Artagnan")
+        Testumgebung.SpeichereKunden("KDT-HOCH", "KDT d'Artagnan")
         Dim F = ZeigeUndMarkiere("d'Artagnan")
         Assert.AreEqual(1, F.ListView_Kunden.Items.Count)
-        Assert.AreEqual("H10-HOCH", F.ListView_Kunden.Items(0).Text)
+        Assert.AreEqual("KDT-HOCH", F.ListView_Kunden.Items(0).Text)
 
-        Testumgebung.SpeichereKunden("H10-LIEF", "Lieferant", 1, "h10filter")
-        Testumgebung.SpeichereKunden("H10-KUNDE", "Kunde", 0, "h10filter")
+        Testumgebung.SpeichereKunden("KDT-LIEF", "Lieferant", 1, "h10filter")
+        Testumgebung.SpeichereKunden("KDT-KUNDE", "Kunde", 0, "h10filter")
         ZeigeUndMarkiere("h10filter")
         F.CheckBox_nurLieferanten.Checked = False
         Testumgebung.Klicke(F.CheckBox_nurLieferanten)
         Assert.IsTrue(F.CheckBox_nurLieferanten.Checked)
-        Assert.AreEqual({"H10-LIEF"}, F.ListView_Kunden.Items.Cast(Of ListViewItem).Select(Function(l) l.Text).ToArray())
+        Assert.AreEqual({"KDT-LIEF"}, F.ListView_Kunden.Items.Cast(Of ListViewItem).Select(Function(l) l.Text).ToArray())
         Assert.AreEqual("Lieferanten", F.lbl_KundenVerwaltungTitel.Text)
         Testumgebung.Klicke(F.CheckBox_nurLieferanten)
         Assert.AreEqual(2, F.ListView_Kunden.Items.Count)
@@ -165,7 +165,7 @@ Public Class KundenTests
     <Test>
     Public Sub ListeDrucken_AlleSpaltenEndenAmRechtenRandDesKopfes()
         Testumgebung.Einstellungen.UseInternPDFViewer = False
-        Dim F = ZeigeUndMarkiere("H10")
+        Dim F = ZeigeUndMarkiere("KDT")
         F.KundenlisteDruckenToolStripMenuItem.PerformClick()
         Dim Pdf As String = File.ReadAllText(Path.Combine(Testumgebung.Datenordner, "pdf", F.lbl_KundenVerwaltungTitel.Text & "  _TelreNo.pdf"), System.Text.Encoding.GetEncoding(28591))
         ' Die Linie unter den Spaltenköpfen endet mit der letzten Spalte: bei 27 cm (765,4 Punkte) oder davor.
@@ -244,34 +244,34 @@ Public Class KundenTests
 
     <Test>
     Public Sub NeueRechnung_TraegtDenKundenEin_UndErscheintInDenUmsaetzen()
-        Testumgebung.SpeichereKunden("H10-BELEG", "Beleg GmbH")
-        Dim F = ZeigeUndMarkiere("H10-BELEG")
+        Testumgebung.SpeichereKunden("KDT-BELEG", "Beleg GmbH")
+        Dim F = ZeigeUndMarkiere("KDT-BELEG")
         F.ToolStripMenuItem28.PerformClick()
         Assert.IsTrue(F.Panel_NeuerAuftrag.Visible)
         Assert.AreEqual(1, AktuellerAuftrag(1).Art)
-        Assert.AreEqual("H10-BELEG", AktuellerAuftrag(1).Kundennummer)
+        Assert.AreEqual("KDT-BELEG", AktuellerAuftrag(1).Kundennummer)
         StringAssert.Contains("Beleg GmbH", F.RichTextBox_RechnungsadresseImAuftrag.Text)
         Dim Nummer As String = AktuellerAuftrag(1).Auftragsnummer
         SpeichereAuftragUndPositionen(Nummer)
         Testumgebung.Klicke(F.btn_auftragabbrechen)
 
-        ZeigeUndMarkiere("H10-BELEG")
+        ZeigeUndMarkiere("KDT-BELEG")
         Assert.AreEqual(1, F.ListView_Kundenumsaetze.Items.Count)
         Assert.AreEqual(Nummer, F.ListView_Kundenumsaetze.Items(0).Text)
     End Sub
 
     <Test>
     Public Sub Loeschen_NurNachJa()
-        Testumgebung.SpeichereKunden("H10-WEG", "Weg")
-        Dim F = ZeigeUndMarkiere("H10-WEG")
+        Testumgebung.SpeichereKunden("KDT-WEG", "Weg")
+        Dim F = ZeigeUndMarkiere("KDT-WEG")
         Try
             Testumgebung.Antwort = DialogResult.No
             Testumgebung.Klicke(F.btn_kundeloeschen)
-            Assert.AreEqual(1, ExistiertDieseKundennummerBereits("H10-WEG"))
+            Assert.AreEqual(1, ExistiertDieseKundennummerBereits("KDT-WEG"))
             Testumgebung.Antwort = DialogResult.Yes
             F.ListView_Kunden.Items(0).Selected = True
             Testumgebung.Klicke(F.btn_kundeloeschen)
-            Assert.AreEqual(0, ExistiertDieseKundennummerBereits("H10-WEG"))
+            Assert.AreEqual(0, ExistiertDieseKundennummerBereits("KDT-WEG"))
         Finally
             Testumgebung.Antwort = DialogResult.Yes
         End Try

@@ -4,10 +4,10 @@ Public Class MailboxTests
 
     ' Öffnet das Verfassen mit einem eigenen Konto (Konto 0 auf den Port) und füllt die Felder.
     Private Sub Verfasse(Port As Integer, An As String, Betreff As String, Optional Anlage As String = "")
-        EmailKonten(0) = New EmailKontenStruct With {.Kontoname = "H12", .EmailAdresse = "absender@example.test", .EmailKlartextName = "Büro H12", .smtpServer = "127.0.0.1", .smtpPort = Port}
+        EmailKonten(0) = New EmailKontenStruct With {.Kontoname = "MBX", .EmailAdresse = "absender@example.test", .EmailKlartextName = "Büro MBX", .smtpServer = "127.0.0.1", .smtpPort = Port}
         Testumgebung.Klicke(F.btn_mailbox)
         Testumgebung.Klicke(F.btn_NeueEmailverfassen)
-        F.ComboBox_EmailSendeKonto.Text = "H12"
+        F.ComboBox_EmailSendeKonto.Text = "MBX"
         F.textbox_NeuEmailan.Text = An
         F.textbox_NeuEmailBetreff.Text = Betreff
         F.RichTextBox_NeueEmail.Text = "Text zu " & Betreff
@@ -27,7 +27,7 @@ Public Class MailboxTests
     Private Function LegeEmailAn(Betreff As String) As String
         LadeAlleEmailsOhneBody("")
         Dim i As Integer = MaxEmailsGeladen + 1
-        Emails(i) = New mdl_Email.EmailMessageStructure With {.UniqueID = Testumgebung.NeueKennung("H12-"), .AbsenderAdresse = "kunde@example.test", .AbsenderName = "Kunde", .Empfaenger = "absender@example.test", .CC = "", .BCC = "", .Betreff = Betreff, .Inhalt = "<p>Hallo</p>", .Attachements = 1, .ErhaltenAm = Now, .MailOrdner = "Posteingang", .VerknuepfterAuftrag = "", .VerknuepfterKunde = ""}
+        Emails(i) = New mdl_Email.EmailMessageStructure With {.UniqueID = Testumgebung.NeueKennung("MBX-"), .AbsenderAdresse = "kunde@example.test", .AbsenderName = "Kunde", .Empfaenger = "absender@example.test", .CC = "", .BCC = "", .Betreff = Betreff, .Inhalt = "<p>Hallo</p>", .Attachements = 1, .ErhaltenAm = Now, .MailOrdner = "Posteingang", .VerknuepfterAuftrag = "", .VerknuepfterKunde = ""}
         SchreibeNeueEmailKomplett(i)
         File.WriteAllText(Path.Combine(Testumgebung.Datenordner, "MailAttachements", Emails(i).UniqueID & "_liste.txt"), "x")
         Return Emails(i).UniqueID
@@ -35,7 +35,7 @@ Public Class MailboxTests
 
     <Test>
     Public Sub Senden_MitAnlage_KommtAnUndLiegtInGesendete()
-        Dim Betreff As String = Testumgebung.NeueKennung("H12-")
+        Dim Betreff As String = Testumgebung.NeueKennung("MBX-")
         Dim Anlage As String = Path.Combine(Path.GetTempPath(), Betreff & "_anlage.txt")
         File.WriteAllText(Anlage, "Inhalt der Anlage")
         Dim Gegenstelle As New SmtpGegenstelle
@@ -67,7 +67,7 @@ Public Class MailboxTests
 
     <Test>
     Public Sub Senden_OhneEmpfaengerOderOhneServer_BleibtOffenUndSpeichertNichts()
-        Dim Betreff As String = Testumgebung.NeueKennung("H12-")
+        Dim Betreff As String = Testumgebung.NeueKennung("MBX-")
         Dim Vorher As EmailKontenStruct = EmailKonten(0)
         Dim Lauscher As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
         Lauscher.Start()
@@ -97,8 +97,8 @@ Public Class MailboxTests
 
     <Test>
     Public Sub Ordner_LoeschenArchivUndPapierkorb()
-        Dim A As String = Testumgebung.NeueKennung("H12-")
-        Dim B As String = Testumgebung.NeueKennung("H12-")
+        Dim A As String = Testumgebung.NeueKennung("MBX-")
+        Dim B As String = Testumgebung.NeueKennung("MBX-")
         Dim IdA As String = LegeEmailAn(A)
         Dim IdB As String = LegeEmailAn(B)
         Dim AnlageA As String = Path.Combine(Testumgebung.Datenordner, "MailAttachements", IdA & "_liste.txt")
@@ -149,7 +149,7 @@ Public Class MailboxTests
 
     <Test>
     Public Sub AntwortenWeiterleitenUndVorlage()
-        Dim A As String = Testumgebung.NeueKennung("H12-")
+        Dim A As String = Testumgebung.NeueKennung("MBX-")
         LegeEmailAn(A)
         Testumgebung.Klicke(F.btn_mailbox)
         Ordner(F.btn_PFPosteingang)

@@ -60,10 +60,10 @@ Public Class StartseiteTests
     Public Sub Volltextsuche_FindetNamenInAuftraegenKundenUndArtikeln()
         Dim Alt = SetzeSuchbereiche(True, True, True)
         Try
-            Testumgebung.SpeichereKunden("S7-K1", Nachname:="Zwirbelhuber")
-            Testumgebung.SpeichereKunden("S7-K2", Nachname:="Andersmann")
-            SpeichereArtikel("S7-A1", "Zwirbelhuber-Ventil")
-            SpeichereRechnung("S7-RE1", "Zwirbelhuber", 10, 4)
+            Testumgebung.SpeichereKunden("SE-K1", Nachname:="Zwirbelhuber")
+            Testumgebung.SpeichereKunden("SE-K2", Nachname:="Andersmann")
+            SpeichereArtikel("SE-A1", "Zwirbelhuber-Ventil")
+            SpeichereRechnung("SE-RE1", "Zwirbelhuber", 10, 4)
 
             Dim F = Startseite()
             F.ComboBox_Auftragsjahr.Text = "alle Jahre"
@@ -73,9 +73,9 @@ Public Class StartseiteTests
             Testumgebung.TasteLos(F.txt_Suche, Keys.Enter)
 
             Assert.AreEqual("zwirbelhuber", GlobalSuchString)
-            CollectionAssert.AreEqual({"S7-RE1"}, Nummern(F.listview_Auftraege))
-            CollectionAssert.AreEqual({"S7-K1"}, Nummern(F.ListView_Kunden))
-            CollectionAssert.AreEqual({"S7-A1"}, Nummern(F.ListView_Artikel))
+            CollectionAssert.AreEqual({"SE-RE1"}, Nummern(F.listview_Auftraege))
+            CollectionAssert.AreEqual({"SE-K1"}, Nummern(F.ListView_Kunden))
+            CollectionAssert.AreEqual({"SE-A1"}, Nummern(F.ListView_Artikel))
             StringAssert.Contains("1 Aufträge, 1 Kunden, 1 Artikel", F.lbl_globaleProgramminfos.Text)
             ' Von der Startseite aus öffnet die Suche den ersten Bereich mit Treffern.
             Assert.IsTrue(F.Panel_Auftrag.Visible)
@@ -89,29 +89,29 @@ Public Class StartseiteTests
     Public Sub Volltextsuche_NurGewaehlteBereicheAbDreiZeichenUndZuruecksetzen()
         Dim Alt = SetzeSuchbereiche(False, True, False)
         Try
-            Testumgebung.SpeichereKunden("S7-K3", Nachname:="Quendlinger")
-            Testumgebung.SpeichereKunden("S7-K4", Nachname:="Mosbichler")
-            SpeichereArtikel("S7-A3", "Quendlinger-Schraube")
+            Testumgebung.SpeichereKunden("SE-K3", Nachname:="Quendlinger")
+            Testumgebung.SpeichereKunden("SE-K4", Nachname:="Mosbichler")
+            SpeichereArtikel("SE-A3", "Quendlinger-Schraube")
 
             Dim F = Startseite()
             F.CheckBox_nurLieferanten.Checked = False
             F.txt_Suche.Text = "Quendlinger"
             Testumgebung.TasteLos(F.txt_Suche, Keys.Enter)
-            CollectionAssert.AreEqual({"S7-K3"}, Nummern(F.ListView_Kunden))
+            CollectionAssert.AreEqual({"SE-K3"}, Nummern(F.ListView_Kunden))
             ' Artikel sind nicht gewählt: ihre Liste bleibt ohne den Treffer.
-            CollectionAssert.DoesNotContain(Nummern(F.ListView_Artikel), "S7-A3")
+            CollectionAssert.DoesNotContain(Nummern(F.ListView_Artikel), "SE-A3")
 
             ' Unter drei Zeichen sucht ENTER nicht.
             F.txt_Suche.Text = "Mo"
             Testumgebung.TasteLos(F.txt_Suche, Keys.Enter)
             Assert.AreEqual("Quendlinger", GlobalSuchString)
-            CollectionAssert.AreEqual({"S7-K3"}, Nummern(F.ListView_Kunden))
+            CollectionAssert.AreEqual({"SE-K3"}, Nummern(F.ListView_Kunden))
 
             ' "Suche zurücksetzen" zeigt wieder alle Kunden und den Hinweistext.
             Testumgebung.Klicke(F.PictureBox4)
             Assert.AreEqual("", GlobalSuchString)
             StringAssert.StartsWith("Volltextsuche", F.txt_Suche.Text)
-            CollectionAssert.IsSubsetOf({"S7-K3", "S7-K4"}, Nummern(F.ListView_Kunden))
+            CollectionAssert.IsSubsetOf({"SE-K3", "SE-K4"}, Nummern(F.ListView_Kunden))
         Finally
             SucheBeenden(Alt)
         End Try
@@ -178,7 +178,7 @@ Public Class StartseiteTests
         Testumgebung.Klicke(F.btn_Panel5Aktualisieren)
         Dim Vorher = CDbl(F.lbl_aktuellerUmsatz.Text)
         Dim ErloesVorher = CDbl(F.lbl_SummeErloese.Text)
-        SpeichereRechnung("S7-RE2", "Prognosekunde", 250, 100)
+        SpeichereRechnung("SE-RE2", "Prognosekunde", 250, 100)
         Testumgebung.Klicke(F.btn_Panel5Aktualisieren)
         Assert.AreEqual(Vorher + 250, CDbl(F.lbl_aktuellerUmsatz.Text), 0.001)
         Assert.AreEqual(ErloesVorher + 100, CDbl(F.lbl_SummeErloese.Text), 0.001)
