@@ -62,19 +62,19 @@ Module mdl_AllgemeineFunktionen
 #Region "Warten"
     
     Public Sub Warte(Sekunden As Double)
-        Dim TickCountStart, WenigEvents As Double
-        WenigEvents = Sekunden / 100000
+        Dim Startzeit, WartezeitInTagen As Double
+        WartezeitInTagen = Sekunden / 100000
         
-        TickCountStart = Now.ToOADate
+        Startzeit = Now.ToOADate
         
-        Do While Now.ToOADate < TickCountStart + WenigEvents
+        Do While Now.ToOADate < Startzeit + WartezeitInTagen
             Threading.Thread.Sleep(1)
             
             Application.DoEvents()
         Loop
         
-        TickCountStart = 0
-        WenigEvents = 0
+        Startzeit = 0
+        WartezeitInTagen = 0
     End Sub
 
 #End Region
@@ -172,16 +172,16 @@ Module mdl_AllgemeineFunktionen
         frm_Hauptform.ProgressBar_LadeAlles.Maximum = 12 * AnzJahre
             frm_Hauptform.ProgressBar_LadeAlles.Value = 0
         frm_Hauptform.ProgressBar_LadeAlles.Visible = True
-        Dim conos1 As Integer = 0
-            conos1 = 0
+        Dim Versuche As Integer = 0
+            Versuche = 0
             Do 
                 Try
                 Verbindung3.Open()
                             Catch
                                 Verbindung3.Close()
                 Warte(2)
-                conos1 += 1
-                If conos1 >= 10 Then
+                Versuche += 1
+                If Versuche >= 10 Then
                     GoTo EndOfSub
                 Else
                     Continue Do
@@ -245,15 +245,15 @@ EndOfSub:
         Dim Ende, ArtikelExists1 As Integer
         Dim artnum As String
         Dim ArtAuftragsart As Integer
-        Dim conos1 As Integer = 0
+        Dim Versuche As Integer = 0
             Do 
                 Try
                 Verbindung3.Open()
                             Catch
                                 Verbindung3.Close()
                 Warte(2)
-                conos1 += 1
-                If conos1 >= 10 Then
+                Versuche += 1
+                If Versuche >= 10 Then
                     GoTo EndOfSub
                 Else
                     Continue Do
@@ -326,8 +326,8 @@ EndOfSub:
         MaxPOSA = Ende
         frm_Hauptform.ProgressBar_LadeAlles.Value = 90
         Application.DoEvents()
-        For x As Integer = 1 To MaxPOSA
-            For y As Integer = 1 To MaxPOSA
+        For x As Integer = 0 To MaxPOSA - 1
+            For y As Integer = 0 To MaxPOSA - 1
                 If AuftragPosAuswertung(x).Preis > AuftragPosAuswertung(y).Preis Then
                     
                     Dim dbl1, dbl2, dbl3, dbl4 As Double
@@ -397,9 +397,7 @@ EndOfSub:
 
     Public Function STZENTF(tempstring As String) As String
         ' Stringzeichenentferner = STZENTF // Entfernt Hochkommata für die Suchfunktion  
-        Dim tempString2 As String
-        tempString2 = Replace(tempstring, "'", "''")
-        Return tempString2
+        Return Replace(tempstring, "'", "''")
     End Function
     Public Sub InstalliereLokaleDateien()
         If Not File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "vpep3271.dll")) Then File.WriteAllBytes(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "vpep3271.dll"), My.Resources.vpep3271)
@@ -657,10 +655,10 @@ EndOfSub:
         Zahlarten(15).Bezeichnung = "Shop Nachnahme"
         Zahlarten(16).Bezeichnung = "Shop Selbstabholung"
         Zahlarten(17).Bezeichnung = "Shop Auf Rechnung"
-        Zahlarten(7).Aktiv = False
         For x As Integer = 1 To 17
             Zahlarten(x).Aktiv = True
         Next
+        Zahlarten(7).Aktiv = False
     End Sub
 
 #End Region
@@ -677,8 +675,7 @@ EndOfSub:
     End Function
     
     Public Function GeneriereNeueArtikelnummer() As String
-        Dim nnum As String = Format(Now(), "yyMMddHHmmss")
-        Return nnum
+        Return Format(Now(), "yyMMddHHmmss")
     End Function    
 #End Region
 
@@ -708,31 +705,31 @@ EndOfSub:
     End Sub
     Public Sub StueckListeDeCodieren()
         ReDim Stueckliste(100)
-        Dim craz As String
-        craz = AktuellerArtikel(1).Stueckliste
+        Dim RestStueckliste As String
+        RestStueckliste = AktuellerArtikel(1).Stueckliste
         
-        If craz.Length < 200 Then Exit Sub
+        If RestStueckliste.Length < 200 Then Exit Sub
         
         Dim x As Integer = 1
-        Do While craz.Length > 200
-            Stueckliste(x).Artikelnummer = Trim(Left(craz, 50))
-            craz = Right(craz, Len(craz) - 50)
-            Stueckliste(x).bezeichnung = Trim(Left(craz, 150))
-            craz = Right(craz, Len(craz) - 150)
-            Stueckliste(x).Menge = Left(craz, 9)
-            craz = Right(craz, Len(craz) - 9)
-            Stueckliste(x).ek = Left(craz, 9)
-            craz = Right(craz, Len(craz) - 9)
-            Stueckliste(x).steuersatz = Left(craz, 5)
-            craz = Right(craz, Len(craz) - 5)
-            Stueckliste(x).Einheit = Trim(Left(craz, 20))
-            craz = Right(craz, Len(craz) - 20)
-            Stueckliste(x).gewicht = Left(craz, 9)
+        Do While RestStueckliste.Length > 200
+            Stueckliste(x).Artikelnummer = Trim(Left(RestStueckliste, 50))
+            RestStueckliste = Right(RestStueckliste, Len(RestStueckliste) - 50)
+            Stueckliste(x).bezeichnung = Trim(Left(RestStueckliste, 150))
+            RestStueckliste = Right(RestStueckliste, Len(RestStueckliste) - 150)
+            Stueckliste(x).Menge = Left(RestStueckliste, 9)
+            RestStueckliste = Right(RestStueckliste, Len(RestStueckliste) - 9)
+            Stueckliste(x).ek = Left(RestStueckliste, 9)
+            RestStueckliste = Right(RestStueckliste, Len(RestStueckliste) - 9)
+            Stueckliste(x).steuersatz = Left(RestStueckliste, 5)
+            RestStueckliste = Right(RestStueckliste, Len(RestStueckliste) - 5)
+            Stueckliste(x).Einheit = Trim(Left(RestStueckliste, 20))
+            RestStueckliste = Right(RestStueckliste, Len(RestStueckliste) - 20)
+            Stueckliste(x).gewicht = Left(RestStueckliste, 9)
             x += 1
-            If Len(craz) > 9 Then
-                craz = Right(craz, Len(craz) - 9)
+            If Len(RestStueckliste) > 9 Then
+                RestStueckliste = Right(RestStueckliste, Len(RestStueckliste) - 9)
             Else
-                craz = ""
+                RestStueckliste = ""
             End If
         Loop
     End Sub
@@ -900,12 +897,13 @@ EndOfSub:
             If Not IO.File.Exists(DateiName) Then
                 SchreibeEmailVorlagen()
             Else
-                Dim fs As New FileStream(DateiName, FileMode.Open, FileAccess.Read)
-                EmailVorlagen = Deserialize(Of EmailvorlagenStructure())(fs)
-                fs.Dispose()
+                Using fs As New FileStream(DateiName, FileMode.Open, FileAccess.Read)
+                    EmailVorlagen = Deserialize(Of EmailvorlagenStructure())(fs)
+                End Using
             End If
             Return
-        Catch 
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Email-Vorlagen", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
 #End Region    
@@ -950,7 +948,7 @@ EndOfSub:
 
 #Region "GoogleMaps anzeigen"
     
-    Public Sub GoogleMapsSuche(SSSS As String, PPPP As String, OOOO As String)
+    Public Sub GoogleMapsSuche(Strasse As String, Postleitzahl As String, Ort As String)
         
         Dim UrlGoogleMaps As String = ""
         Dim eigeneAdresse As String
@@ -962,9 +960,9 @@ EndOfSub:
             UrlGoogleMaps = "https://www.google.com/maps/dir/" & eigeneAdresse & "/SSSS,+PPPP+OOOO"
         End If
         
-        UrlGoogleMaps = UrlGoogleMaps.Replace("SSSS", SSSS.Replace(" ", "+"))
-        UrlGoogleMaps = UrlGoogleMaps.Replace("PPPP", PPPP.Replace(" ", "+"))
-        UrlGoogleMaps = UrlGoogleMaps.Replace("OOOO", OOOO.Replace(" ", "+"))
+        UrlGoogleMaps = UrlGoogleMaps.Replace("SSSS", Strasse.Replace(" ", "+"))
+        UrlGoogleMaps = UrlGoogleMaps.Replace("PPPP", Postleitzahl.Replace(" ", "+"))
+        UrlGoogleMaps = UrlGoogleMaps.Replace("OOOO", Ort.Replace(" ", "+"))
         GlobalGoogleMapsURL = UrlGoogleMaps
         OeffneLink(UrlGoogleMaps)
         Return
@@ -1117,7 +1115,7 @@ EndOfSub:
     Public Function ExportListViewToCSV(filename As String, lv As ListView) As Boolean
         If IO.File.Exists(filename) Then IO.File.Delete(filename)
         Try
-            Dim sw As New StreamWriter(filename, True, System.Text.Encoding.UTF8)
+            Using sw As New StreamWriter(filename, True, System.Text.Encoding.UTF8)
             For x As Integer = 0 To lv.Columns.Count - 1
                 sw.Write("""" & lv.Columns(x).Text.Replace("""", """""") & """;")
             Next
@@ -1128,7 +1126,7 @@ EndOfSub:
                 Next
                 sw.WriteLine()
             Next
-            sw.Close()
+            End Using
         Catch ex As Exception
             Return False
         End Try
@@ -1138,8 +1136,7 @@ EndOfSub:
     Public Sub ExportDataGridContentToCSVFile(DatenContainer As DataGridView, Filename As String)
         Dim LetzteSpalte As Integer = DatenContainer.ColumnCount - 1
         Dim Tabelle As DataTable = CType(DatenContainer.DataSource, DataTable)
-        Dim Trenner As String = "Tab"
-        If Trenner = "Tab" Then Trenner = vbTab
+        Dim Trenner As String = vbTab
         Try
             Using sw As New StreamWriter(Filename, False, System.Text.Encoding.Unicode)
                 For x As Integer = 0 To LetzteSpalte
@@ -1498,7 +1495,7 @@ EndOfSub:
         Return Adresse.ToString
     End Function
 
-    Public Sub PruefeHyberboot()
+    Public Sub DeaktiviereHiberboot()
         Try
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Session Manager\Power", "HiberbootEnabled", 0)
         Catch ex As Exception
@@ -1552,7 +1549,9 @@ EndOfSub:
             File.Delete(Datei)
         Next
         Warte(0.1)
-        ZipFile.OpenRead(ZipDatei).ExtractToDirectory(TempOrdner)
+        Using Archiv As ZipArchive = ZipFile.OpenRead(ZipDatei)
+            Archiv.ExtractToDirectory(TempOrdner)
+        End Using
         Warte(0.1)
         Quelle = IO.Path.Combine(TelreNo_LokalerOrdner, "Temp", dbName)
         Ziel = IO.Path.Combine(TelreNo_DatenOrdner, dbName)
@@ -1648,15 +1647,19 @@ EndOfSub:
             Hoehe = CInt(Hoehe * Faktor)
         End If
         Bild = OriginalBildBox.Image
+        Dim AltesBild As Image = ZielBildBox.Image
         ZielBildBox.Image = New Bitmap(Breite, Hoehe, System.Drawing.Imaging.PixelFormat.Format32bppArgb)
+        If AltesBild IsNot Nothing AndAlso AltesBild IsNot Bild Then AltesBild.Dispose()
         g = Graphics.FromImage(ZielBildBox.Image)
         Bereich = New Rectangle(0, 0, Breite, Hoehe)
         g.DrawImage(Bild, Bereich)
-        Dim Matrix As Single()() = {New Single() {Contrast, 0, 0, 0, 0}, New Single() {0, Contrast, 0, 0, 0}, New Single() {0, 0, Contrast, 0, 0}, New Single() {0, 0, 0, Contrast, 0}, New Single() {Brightness, Brightness, Brightness, 0, 1}}
+        Dim Matrix As Single()() = {New Single() {Contrast, 0, 0, 0, 0}, New Single() {0, Contrast, 0, 0, 0}, New Single() {0, 0, Contrast, 0, 0}, New Single() {0, 0, 0, 1, 0}, New Single() {Brightness, Brightness, Brightness, 0, 1}}
         Dim cm As New System.Drawing.Imaging.ColorMatrix(Matrix)
         Dim Attribute As New System.Drawing.Imaging.ImageAttributes
         Attribute.SetColorMatrix(cm, System.Drawing.Imaging.ColorMatrixFlag.Default, System.Drawing.Imaging.ColorAdjustType.Bitmap)
         g.DrawImage(Bild, Bereich, 0, 0, Bild.Width, Bild.Height, GraphicsUnit.Pixel, Attribute)
+        Attribute.Dispose()
+        g.Dispose()
         ZielBildBox.BackColor = Color.White
         ZielBildBox.Refresh()
     End Sub
@@ -1881,7 +1884,7 @@ EndOfSub:
             Dim Sitzung As New at.gv.bmf.finanzonline_session.sessionService
             Sitzung.Timeout = 6000
             SessionID = Sitzung.login(My.Settings.UID_TID, My.Settings.UID_Benutzer, My.Settings.UID_Pin, My.Settings.UID_UID, rc, msg)
-            GepruefteUID_SessionID = SessionID.ToString
+            GepruefteUID_SessionID = SessionID
             Dim Abfrage As New at.gv.bmf.finanzonline.uidAbfrageService
             Dim FirmenName As String = ""
             Dim Meldung As String = ""
@@ -1986,6 +1989,7 @@ EndOfSub:
             ZipFile.CreateFromDirectory(TempOrdner, IO.Path.Combine(My.Settings.DatensicherungsPfad, ZipName), CompressionLevel.Optimal, False, System.Text.Encoding.GetEncoding(850))
         Catch ex As Exception
             DatenSicherungsMeldungen = ex.Message
+            Return
         End Try
         DatenSicherungsMeldungen = "Datensicherung abgeschlossen!"
         DatenSicherungsProgress = DatenSicherungsProgressMax

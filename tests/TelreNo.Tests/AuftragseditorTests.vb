@@ -1,9 +1,9 @@
-' Auftragseditor und Schnellverkauf (issue 9): Nummernkreis, Summen mit Rabatt und Steuer,
+' Auftragseditor und Schnellverkauf: Nummernkreis, Summen mit Rabatt und Steuer,
 ' Abrechnen ins Kassenbuch, Schnellverkauf und die Ablehnung falscher Eingaben.
 Public Class AuftragseditorTests
     Inherits HauptfensterTests
 
-    Private Shared ReadOnly Kennung As String = "H9T" & Now.ToString("HHmmssfff")
+    Private Shared ReadOnly Kennung As String = "AET" & Now.ToString("HHmmssfff")
     Private ReadOnly Artikel1 As String = Kennung & "A1"   ' 100,00 netto, 20 %, Lagerartikel
     Private ReadOnly Artikel2 As String = Kennung & "A2"   ' 50,00 netto, 10 %
     Private ReadOnly EAN2 As String = Kennung & "EAN2"
@@ -288,11 +288,27 @@ Public Class AuftragseditorTests
         NimmArtikel(Artikel1, "")
         CollectionAssert.Contains(Testumgebung.Meldungen, "Menge kontrollieren")
         Assert.AreEqual(0, F.ListView_AuftragsPosInAuftrag.Items.Count)
+        F.Txt_ArtNeuMenge.Text = "1"
+        F.txt_ArtNeuGewicht.Text = ""
+        Testumgebung.Klicke(F.btn_ArtNeuUebernehmen)
+        Assert.AreEqual(0, F.ListView_AuftragsPosInAuftrag.Items.Count)
 
         ' Verwerfen leert auch die verborgenen Felder, damit eine Textposition keine EAN erbt.
         Testumgebung.Klicke(F.btn_ArtNeuVerwerfen)
         Assert.AreEqual("", F.txt_ArtNeuEAN.Text)
         Assert.AreEqual("", F.txt_ArtNeuWG.Text)
+    End Sub
+
+    <Test>
+    Public Sub Preisrechner_NettoAusBrutto_GeleertesBruttoWirdNichtUebernommen()
+        Dim R = Global.TelreNo.My.MyProject.Forms.FRM_PreisRechner
+        R.TextBox_Steuersatz.Text = "20,00"
+        R.TextBox_Bruttopreis.Text = "120"
+        Assert.AreEqual("100,0000", R.TextBox_nettopreis.Text)
+        R.TextBox_Bruttopreis.Text = ""
+        PreisBerechnung_Netto = 0
+        Testumgebung.Klicke(R.btn_AuftragSpeichern)
+        Assert.AreEqual(0, PreisBerechnung_Netto)
     End Sub
 
     <Test>

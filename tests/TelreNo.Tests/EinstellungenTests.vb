@@ -22,7 +22,7 @@ Public Class EinstellungenTests
     End Sub
 
     Private Function Eindeutig() As String
-        Return "H15 " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Return "EST " & Guid.NewGuid().ToString("N").Substring(0, 8)
     End Function
 
     Private Sub Waehle(Liste As ListView, Spalte As Integer, Text As String)
@@ -186,6 +186,23 @@ Public Class EinstellungenTests
     End Sub
 
     <Test>
+    Public Sub Nebenleistung_NeuOhnePreisWirdAbgelehnt_Loeschen()
+        Testumgebung.Klicke(E.btn_warengruppen)
+        Testumgebung.Klicke(E.btn_NLNeu)
+        Dim Neu As String = E.ListView_Nebenleistungen.Items.Cast(Of ListViewItem).First(Function(l) l.SubItems(1).Text.StartsWith("NEU ")).SubItems(1).Text
+        Waehle(E.ListView_Nebenleistungen, 1, Neu)
+        E.TextBox_NLBezeichnung.Text = Eindeutig()
+        E.TextBox_NLPreis.Text = ""
+        Testumgebung.Klicke(E.btn_NLSpeichern)
+        CollectionAssert.Contains(Testumgebung.Meldungen, "Angaben fehlerhaft")
+        Assert.IsTrue(Nebenleistungen.Any(Function(n) n.Bezeichnung = Neu))
+
+        Waehle(E.ListView_Nebenleistungen, 1, Neu)
+        Testumgebung.Klicke(E.btn_NLLoeschen)
+        Assert.IsFalse(Nebenleistungen.Any(Function(n) n.Bezeichnung = Neu))
+    End Sub
+
+    <Test>
     Public Sub Nummernkreis_SpeichernSetztNichtZurueckWasBelegeInzwischenVergaben()
         Testumgebung.Klicke(E.btn_zahlarten)
         Dim Lieferschein As Long = NummerInDatenbank("Lieferschein")
@@ -212,9 +229,18 @@ Public Class EinstellungenTests
         Dim Vorher As Long = NummerInDatenbank("Rechnung")
         Dim Prefix As String = Nummernkreise.First(Function(n) n.Bezeichnung = "Rechnung").Prefix
         Dim Vorhanden As Long = 900000 + New Random().Next(90000)
-        Testumgebung.SpeichereAuftrag(New AuftragsStructure With {.Auftragsnummer = Prefix & Vorhanden.ToString, .Art = 1, .Auftragsdatum = Now, .Zahldatum = Now, .Faelligkeitsdatum = Now, .Lieferdatum = Now, .Kundennummer = "H15", .Firma = "H15"})
+        Testumgebung.SpeichereAuftrag(New AuftragsStructure With {.Auftragsnummer = Prefix & Vorhanden.ToString, .Art = 1, .Auftragsdatum = Now, .Zahldatum = Now, .Faelligkeitsdatum = Now, .Lieferdatum = Now, .Kundennummer = "EST", .Firma = "EST"})
         ReDim AktuellerAuftrag(1)
 
+        Waehle(E.ListView_Nummernkreise, 1, "Rechnung")
+        E.txt_NMKNummer.Text = Vorhanden.ToString
+        Testumgebung.Klicke(E.btn_NMKSpeichern)
+        CollectionAssert.Contains(Testumgebung.Meldungen, "Nummernkreise überlappend!")
+
+        ' Auch eine schon zweimal vergebene Nummer wird gemeldet.
+        Testumgebung.SpeichereAuftrag(New AuftragsStructure With {.Auftragsnummer = Prefix & Vorhanden.ToString, .Art = 1, .Auftragsdatum = Now, .Zahldatum = Now, .Faelligkeitsdatum = Now, .Lieferdatum = Now, .Kundennummer = "EST", .Firma = "EST"})
+        ReDim AktuellerAuftrag(1)
+        Testumgebung.Meldungen.Clear()
         Waehle(E.ListView_Nummernkreise, 1, "Rechnung")
         E.txt_NMKNummer.Text = Vorhanden.ToString
         Testumgebung.Klicke(E.btn_NMKSpeichern)

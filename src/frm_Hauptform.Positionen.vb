@@ -197,6 +197,10 @@ Partial Public Class frm_Hauptform
 
         ' A position opened for editing is overwritten in place instead of using the free slot.
         If AuftragsPosInBearbeitung <> 0 Then AuftragsPosition = AuftragsPosInBearbeitung
+        If AuftragsPosition = 0 Then
+            MessageBox.Show("Maximale Anzahl Positionen erreicht!", "Positionen", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
 
         Select Case ComboBox_PositionArt.Text
             Case "Stammartikel"
@@ -205,6 +209,8 @@ Partial Public Class frm_Hauptform
                 If IsNumeric(Txt_ArtNeuNormalpreis.Text) = False Then Exit Sub
                 If IsNumeric(Txt_ArtNeuEK.Text) = False Then Exit Sub
                 If IsNumeric(Txt_ArtNeuSteuer.Text) = False Then Exit Sub
+                If IsNumeric(txt_ArtNeuGewicht.Text) = False Then Exit Sub
+                If IsNumeric(txt_ArtNeuGarantie.Text) = False Then Exit Sub
 
                 If Trim(lbl_ArtNrPlatzhalter.Text) = "" Then Exit Sub
                 If Trim(Txt_ArtNeuArtikelbezeichnung.Text) = "" Then Exit Sub
@@ -277,7 +283,7 @@ Partial Public Class frm_Hauptform
         Dim NormalpreisNetto As Double = 0
         Dim PreisNetto As Double = 0
         Dim EinkaufNetto As Double = 0
-        Dim SteuerBrutto(18) As Double
+        Dim NettoJeSteuersatz(18) As Double
         Dim Umsatzsteuer As Double
         Dim Rabatt As Double
         Dim RechnungsbetragBrutto As Double = 0
@@ -289,9 +295,9 @@ Partial Public Class frm_Hauptform
                     ' Steuer equals one of Steuersaetze(1) to (18). Otherwise it is left out of
                     ' every sum below.
                     If AuftragsPositionen(iPosArt).Steuer = Steuersaetze(iPosSteuer) Then
-                        ' Despite its name, SteuerBrutto collects net amounts per rate, indexed
+                        ' Despite its name, NettoJeSteuersatz collects net amounts per rate, indexed
                         ' like Steuersaetze.
-                        SteuerBrutto(iPosSteuer) += AuftragsPositionen(iPosArt).Preis * AuftragsPositionen(iPosArt).Menge
+                        NettoJeSteuersatz(iPosSteuer) += AuftragsPositionen(iPosArt).Preis * AuftragsPositionen(iPosArt).Menge
                         NormalpreisNetto += AuftragsPositionen(iPosArt).Normalpreis * AuftragsPositionen(iPosArt).Menge
                         EinkaufNetto += AuftragsPositionen(iPosArt).Einkaufspreis * AuftragsPositionen(iPosArt).Menge
                         Exit For
@@ -302,14 +308,14 @@ Partial Public Class frm_Hauptform
 
         'alle Positionen in Nettosumme zusammenfassen, Rabatt und Mwst. nach Sätzen errechnen
         For iSteuer As Integer = 1 To 18
-            PreisNetto += SteuerBrutto(iSteuer)
+            PreisNetto += NettoJeSteuersatz(iSteuer)
         Next
         ' Positive when positions were sold below list price; the summary shows it negated.
         Rabatt = NormalpreisNetto - PreisNetto
         For iSteuer2 As Integer = 1 To 18
-            If SteuerBrutto(iSteuer2) <> 0 Then
+            If NettoJeSteuersatz(iSteuer2) <> 0 Then
                 ' Example: net 100 at rate 19 gives 100 / 100 * 119 = 119.
-                RechnungsbetragBrutto += (SteuerBrutto(iSteuer2) / 100 * (100 + Steuersaetze(iSteuer2)))
+                RechnungsbetragBrutto += (NettoJeSteuersatz(iSteuer2) / 100 * (100 + Steuersaetze(iSteuer2)))
             End If
         Next
         Umsatzsteuer = RechnungsbetragBrutto - PreisNetto
