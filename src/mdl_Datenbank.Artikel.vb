@@ -312,8 +312,13 @@ Db_schliessen:
         End If
 
 
+        ReDim AktuellerArtikel(1)
+
+        ' "n/a" stays in Bezeichnung when no article matches, which marks the result as not found.
+        AktuellerArtikel(1).Bezeichnung = "n/a"
+
         ' Same retry rule: 10 attempts, then the query is skipped and
-        ' AktuellerArtikel is marked as not found.
+        ' AktuellerArtikel stays marked as not found.
         Dim wiederholungszaehler As Integer = 0
 Db_Oeffnen:
         Try
@@ -325,15 +330,9 @@ Db_Oeffnen:
             If wiederholungszaehler < 10 Then
                 GoTo Db_Oeffnen
             Else
-                ReDim AktuellerArtikel(1)
-                AktuellerArtikel(1).Bezeichnung = "n/a"
                 GoTo Db_schliessen
             End If
         End Try
-        ReDim AktuellerArtikel(1)
-
-        ' "n/a" stays in Bezeichnung when no article matches, which marks the result as not found.
-        AktuellerArtikel(1).Bezeichnung = "n/a"
         Daten = cmd.ExecuteReader
         While Daten.Read
 
