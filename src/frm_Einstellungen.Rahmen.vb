@@ -315,24 +315,10 @@ Partial Public Class frm_Einstellungen
 
         Dim gueltigesVerzeichnis As Boolean = False
         ' A file that is not present leaves its checkbox unticked and disabled.
-        checkbox_AIMPAuftraege.Checked = False
-        checkbox_AIMPAuftraege.Enabled = False
-        checkbox_AIMPFiscal.Checked = False
-        checkbox_AIMPFiscal.Enabled = False
-        checkbox_AIMPBestellungen.Checked = False
-        checkbox_AIMPBestellungen.Enabled = False
-        checkbox_AIMPArtikel.Checked = False
-        checkbox_AIMPArtikel.Enabled = False
-        checkbox_AIMPKunden.Checked = False
-        checkbox_AIMPKunden.Enabled = False
-        checkbox_AIMPGlobal.Checked = False
-        checkbox_AIMPGlobal.Enabled = False
-        CheckBox_AIMPKassenbuch.Checked = False
-        CheckBox_AIMPKassenbuch.Enabled = False
-        checkbox_AIMPProduktbilder.Checked = False
-        checkbox_AIMPProduktbilder.Enabled = False
-        CheckBox_AIMPscans.Checked = False
-        CheckBox_AIMPscans.Enabled = False
+        For Each Importauswahl As CheckBox In {checkbox_AIMPAuftraege, checkbox_AIMPFiscal, checkbox_AIMPBestellungen, checkbox_AIMPArtikel, checkbox_AIMPKunden, checkbox_AIMPGlobal, CheckBox_AIMPKassenbuch, checkbox_AIMPProduktbilder, CheckBox_AIMPscans}
+            Importauswahl.Checked = False
+            Importauswahl.Enabled = False
+        Next
         If IO.File.Exists(IO.Path.Combine(FolderBrowserDialog1.SelectedPath, "Auftrag_Auftrag.mdb")) Then
             checkbox_AIMPAuftraege.Checked = True
             checkbox_AIMPAuftraege.Enabled = True
