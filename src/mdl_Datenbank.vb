@@ -18,7 +18,10 @@ Partial Module mdl_Datenbank
                 Con.Close()
                 Warte(2)
                 i += 1
-                If i >= 10 Then GoTo Ende
+                If i >= 10 Then
+                    MessageBox.Show("Die Datenbank konnte nicht geöffnet werden, der Artikel wurde nicht gespeichert.", "Artikel nicht gespeichert", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    GoTo Ende
+                End If
                 Continue While
             End Try
             Exit While
@@ -131,7 +134,10 @@ Ende:
                 Con.Close()
                 Warte(2)
                 i += 1
-                If i >= 10 Then GoTo Ende
+                If i >= 10 Then
+                    MessageBox.Show("Die Datenbank konnte nicht geöffnet werden, der Kunde wurde nicht gespeichert.", "Kunde nicht gespeichert", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    GoTo Ende
+                End If
                 Continue While
             End Try
             Exit While
@@ -226,9 +232,9 @@ Ende:
             cmd.Dispose()
         End If
         SQL = "INSERT INTO auftrag (auftragsnummer, art,bearbeiter,auftragsdatum,zahldatum,faelligkeitsdatum,mahndatum1,mahndatum2,mahndatum3,lieferdatum,gedruckt,geemailt,mahnstatus,bruttobetrag,nettobetrag,erloes,abschlag,rabatt,bestellreferenz,footer,freifeld1, zahlungsbedingungen,lieferart,zahlart,kundennummer,vorname,nachname,firma,zusatz,ansprechpartner,strasse,postleitzahl,ort,land,Liefervorname,Liefernachname,Lieferfirma,Lieferansprechpartner,Lieferzusatz,Lieferstrasse,Lieferpostleitzahl,Lieferort,Lieferland, uid,steuerbar,aktiv,beleghistory,preisgruppe,kundenrabatt,email,telefon,IGText, Anrede) values (" _
-                & "'" & AktuellerAuftrag(1).Auftragsnummer & "', " _
+                & "'" & STZENTF(AktuellerAuftrag(1).Auftragsnummer) & "', " _
                 & "'" & AktuellerAuftrag(1).Art.ToString & "', " _
-                & "'" & AktuellerAuftrag(1).Bearbeiter & "', " _
+                & "'" & STZENTF(AktuellerAuftrag(1).Bearbeiter) & "', " _
                 & "'" & AktuellerAuftrag(1).Auftragsdatum.ToString & "', " _
                 & "'" & AktuellerAuftrag(1).Zahldatum.ToString & "', " _
                 & "'" & AktuellerAuftrag(1).Faelligkeitsdatum.ToString & "', " _
@@ -247,10 +253,10 @@ Ende:
                 & "'" & STZENTF(AktuellerAuftrag(1).Bestellreferenz) & "', " _
                 & "'" & STZENTF(AktuellerAuftrag(1).Footer) & "', " _
                 & "'" & STZENTF(AktuellerAuftrag(1).Freifeld1) & "', " _
-                & "'" & AktuellerAuftrag(1).Zahlungsbedingungen & "', " _
-                & "'" & AktuellerAuftrag(1).Lieferart & "', " _
-                & "'" & AktuellerAuftrag(1).Zahlart & "', " _
-                & "'" & AktuellerAuftrag(1).Kundennummer & "', " _
+                & "'" & STZENTF(AktuellerAuftrag(1).Zahlungsbedingungen) & "', " _
+                & "'" & STZENTF(AktuellerAuftrag(1).Lieferart) & "', " _
+                & "'" & STZENTF(AktuellerAuftrag(1).Zahlart) & "', " _
+                & "'" & STZENTF(AktuellerAuftrag(1).Kundennummer) & "', " _
                 & "'" & STZENTF(AktuellerAuftrag(1).Vorname) & "', " _
                 & "'" & STZENTF(AktuellerAuftrag(1).Nachname) & "', " _
                 & "'" & STZENTF(AktuellerAuftrag(1).Firma) & "', " _
@@ -286,16 +292,16 @@ Ende:
         For pos As Integer = 1 To MaxAuftragsPosAnzeige
             If AuftragsPositionen(pos).Artikelnummer <> "" Then
                 SQL = "INSERT INTO artikel (auftragsnummer,dbPosition,Menge,Einheit,Preis,Normalpreis,Einkaufspreis,Steuer,Art,Artikelnummer,Artikelbezeichnung,Artikeltext,Seriennummer,Auftragsdatum,Aktiv,Auftragsart,GarantieInMonaten,EAN,Gewicht, Warengruppe) values (" _
-                & "'" & TempAuftragsNummer & "', " _
+                & "'" & STZENTF(TempAuftragsNummer) & "', " _
                 & "'" & AuftragsPositionen(pos).dbPosition.ToString & "', " _
                 & "'" & AuftragsPositionen(pos).Menge.ToString & "', " _
-                & "'" & AuftragsPositionen(pos).Einheit & "', " _
+                & "'" & STZENTF(AuftragsPositionen(pos).Einheit) & "', " _
                 & "'" & AuftragsPositionen(pos).Preis.ToString & "', " _
                 & "'" & AuftragsPositionen(pos).Normalpreis.ToString & "', " _
                 & "'" & AuftragsPositionen(pos).Einkaufspreis.ToString & "', " _
                 & "'" & AuftragsPositionen(pos).Steuer.ToString & "', " _
                 & "'" & AuftragsPositionen(pos).Art.ToString & "', " _
-                & "'" & AuftragsPositionen(pos).Artikelnummer & "', " _
+                & "'" & STZENTF(AuftragsPositionen(pos).Artikelnummer) & "', " _
                 & "'" & STZENTF(AuftragsPositionen(pos).Artikelbezeichnung) & "', " _
                 & "'" & STZENTF(AuftragsPositionen(pos).Artikeltext) & "', " _
                 & "'" & STZENTF(AuftragsPositionen(pos).Seriennummer) & "', " _
@@ -303,9 +309,9 @@ Ende:
                 & "'" & AuftragsPositionen(pos).Aktiv.ToString & "', " _
                 & "'" & AktuellerAuftrag(1).Art.ToString & "', " _
                 & "'" & AuftragsPositionen(pos).GarantieInMonaten.ToString & "', " _
-                & "'" & AuftragsPositionen(pos).EAN & "', " _
+                & "'" & STZENTF(AuftragsPositionen(pos).EAN) & "', " _
                 & "'" & AuftragsPositionen(pos).Gewicht.ToString & "', " _
-                & "'" & AuftragsPositionen(pos).Warengruppe & "');"
+                & "'" & STZENTF(AuftragsPositionen(pos).Warengruppe) & "');"
                 cmd = New OleDbCommand(SQL, Con)
                 cmd.ExecuteNonQuery()
                 cmd.Dispose()

@@ -49,6 +49,20 @@ Public Class ArtikelTests
     End Function
 
     <Test>
+    Public Sub Speichern_OhneErreichbareDatenbank_WirdGemeldet()
+        ReDim AktuellerArtikel(1)
+        AktuellerArtikel(1).Artikelnummer = Testumgebung.NeueKennung("ART-")
+        Dim Vorher As String = TelreNo_DatenOrdner
+        TelreNo_DatenOrdner = Path.Combine(Vorher, "fehlt")
+        Try
+            SpeichereAktuellenArtikel()
+        Finally
+            TelreNo_DatenOrdner = Vorher
+        End Try
+        CollectionAssert.Contains(Testumgebung.Meldungen, "Artikel nicht gespeichert")
+    End Sub
+
+    <Test>
     Public Sub Preise_und_Staffeln_werden_gespeichert_und_wieder_geladen()
         Dim Nummer = Testumgebung.NeueKennung("ART-")
         ' Eine Warengruppe mit 20 % nur für diesen Test, damit die Bruttoanzeige etwas umrechnet.
