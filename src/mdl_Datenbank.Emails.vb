@@ -44,7 +44,7 @@ Partial Module mdl_Datenbank
 
         Ergebnis = dbBefehl.ExecuteReader()
         Dim E As Integer = 0
-        Do While Ergebnis.Read()
+        Do While E <= MaxEmailAnzeige AndAlso Ergebnis.Read()
             Emails(E).UniqueID = Ergebnis.Item("UniqueID").ToString
             Emails(E).AbsenderAdresse = Ergebnis.Item("AbsenderAdresse").ToString
             Emails(E).AbsenderName = Ergebnis.Item("AbsenderName").ToString
@@ -180,12 +180,11 @@ WeitergehtMitKopfdaten:
             dbBefehl.Dispose()
         End If
 
-        ' The six address and subject fields have their quotes doubled first and are then cut to
-        ' 254 characters, so a doubled quote counts twice toward that limit. The two link fields
-        ' are cut to 50 characters first and doubled afterwards. Inhalt is not cut. Booleans go in
+        ' The six address and subject fields are cut to 254 characters and the two link fields to
+        ' 50, each before its quotes are doubled. Inhalt is not cut. Booleans go in
         ' unquoted as True or False. Numbers and the date go in as quoted text in the current
         ' culture's format.
-        DB_Suchbefehl = "INSERT INTO emails (UniqueID, AbsenderAdresse, AbsenderName, Empfaenger, CC, BCC, Betreff, Inhalt, Attachements, MailGroesse, ErhaltenAm, MailOrdner, geloescht, VerknuepfterAuftrag, VerknuepfterKunde, BestellungBearbeitet, gelesen) values ('" & Replace(Emails(ListIndex).UniqueID, "'", "''") & "', '" & Left(Emails(ListIndex).AbsenderAdresse.Replace("'", "''"), 254) & "', '" & Left(Emails(ListIndex).AbsenderName.Replace("'", "''"), 254) & "', '" & Left(Emails(ListIndex).Empfaenger.Replace("'", "''"), 254) & "', '" & Left(Emails(ListIndex).CC.Replace("'", "''"), 254) & "', '" & Left(Emails(ListIndex).BCC.Replace("'", "''"), 254) & "', '" & Left(Emails(ListIndex).Betreff.Replace("'", "''"), 254) & "', '" & Emails(ListIndex).Inhalt.Replace("'", "''") & "', '" & Emails(ListIndex).Attachements.ToString & "', '" & Emails(ListIndex).MailGroesse.ToString & "', '" & Emails(ListIndex).ErhaltenAm.ToString & "', '" & Replace(Emails(ListIndex).MailOrdner, "'", "''") & "', " & Emails(ListIndex).geloescht.ToString & ", '" & Replace(Left(Emails(ListIndex).VerknuepfterAuftrag, 50), "'", "''") & "', '" & Replace(Left(Emails(ListIndex).VerknuepfterKunde, 50), "'", "''") & "', " & Emails(ListIndex).BestellungBearbeitet.ToString & ", " & Emails(ListIndex).gelesen.ToString & ");"
+        DB_Suchbefehl = "INSERT INTO emails (UniqueID, AbsenderAdresse, AbsenderName, Empfaenger, CC, BCC, Betreff, Inhalt, Attachements, MailGroesse, ErhaltenAm, MailOrdner, geloescht, VerknuepfterAuftrag, VerknuepfterKunde, BestellungBearbeitet, gelesen) values ('" & Replace(Emails(ListIndex).UniqueID, "'", "''") & "', '" & Left(Emails(ListIndex).AbsenderAdresse, 254).Replace("'", "''") & "', '" & Left(Emails(ListIndex).AbsenderName, 254).Replace("'", "''") & "', '" & Left(Emails(ListIndex).Empfaenger, 254).Replace("'", "''") & "', '" & Left(Emails(ListIndex).CC, 254).Replace("'", "''") & "', '" & Left(Emails(ListIndex).BCC, 254).Replace("'", "''") & "', '" & Left(Emails(ListIndex).Betreff, 254).Replace("'", "''") & "', '" & Emails(ListIndex).Inhalt.Replace("'", "''") & "', '" & Emails(ListIndex).Attachements.ToString & "', '" & Emails(ListIndex).MailGroesse.ToString & "', '" & Emails(ListIndex).ErhaltenAm.ToString & "', '" & Replace(Emails(ListIndex).MailOrdner, "'", "''") & "', " & Emails(ListIndex).geloescht.ToString & ", '" & Replace(Left(Emails(ListIndex).VerknuepfterAuftrag, 50), "'", "''") & "', '" & Replace(Left(Emails(ListIndex).VerknuepfterKunde, 50), "'", "''") & "', " & Emails(ListIndex).BestellungBearbeitet.ToString & ", " & Emails(ListIndex).gelesen.ToString & ");"
         dbBefehl = New OleDbCommand(DB_Suchbefehl, Verbindung)
         dbBefehl.ExecuteNonQuery()
 

@@ -96,6 +96,26 @@ Public Class MailboxTests
     End Sub
 
     <Test>
+    Public Sub Empfang_LangerBetreffMitApostroph_UndMehrMailsAlsDieListeFasst()
+        ' Das Apostroph steht an Stelle 254; gespeichert werden die ersten 254 Zeichen.
+        Dim Betreff As String = Testumgebung.NeueKennung("MBX-").PadRight(253, "x"c) & "'s Angebot"
+        Dim Id As String = LegeEmailAn(Betreff)
+        LegeEmailAn(Testumgebung.NeueKennung("MBX-"))
+        LadeAlleEmailsOhneBody("")
+        Assert.AreEqual(Left(Betreff, 254), Emails.Take(MaxEmailsGeladen + 1).Single(Function(m) m.UniqueID = Id).Betreff)
+
+        ' Mehr Mails, als die Liste fasst: geladen werden nur die ersten.
+        Dim Vorher As Integer = MaxEmailAnzeige
+        MaxEmailAnzeige = 0
+        Try
+            LadeAlleEmailsOhneBody("")
+        Finally
+            MaxEmailAnzeige = Vorher
+        End Try
+        Assert.AreEqual(0, MaxEmailsGeladen)
+    End Sub
+
+    <Test>
     Public Sub Ordner_LoeschenArchivUndPapierkorb()
         Dim A As String = Testumgebung.NeueKennung("MBX-")
         Dim B As String = Testumgebung.NeueKennung("MBX-")
