@@ -101,7 +101,7 @@ Partial Module mdl_Datenbank
         i = 1
         ReDim Auftragsliste(MaxAuftragsAnzeige)
 
-        While myAccessReader.Read
+        While i <= MaxAuftragsAnzeige AndAlso myAccessReader.Read
             Auftragsliste(i).Auftragsnummer = myAccessReader.Item("auftragsnummer").ToString
             Auftragsliste(i).Kundennummer = myAccessReader.Item("kundennummer").ToString
             Auftragsliste(i).Art = myAccessReader.Item("art")
@@ -195,7 +195,7 @@ db_open:
         i = 1
         ReDim Kundenliste(MaxKundenAnzeige)
 
-        While myAccessReader.Read
+        While i <= MaxKundenAnzeige AndAlso myAccessReader.Read
             Kundenliste(i).Kundennummer = myAccessReader.Item("Kundennummer").ToString
             Kundenliste(i).Anrede = myAccessReader.Item("anrede").ToString
             Kundenliste(i).Vorname = myAccessReader.Item("Vorname").ToString

@@ -83,11 +83,11 @@ Partial Module mdl_Datenbank
 
         DB_Command.CommandText = SQL
         DB_Reader = DB_Command.ExecuteReader()
-        ' Slot 0 stays unused and rows fill from index 1. Up to 2000 rows can arrive, so
-        ' MaxWiederVorlagenAnzahl must be at least 2000.
+        ' Slot 0 stays unused and rows fill from index 1. Up to 2000 rows can arrive (Jet adds
+        ' ties at the TOP cut), and reading stops once MaxWiederVorlagenAnzahl rows are stored.
         MaxWiedervorlagenGeladen = 1
 
-        While DB_Reader.Read()
+        While MaxWiedervorlagenGeladen <= MaxWiederVorlagenAnzahl AndAlso DB_Reader.Read()
             If Not IsDBNull(DB_Reader("Nummer")) Then Wiedervorlagen(MaxWiedervorlagenGeladen).Nummer = CLng(DB_Reader("Nummer"))
             If Not IsDBNull(DB_Reader("Faelligkeit")) Then Wiedervorlagen(MaxWiedervorlagenGeladen).Faelligkeit = DB_Reader("Faelligkeit").ToString
             If Not IsDBNull(DB_Reader("Kategorie")) Then Wiedervorlagen(MaxWiedervorlagenGeladen).Kategorie = DB_Reader("Kategorie").ToString
@@ -264,7 +264,7 @@ Ende:
         DB_Command.CommandText = TempSQL
         DB_Reader = DB_Command.ExecuteReader()
         MaxKassenBuchEintraegeGeladen = 1
-        While DB_Reader.Read()
+        While MaxKassenBuchEintraegeGeladen <= MaxKassenBuchEintraegeAnzeige AndAlso DB_Reader.Read()
             Kassenbuch(MaxKassenBuchEintraegeGeladen).Belegnummer = CLng(DB_Reader("belegnummer"))
             Kassenbuch(MaxKassenBuchEintraegeGeladen).Auftragsnummer = DB_Reader("Auftragsnummer").ToString
             Kassenbuch(MaxKassenBuchEintraegeGeladen).Belegdatum = CDate(DB_Reader("Belegdatum"))

@@ -90,6 +90,18 @@ Public Class KassenbuchLagerTests
         Testumgebung.Klicke(F.btn_KB_links)
         Assert.AreEqual(0, KassenbuchZeilen(Zusatz).Count)
         Testumgebung.Klicke(F.btn_KB_reset)
+
+        ' Mehr Buchungen im Jahr, als die Liste fasst: gezeigt werden die ersten.
+        Buche(False, "6", Zusatz)
+        Dim Vorher As Integer = MaxKassenBuchEintraegeAnzeige
+        MaxKassenBuchEintraegeAnzeige = 1
+        Try
+            Testumgebung.Klicke(F.RadioButton_KB_Jahr)
+        Finally
+            MaxKassenBuchEintraegeAnzeige = Vorher
+        End Try
+        Assert.AreEqual(1, F.listview_kassenbuch.Items.Count)
+        Testumgebung.Klicke(F.btn_KB_reset)
     End Sub
 
     <Test>
@@ -137,6 +149,23 @@ Public Class KassenbuchLagerTests
         StringAssert.Contains("(n/a)", Inhalt)
         StringAssert.Contains(" 50,00)", Inhalt)
         F.ComboBox_FUE_Art.Text = "Umsatz"
+    End Sub
+
+    <Test>
+    Public Sub Tagesbericht_MehrBezahlteAuftraegeAlsDieListeFasst()
+        Dim Nummer = Testumgebung.NeueKennung("KBL-")
+        SpeichereAuftrag(Nummer & "a", 1, New Date(1986, 5, 5), 10, 1, Aktiv:=1, Zahlart:="Barzahlung")
+        SpeichereAuftrag(Nummer & "b", 1, New Date(1986, 5, 5), 20, 2, Aktiv:=1, Zahlart:="Barzahlung")
+        Dim Vorher As Integer = MaxAuftragsAnzeige
+        MaxAuftragsAnzeige = 1
+        Try
+            Testumgebung.Klicke(F.btn_berichte)
+            F.DateTimePicker_Berichte.Value = New Date(1986, 5, 5)
+            Testumgebung.Klicke(F.btn_Tagesbericht)
+        Finally
+            MaxAuftragsAnzeige = Vorher
+        End Try
+        Assert.AreEqual(1, MaxAuftraegeGeladen)
     End Sub
 
     <Test>
