@@ -372,7 +372,9 @@ Partial Public Class frm_Hauptform
         With Chart1
             .Left = 1
             .Top = 80
-            .Width = Panel_Firmenuebersicht.Width - 4
+            ' The overview panel is sized below, so its new width (client width less its left
+            ' edge and the 20 px margin) is taken here, 4 px narrower.
+            .Width = Me.ClientSize.Width - Panel_Firmenuebersicht.Left - 20 - 4
             .Height = 340
             ' Uses the outer window height, not the client height. Above 800 px the chart grows by
             ' half the excess: Me.Height 1000 gives 340 + 100 = 440. CInt rounds halves to even,
@@ -585,7 +587,6 @@ Partial Public Class frm_Hauptform
 
 
             Panel_RundUmAuftragsPositionen.Width = .Width - Panel_RundUmAuftragsPositionen.Left - 16
-            Panel_RundUmAuftragsPositionen.Height = Panel_TrennerAuftrag3.Top - Panel_RundUmAuftragsPositionen.Top - 35
 
 
             If SchnellverkaufAktiv Then
@@ -593,6 +594,7 @@ Partial Public Class frm_Hauptform
 
                 'Die genre Positionierung anpassen
                 Panel_TrennerAuftrag3.Top = 479
+                Panel_RundUmAuftragsPositionen.Height = Panel_TrennerAuftrag3.Top - Panel_RundUmAuftragsPositionen.Top - 35
                 TabControl_Auftrag.Top = 493
                 'Die Buttons oben rechts anpassen
                 btn_auftragabbrechen.Top = TabControl_Auftrag.Top + 4
@@ -626,6 +628,7 @@ Partial Public Class frm_Hauptform
 
                 'die Position der Trennstriche und des Tabcontrol
                 Panel_TrennerAuftrag3.Top = .Height - TabControl_Auftrag.Height - 24
+                Panel_RundUmAuftragsPositionen.Height = Panel_TrennerAuftrag3.Top - Panel_RundUmAuftragsPositionen.Top - 35
                 TabControl_Auftrag.Top = .Height - TabControl_Auftrag.Height - 10
 
                 'Die Buttons oben rechts anpassen

@@ -193,6 +193,9 @@ Public Class StartseiteTests
         ' SizeChanged legt die Panels auf die neue Breite.
         Assert.AreEqual(F.ClientSize.Width - 230, F.Panel1.Width)
         Assert.AreEqual(F.ClientSize.Width - 230, F.Panel5.Width)
+        ' Diagramm und Positionsrahmen folgen der neuen Größe schon beim ersten Mal.
+        Assert.AreEqual(F.Panel_Firmenuebersicht.Width - 4, F.Chart1.Width)
+        Assert.AreEqual(F.Panel_TrennerAuftrag3.Top - 35, F.Panel_RundUmAuftragsPositionen.Bottom)
         F.Close()
         Assert.AreEqual(40, Testumgebung.Einstellungen.FensterPositionX)
         Assert.AreEqual(1400, Testumgebung.Einstellungen.FensterBreite)
