@@ -114,7 +114,13 @@ Module mdl_EFSTA
                 If EFSTA_TRAC_Label = "Sicherheitseinrichtung ausgefallen" Then
                     MessageBox.Show("Sicherheitseinrichtung ausgefallen!" & vbCrLf & vbCrLf & "Die Signaturkarte konnte nicht erreicht werden (nicht angesteckt, zu wenig Strom an USB oder Windows-Treiber nicht geladen). Der EFR Dienst wird im Anschluss neu gestartet um ein eventuelles Treiberproblem zu beheben. Falls Sie innerhalb von 48 Stunden keinen weiteren Barbeleg erstellen, einfach zur Kontrolle einen Nullbeleg in der Fiscalkonfiguration erstellen, damit die Rechnung innerhalb der Meldefrist nachsigniert wird. Der aktuelle Beleg ist finanztechnisch korrekt, auch wenn 'Sicherheitseinrichtung ausgefallen' angedruckt wird (finanztechnisch vorgeschrieben)." & vbCrLf & vbCrLf & "Sollte die Signatur öfter ausfallen, dann kontaktieren Sie bitte den Support, damit Ihre PC-Einstellungen überprüft und ggf. angepasst werden können." & vbCrLf & vbCrLf & EFSTA_TRAC_Label & vbCrLf & vbCrLf & EFSTA_TRAC_Warning, "Signaturkarte nicht erreichbar",
                                 MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                    EFR_Restart()
+                    ' The service may drop the connection while it stops; the receipt above is
+                    ' recorded either way, so its code and link stay.
+                    Try
+                        EFR_Restart()
+                    Catch ex As Exception
+                        frm_EFSTA_Ausgabefenster.RichTextBox1.Text &= "CATCH ERROR: " & ex.Message & vbCrLf
+                    End Try
                     My.Settings.EFSTA_STATE_AnzahlAusgefallen += 1
                 Else
                     My.Settings.EFSTA_STATE_AnzahlAusgefallen = 0
@@ -393,7 +399,7 @@ Module mdl_EFSTA
             End With
 
         Catch ex As Exception
-
+            MessageBox.Show("Die Sicherung des EFR konnte nicht geladen oder gespeichert werden!" & vbCrLf & vbCrLf & ex.Message, "EFR Backup", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub

@@ -331,6 +331,38 @@ Public Class EinstellungenBTests
         Dim Nummer As Long = GetEFSTADatenbankNeuenEintrag()
         Testumgebung.Klicke(E.btn_Nullbeleg)
         Assert.AreEqual(Nummer, GetEFSTADatenbankNeuenEintrag(), "kein Beleg gespeichert")
+
+        ' Auch die Registersicherung meldet, dass sie nichts schreiben konnte.
+        EFSTABackupV2(Ordner)
+        CollectionAssert.Contains(Testumgebung.Meldungen, "EFR Backup")
+    End Sub
+
+    <Test>
+    Public Sub SignaturkarteAusgefallen_NeustartOhneAntwort_BelegBleibtSigniert()
+        StoppeRegister()
+        Dim Dienst As New System.Net.HttpListener
+        Dienst.Prefixes.Add("http://127.0.0.1:5618/")
+        Try
+            Dienst.Start()
+        Catch ex As System.Net.HttpListenerException
+            Assert.Ignore("Port 5618 ist belegt")
+        End Try
+        Dim Code As String = "_R1-AT0_ESB_Ausfall"
+        ' Der Beleg wird mit ausgefallener Signaturkarte verzeichnet; beim Neustart bricht der Dienst die Verbindung ab.
+        Dienst.GetContextAsync().ContinueWith(Sub(t)
+                                                  Dim Daten = System.Text.Encoding.UTF8.GetBytes("<TraC><Result RC=""OK""/><Fis><Code>" & Code & "</Code><Tag>Sicherheitseinrichtung ausgefallen</Tag></Fis></TraC>")
+                                                  t.Result.Response.OutputStream.Write(Daten, 0, Daten.Length)
+                                                  t.Result.Response.Close()
+                                                  Dienst.GetContext().Response.Abort()
+                                              End Sub)
+        Try
+            Assert.AreEqual("OK", SendEFSTA_V2("<Tra><ESR D='2026-01-01T00:00:00' TT='ESB' TN='Ausfall'></ESR></Tra>"))
+            CollectionAssert.Contains(Testumgebung.Meldungen, "Signaturkarte nicht erreichbar")
+            Assert.AreEqual(Code, EFSTA_TRAC_Code)
+            Assert.AreEqual("Sicherheitseinrichtung ausgefallen", EFSTA_TRAC_Label)
+        Finally
+            Dienst.Close()
+        End Try
     End Sub
 
 End Class
