@@ -143,11 +143,12 @@ Module mdl_vpe
                 .PenSize = 0
                 ' The lines follow the SEPA credit-transfer QR layout: "BCD", version "002",
                 ' character-set code, "SCT", BIC, recipient name, IBAN, then amount with currency.
-                ' After that come an empty line and two text lines carrying the order number with
-                ' its date and the customer number. The amount is formatted with two decimals and
-                ' no digit grouping, and its decimal comma becomes a point. For example, 1234.5
-                ' gives "1234,50" and then "EUR1234.50".
-                .QRCode(17.5, 2, 19.5, 4, "BCD" & vbNewLine & "002" & vbNewLine & "2" & vbNewLine & "SCT" & vbNewLine & My.Settings.ZahlCodeBIC & vbNewLine & My.Settings.ZahlCodeEmpfaenger & vbNewLine & My.Settings.ZahlCodeIBAN & vbNewLine & "EUR" & Replace(FormatNumber(AktuellerAuftrag(1).Bruttobetrag, 2, , , TriState.False), ",", ".") & vbNewLine & vbNewLine & AktuellerAuftrag(1).Auftragsnummer & " vom " & AktuellerAuftrag(1).Auftragsdatum.ToShortDateString & vbNewLine & "KdNr: " & AktuellerAuftrag(1).Kundennummer & vbNewLine)
+                ' After that the purpose and the structured reference stay empty, and the order
+                ' number with its date and the customer number form the unstructured remittance
+                ' text. The amount is formatted with two decimals and no digit grouping, and its
+                ' decimal comma becomes a point. For example, 1234.5 gives "1234,50" and then
+                ' "EUR1234.50".
+                .QRCode(17.5, 2, 19.5, 4, "BCD" & vbNewLine & "002" & vbNewLine & "2" & vbNewLine & "SCT" & vbNewLine & My.Settings.ZahlCodeBIC & vbNewLine & My.Settings.ZahlCodeEmpfaenger & vbNewLine & My.Settings.ZahlCodeIBAN & vbNewLine & "EUR" & Replace(FormatNumber(AktuellerAuftrag(1).Bruttobetrag, 2, , , TriState.False), ",", ".") & vbNewLine & vbNewLine & vbNewLine & AktuellerAuftrag(1).Auftragsnummer & " vom " & AktuellerAuftrag(1).Auftragsdatum.ToShortDateString & " KdNr: " & AktuellerAuftrag(1).Kundennummer & vbNewLine)
                 .PenSize = 0
                 .SetFont("Arial", 6)
                 .TextBold = False

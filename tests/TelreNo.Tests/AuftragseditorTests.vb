@@ -123,6 +123,46 @@ Public Class AuftragseditorTests
     End Sub
 
     <Test>
+    Public Sub Speichern_ApostrophInLieferartUndEinheit_AuftragBleibtErhalten()
+        Testumgebung.Klicke(F.btn_neuRechnung)
+        Dim Nummer As String = AktuellerAuftrag(1).Auftragsnummer
+        NimmArtikel(Artikel1, "1")
+        Testumgebung.Klicke(F.btn_AuftragSpeichern)
+        ' Das zweite Speichern ersetzt den gespeicherten Auftrag samt Positionen.
+        F.ComboBox_Lieferart.Text = "Bote 'Express'"
+        F.TextBox_ArtikelnummerImAuftrag.Text = Artikel2
+        Testumgebung.Klicke(F.btn_ArtikelSucheImAuftrag)
+        F.Txt_ArtNeuMenge.Text = "1"
+        F.Txt_ArtNeuEinheit.Text = "Pck'"
+        Testumgebung.Klicke(F.btn_ArtNeuUebernehmen)
+        Testumgebung.Klicke(F.btn_AuftragSpeichern)
+
+        LadeAuftragUndPositionen(Nummer)
+        Assert.AreEqual("Bote 'Express'", AktuellerAuftrag(1).Lieferart)
+        Assert.AreEqual({"Stk", "Pck'"}, AuftragsPositionen.Where(Function(p) p.Artikelnummer <> "").Select(Function(p) p.Einheit).ToArray())
+    End Sub
+
+    <Test>
+    Public Sub Rechnung_ZahlCode_TraegtAuftragUndDatumAlsVerwendungszweck()
+        Dim Einstellungen = Testumgebung.Einstellungen
+        Einstellungen.ZahlCodeIBAN = "AT611904300234573201" : Einstellungen.ZahlCodeBIC = "BKAUATWW" : Einstellungen.ZahlCodeEmpfaenger = "Firma AET"
+        Try
+            Testumgebung.Klicke(F.btn_neuRechnung)
+            NimmArtikel(Artikel1, "1")
+            ErstelleAuftragsPDF()
+            Dim Pdf = Path.Combine(Testumgebung.Datenordner, Kennung & "_zahlcode.pdf")
+            VPEReport.WriteDoc(Pdf)
+            Dim Texte = System.Text.RegularExpressions.Regex.Matches(File.ReadAllText(Pdf, Text.Encoding.GetEncoding(28591)), "\((.*?)\) Tj").Cast(Of System.Text.RegularExpressions.Match).Select(Function(m) m.Groups(1).Value).ToList()
+            Dim Betrag As Integer = Texte.IndexOf("EUR120.00")
+            ' Zweck und strukturierte Referenz bleiben leer, der Text steht als unstrukturierter Verwendungszweck.
+            Assert.AreEqual({"", ""}, Texte.Skip(Betrag + 1).Take(2).ToArray())
+            StringAssert.StartsWith(AktuellerAuftrag(1).Auftragsnummer, Texte(Betrag + 3))
+        Finally
+            Einstellungen.ZahlCodeIBAN = "" : Einstellungen.ZahlCodeBIC = "" : Einstellungen.ZahlCodeEmpfaenger = ""
+        End Try
+    End Sub
+
+    <Test>
     Public Sub Abrechnen_BarzahlungBuchtKassenbuchUndLagerUndSchliesstDenAuftrag()
         Testumgebung.Klicke(F.btn_neuRechnung)
         Dim Nummer As String = AktuellerAuftrag(1).Auftragsnummer
@@ -254,6 +294,7 @@ Public Class AuftragseditorTests
         Testumgebung.Klicke(F.btn_schnellverkauf)
         Try
             Assert.IsTrue(F.Panel_Schnellverkauf.Visible)
+            Assert.AreEqual(F.Panel_TrennerAuftrag3.Top - 35, F.Panel_RundUmAuftragsPositionen.Bottom, "Positionsrahmen über dem Schnellverkauf")
             Assert.AreEqual({"Barzahlung", "Kreditkarte", "PayPal"}, {F.btn_SVZahlung1.Text, F.btn_SVZahlung2.Text, F.btn_SVZahlung3.Text})
             Dim Tasten = F.Panel_Schnellverkauf.Controls.OfType(Of Button)().Where(Function(b) b.Name.StartsWith("Schnelltaste_")).ToList()
             Testumgebung.Klicke(Tasten.First(Function(b) b.Text = "Bohrmaschine " & Kennung))
