@@ -17,7 +17,7 @@ Public Class frm_update
         Dim client As New WebClient
         AddHandler client.DownloadProgressChanged, AddressOf client_ProgressChanged
         AddHandler client.DownloadFileCompleted, AddressOf client_DownloadCompleted
-        client.DownloadFileAsync(New Uri("http://www.erp-update.example/download/TelreNo Business-Software Setup.exe"), zielpfad)
+        client.DownloadFileAsync(New Uri("https://www.erp-update.example/download/TelreNo Business-Software Setup.exe"), zielpfad)
 
     End Sub
 

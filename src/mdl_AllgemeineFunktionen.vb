@@ -1465,7 +1465,7 @@ EndOfSub:
             MessageBox.Show("Wichtige Parameter für den Shop Zahlungslink wurden nicht definiert!", "Achtung!", MessageBoxButtons.OK, MessageBoxIcon.Hand)
             Return ""
         Else
-            Dim Link As String = "https://www.torlevia.example/shopcheckout.asp?zahlart=" & Zahlart & "&bestellnummer=" & Replace(AuftragString, " ", "_") & "&action=paynow&betrag=" & FormatNumber(Summe, 2)
+            Dim Link As String = My.Settings.ShopURLBezahlSeite & "shopcheckout.asp?zahlart=" & Zahlart & "&bestellnummer=" & Replace(AuftragString, " ", "_") & "&action=paynow&betrag=" & FormatNumber(Summe, 2)
             Return Link
         End If
     End Function
