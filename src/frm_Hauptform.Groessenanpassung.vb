@@ -372,9 +372,6 @@ Partial Public Class frm_Hauptform
         With Chart1
             .Left = 1
             .Top = 80
-            ' The overview panel is sized below, so its new width (client width less its left
-            ' edge and the 20 px margin) is taken here, 4 px narrower.
-            .Width = Me.ClientSize.Width - Panel_Firmenuebersicht.Left - 20 - 4
             .Height = 340
             ' Uses the outer window height, not the client height. Above 800 px the chart grows by
             ' half the excess: Me.Height 1000 gives 340 + 100 = 440. CInt rounds halves to even,
@@ -390,6 +387,7 @@ Partial Public Class frm_Hauptform
             .Top = 70
             .Width = Me.ClientSize.Width - .Left - 20
             .Height = Me.ClientSize.Height - .Top - 40
+            Chart1.Width = .Width - 4
             Panel_UmUmsatzstatistiklistview.Left = 20
             ' The statistics list starts 50 px below the chart. Its title and subtitle are placed
             ' 52 and 19 px above it.
